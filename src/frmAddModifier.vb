@@ -1,0 +1,273 @@
+Imports ITooth_Reports
+Imports iToothSharedCode
+
+Public Class frmAddModifier
+    Private xLineErr As Integer = 0
+    Private xBusyCopy As Boolean
+    Private xIsNewRow As Boolean
+
+    Private Sub frmAddModifier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim i As Integer
+        ' The tables must be filled before the combos are indexed and FillGrid reads their values.
+        Me.TblSchemeTableTableAdapter.FillByScheme(Me.DsClaims.tblSchemeTable)
+        Me.TblModifierTableAdapter.Fill(Me.DsTariffAdd.tblModifier)
+        Me.TblTariffTableAdapter.FillByDistinctTariff(Me.DsTariffAdd.tblTariff)
+        Me.LstHCPTypesTableAdapter1.Fill(Me.DsTariffAdd.lstHCPTypes)
+        ' Index 0 needs each bound table to have returned at least one row.
+        ComboBox1.SelectedIndex = 0
+        ComboBox2.SelectedIndex = 0
+        Dim StringCheck As String
+        Dim drX As DataRow
+        For Each drX In DsTariffAdd.lstHCPTypes
+            StringCheck = Trim(drX.Item("Des1").ToString)
+            If StringCheck = "54" Then  'Specialist dental therapist
+                Exit For
+            End If
+            i += 1
+        Next
+        ' If no row trims to "54", i ends equal to the row count, one past the last index. This
+        ' relies on ComboBox3 listing rows in the table's order.
+        ComboBox3.SelectedIndex = i  'Set Practice type to specialist dental therapist
+        Call FillGrid()
+    End Sub
+    Private Sub FillGrid()
+        Dim str1Year As String
+        Try
+            str1Year = Year(Date.Today).ToString
+            Dim strStartDate As String = "01/01/" & str1Year
+            Dim strEndDate As String = "31/12/" & str1Year
+            ' The whole modifier table is loaded; this filter only narrows the view in memory.
+            ' Practice type does not narrow it.
+            TblModifierBindingSource.Filter = "tTariffCode = " & ComboBox1.SelectedValue & _
+                   " AND tSchemeCode = " & ComboBox2.SelectedValue
+        Catch exc As Exception
+            ' Errors in the filter expression surface only in the status label.
+            ToolStripStatusLabel1.Text = "Form opened but with errors"
+        End Try
+    End Sub
+    Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
+        Call FillGrid()
+    End Sub
+    Private Sub ComboBox2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectionChangeCommitted
+        Call FillGrid()
+    End Sub
+    Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
+        Dim Dgv As DataGridView
+        Dim CurrentDgvCell As DataGridViewCell
+        Dim CurrentDgvRow As DataGridViewRow
+        Dim sHeader As String
+        Dim str As String
+        Dim strPercent As String
+        Dim strPrcTp As String
+
+        Dgv = CType(sender, DataGridView)
+        CurrentDgvCell = DataGridView1.CurrentCell
+        CurrentDgvRow = DataGridView1.CurrentRow
+        sHeader = Dgv.Columns(CurrentDgvCell.ColumnIndex).HeaderText
+        ' Column index 2 is the Tariff Code column. It uses CurrentCell rather than e.ColumnIndex.
+        If CurrentDgvCell.ColumnIndex = 2 Then   'Manditory
+            str = CType(CurrentDgvCell.EditedFormattedValue, String)
+            If Len(str) = 0 Then
+                LineError(Dgv, e)
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "Mandatory field"
+            Else
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
+                ' xLineErr is one counter for the whole form, not per row. Any passing check
+                ' lowers it, and the row error clears only once it reaches zero.
+                If xLineErr <> 0 Then
+                    xLineErr = xLineErr - 1
+                End If
+                If xLineErr = 0 Then
+                    Dgv.Rows(e.RowIndex).ErrorText = ""
+                End If
+            End If
+        End If
+
+        ' The flag check accepts y or n in either case and clears the cell error, easing the
+        ' shared counter down by one but never below zero.
+        If sHeader = "Percentage Flag" Then
+            str = CType(CurrentDgvCell.EditedFormattedValue, String)
+            If str.ToUpper = "Y" Or str.ToUpper = "N" Then
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
+                If xLineErr <> 0 Then
+                    xLineErr = xLineErr - 1
+                End If
+                If xLineErr = 0 Then
+                    Dgv.Rows(e.RowIndex).ErrorText = ""
+                End If
+            Else
+                LineError(Dgv, e)
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "Value must be Y or N"
+            End If
+        End If
+        If sHeader = "Percentage" Then
+            strPercent = CType(CurrentDgvCell.EditedFormattedValue, String)
+            ' The flag is read from the cell's committed Value, not its edited text, and compared
+            ' case-sensitively.
+            strPrcTp = MNS(CurrentDgvRow.Cells("FPercentageIndDataGridViewTextBoxColumn").Value)
+            If strPrcTp = "Y" And MND(strPercent) > 0 Then
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
+                If xLineErr <> 0 Then
+                    xLineErr = xLineErr - 1
+                End If
+                If xLineErr = 0 Then
+                    Dgv.Rows(e.RowIndex).ErrorText = ""
+                End If
+            Else
+                LineError(Dgv, e)
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "If the percentage indicator is Y a percentage must be entered"
+            End If
+            ' With flag N the percentage is always accepted. The else branch above has already
+            ' raised the error, so this undoes it. Example: flag N and 0% takes the counter to 1
+            ' and back to 0.
+            If strPrcTp = "N" Then
+                Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
+                If xLineErr <> 0 Then
+                    xLineErr = xLineErr - 1
+                End If
+                If xLineErr = 0 Then
+                    Dgv.Rows(e.RowIndex).ErrorText = ""
+                End If
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' CancelEdit discards all pending edits on the current row, not just the bad cell.
+    ''' </summary>
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        TblModifierBindingSource.CancelEdit()
+        ToolStripStatusLabel1.Text = "The update was cancelled due to errors"
+        MsgBox(e.Exception.Message)
+    End Sub
+    Private Sub DataGridView1_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowEnter
+        Dim Dgr As DataGridViewRow
+        Dim OldDgr As DataGridViewRow
+        OldDgr = DataGridView1.CurrentRow
+        Dgr = DataGridView1.Rows(e.RowIndex)
+        If Dgr.IsNewRow Then
+            ' CDate uses the current culture, so "31/12/yyyy" parses only under a day-first date
+            ' format.
+            Dgr.Cells("DActiveDateDataGridViewTextBoxColumn").Value = CDate("01/01/" & DateTime.Now.Year)
+            Dgr.Cells("DInActiveDateDataGridViewTextBoxColumn").Value = CDate("31/12/" & DateTime.Now.Year)
+            Dgr.Cells("TTariffCodeDataGridViewTextBoxColumn").Value = ComboBox1.SelectedValue
+            Dgr.Cells("TSchemeCodeDataGridViewTextBoxColumn").Value = ComboBox2.SelectedValue
+            Dgr.Cells("tPracType").Value = ComboBox3.SelectedValue
+            Dgr.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
+            Dgr.Cells("dLogDateDataGridViewTextBoxColumn").Value = Now()
+            Dgr.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Add"
+            Dim nNppAmt As Double
+            ' This queries conEMED each time the new-row placeholder is entered.
+            nNppAmt = TariffCalcs.CalcTariffAmt(My.Settings.conEMED, ComboBox1.SelectedValue, CDate("01/01/" & DateTime.Now.Year), ComboBox3.SelectedValue, 100000, 1, ComboBox2.SelectedValue, True)
+            Dgr.Cells("NNHRPLamtDataGridViewTextBoxColumn").Value = nNppAmt
+            Dgr.Cells("NNHRPLmaxDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NNHRPLminDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("nSADAamtDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("nSADAmaxDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("nSADAminDataGridViewTextBoxColumn").Value = 0
+            ' Stops ListChanged from overwriting this row's log fields with "Changed".
+            xIsNewRow = True
+        End If
+
+    End Sub
+    Private Sub LineError(ByVal ThisView As DataGridView, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+        xLineErr += 1
+        ThisView.Rows(e.RowIndex).ErrorText = "The line has " & xLineErr & " errors."
+    End Sub
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        TblModifierBindingSource.CancelEdit()
+        ToolStripStatusLabel1.Text = "All edits cancelled"
+    End Sub
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+        If DataGridView1.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            Dim myarr As ArrayList
+            Dim mydr As DataRow
+            Dim cFldLen, cCntr As Integer
+            myarr = New ArrayList
+            ' Late-bound member access needs Option Strict Off.
+            mydr = TblModifierBindingSource.Current.row
+            cFldLen = mydr.ItemArray.Length
+            For cCntr = 0 To cFldLen - 1
+                ' Values are copied by ordinal. PasteNewRow writes them by grid column index, so
+                ' the table and grid column orders must match.
+                myarr.Add(mydr(cCntr))
+            Next
+            xBusyCopy = True
+            Call PasteNewRow(myarr)
+        End If
+    End Sub
+    Private Sub PasteNewRow(ByVal xCopyArray As ArrayList)
+        Dim col, row As Integer
+        Dim xRow, xCol As Integer
+        Dim xCurrentCellLocation As Point
+        Dim xCurrentCell As DataGridViewCell
+
+        ' If the current row is already new, it is reused rather than adding another.
+        If TblModifierBindingSource.Current.isnew = False Then
+            xBusyCopy = True
+            TblModifierBindingSource.AddNew()
+        End If
+        xRow = DataGridView1.NewRowIndex
+        xCurrentCellLocation = DataGridView1.CurrentCellAddress
+        xCol = xCurrentCellLocation.X
+        For col = 1 To xCopyArray.Count - 1
+            If row > DataGridView1.ColumnCount - 1 Then
+                Exit For
+            End If
+            If xRow > DataGridView1.Rows.Count - 1 Then
+                Exit Sub
+            End If
+            ' Writes to the row above the new-row placeholder, which is the row AddNew created.
+            ' Column 0, the id, is skipped.
+            xCurrentCell = DataGridView1(col, (xRow - 1))
+            xCurrentCell.Value = xCopyArray(col)
+            xCurrentCell = Nothing
+        Next
+        Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow
+        x3Row.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
+        ' Date only here, while RowEnter stamps the full time with Now().
+        x3Row.Cells("dLogDateDataGridViewTextBoxColumn").Value = Date.Today
+        x3Row.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Add"
+        xBusyCopy = False 'reset
+        xIsNewRow = True
+        DataGridView1.BeginEdit(True)
+    End Sub
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Dim xLastPos As Integer
+        xLastPos = DataGridView1.CurrentRow.Index
+        ' SendKeys goes to whichever control holds focus; the grid's own Delete handling removes
+        ' the row.
+        SendKeys.Send("{Delete}")
+    End Sub
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim Dgr As DataGridViewRow
+        For Each Dgr In DataGridView1.Rows
+            ' Any row showing a row-level error blocks the whole save. The placeholder row is
+            ' ignored.
+            If Dgr.ErrorText <> "" And Not (Dgr.IsNewRow) Then  'ERRORS
+                MsgBox("Errors exist in the datagrid.  Correct these and try to save again")
+                Exit Sub
+            End If
+        Next
+        ' Validate commits the cell, and EndEdit commits the row. Only then does Update write
+        ' inserts, updates and deletes. An exception here is not caught.
+        Me.Validate()
+        TblModifierBindingSource.EndEdit()
+        Me.TblModifierTableAdapter.Update(Me.DsTariffAdd.tblModifier)
+        xIsNewRow = False
+        Me.Close()
+    End Sub
+    Private Sub TblModifierBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblModifierBindingSource.ListChanged
+        'This event is called once the screen is loading. Therefor a 
+        'check is required for a new row because new rows are treated slightly different
+        'as they can still be edited until the change has been committed.
+        'xIsnewRow variable is set in the datagridview row enter sub.
+        ' This prevents changes to the log fields for an entry that has only been added.
+        If DsTariffAdd.HasChanges And Not (xIsNewRow) Then
+            ' Stamps the grid's current row, whatever row raised the list change.
+            Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow
+            x3Row.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
+            x3Row.Cells("dLogDateDataGridViewTextBoxColumn").Value = Date.Today
+            x3Row.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Changed"
+        End If
+    End Sub
+End Class

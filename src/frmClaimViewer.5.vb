@@ -1,0 +1,200 @@
+Imports System.Data.SqlClient
+
+Partial Public Class frmClaimViewer
+    Inherits System.Windows.Forms.Form
+
+#Region "Save Data"
+
+    ''' <summary>
+    ''' Saves header and detail edits only when no ErrorProvider message and no grid row error is
+    ''' present; otherwise all pending edits are discarded.
+    ''' </summary>
+    Private Sub SaveData(Optional ByVal xID As Integer = 0)
+        Dim ErrStr As String = String.Empty
+        Dim tmp As Boolean = False
+        'test if all fieds are alright
+        For Each ctl As TabPage In TabControl1.TabPages
+            ' Only direct children of each tab page are scanned, and only the first error text
+            ' found is kept.
+            For Each Ctr As Control In ctl.Controls
+                If ErrStr = "" Then
+                    ErrStr = ErrMain.GetError(Ctr)
+                End If
+            Next
+        Next
+
+        Dim x As String
+        Try
+            x = DataGridView2.CurrentRow.Index
+        Catch ex As Exception
+            Dim tmpErr As String = Nothing
+        End Try
+
+        ' Grid rows are checked only when no field error was found.
+        If String.IsNullOrEmpty(ErrStr) And Me.Disposing = False Then
+            For Each row As DataGridViewRow In DataGridView2.Rows
+
+                Try
+                    Dim rowIndex As Integer = row.Index
+                    If Not String.IsNullOrEmpty(row.ErrorText) Then
+                        ErrStr = "Datagridview Error"
+                    End If
+                Catch ex As Exception
+                    MsgBox(ex.ToString)
+                End Try
+            Next
+        End If
+
+
+        If ErrStr <> "" Then
+            MsgBox("Ooops there are errors, the data changes has not been saved")
+            With DsClaims
+                ' Any error discards pending edits in both tables and clears every error so the
+                ' next save starts fresh.
+                .tblClaimHeader.RejectChanges()
+                .tblClaimDetail.RejectChanges()
+            End With
+            ErrMain.Clear()
+
+        Else
+            Me.Validate()
+            TblClaimHeaderBindingSource.EndEdit()
+
+            If DsClaims.HasChanges() Then
+                If MessageBox.Show("Changes has been made - Select Cancel if you do not want to save the changes", "ITooth Messages", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.Cancel Then
+                    With DsClaims
+                        ' Cancel rolls back header edits only; detail edits stay pending.
+                        .tblClaimHeader.RejectChanges()
+                    End With
+                    Exit Sub
+                Else
+                    'do the following
+
+                    TblClaimHeaderBindingSource.Current.row.item("tLastUser") = My.User.Name
+                    ' Audit fields are set on the current header row before Update so they are
+                    ' written in the same call.
+                    TblClaimHeaderBindingSource.Current.row.item("dLastUpdate") = Now()
+                    TblClaimHeaderBindingSource.Current.row.item("tStatus") = "Changed"
+
+                    Me.TblClaimHeaderTableAdapter.Update(DsClaims.tblClaimHeader)
+
+                    tmp = True
+                End If
+            End If
+
+            ' Detail rows are saved whether or not the header prompt appeared.
+            Me.TblClaimDetailBindingSource.EndEdit()
+            If DsClaims.HasChanges Then
+
+
+                Try
+                    Me.TblClaimDetailTableAdapter.Update(DsClaims.tblClaimDetail)
+                Catch ex As SqlException
+                    MsgBox("Could not save the recored beacuse of the following error: - " + ex.Message)
+                End Try
+            End If
+
+            ' The recalculation offer follows only a saved header.
+            If tmp = True Then
+                tmp = False
+                Dim pMsg As DialogResult = MsgBox("You probably need to recalulate the clinical rejections and scheme limitations, Click Yes to recalcuate now", MsgBoxStyle.YesNo)
+                If pMsg = Windows.Forms.DialogResult.Yes Then
+                    Dim xCID As Integer = IDTextBox.Text
+                    Call RunClinicalRuleValidation.ClinValidation.RunClinValidation(My.Settings.conEMED, "", xCID, True, 0, Nothing, Nothing, Nothing)
+
+                    Try
+                        Dim tmpStr As String = iToothSharedCode.MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", xCID, "tblClaimHeader", "", "", "FK_SchemeID", Nothing)
+                        ' Index 1 of the pipe-separated result is used as the scheme table ID.
+                        Dim range As Object = tmpStr.Split("|")
+                        Dim rSchemeTableID As Integer = range(1)
+                        Dim tmpSchemeName As String = iToothSharedCode.MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", rSchemeTableID, "tblSchemeTable", "", "", "tSchemeName", "tSchemeCode")
+                        range = tmpSchemeName.Split("|")
+                        If range.length > 1 Then
+                            ' Scheme limitations run only when the third field equals 10 or 12;
+                            ' clinical validation has already run either way.
+                            If range(2) = 10 Or range(2) = 12 Then
+
+                                Call RunClinicalRuleValidation.SchemeLimitations.RunSchemeLimitiations(My.Settings.conEMED, "", xCID)
+
+                            End If
+                        End If
+                    Catch ex As Exception
+                        MsgBox("Error in doing Scheme limitations - See Message " & vbCrLf & ex.Message)
+                    End Try
+
+                End If
+
+            End If
+
+
+        End If
+
+    End Sub
+
+#End Region
+
+    Private Sub TextBox6_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox6.Validating
+
+
+        ' A blank reference sets an error, which makes SaveData refuse to save.
+        If Len(TextBox6.Text) = 0 Then
+            ErrMain.SetError(TextBox6, "Reference can not be blank")
+        Else
+            ErrMain.SetError(TextBox6, "")
+        End If
+    End Sub
+
+    Private Sub tbPracticeNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbPracticeNo.Validating
+        If Len(tbPracticeNo.Text) > 0 Then
+            ErrMain.SetError(sender, "")
+            ' Loads the practitioners of this group practice into tblMHCP.
+            Me.TblMHCPTableAdapter1.FillByGroupPractice(Me.DsClaims.tblMHCP, tbPracticeNo.Text)
+            If Me.DsClaims.tblMHCP.Count > 0 Then
+                ErrMain.SetError(tbPracticeNo, "")
+                ' The treating number is filled in only when exactly one practitioner is returned
+                ' and it is the group practice itself; that number is then validated at once.
+                If Me.DsClaims.tblMHCP(0).nGrpPracNo = Me.DsClaims.tblMHCP(0).nPracNo And Me.DsClaims.tblMHCP.Count = 1 Then
+                    tbTreatingNo.Text = Me.DsClaims.tblMHCP(0).nPracNo
+                    Call tbTreatingNo_Validating(tbTreatingNo, Nothing)
+
+                Else
+                    tbTreatingNo.Text = ""
+                End If
+
+
+            Else
+                ErrMain.SetError(tbPracticeNo, "Practice not found")
+                tbTreatingNo.Text = ""
+
+            End If
+
+
+        Else
+            ErrMain.SetError(sender, "Practice Number can not be nothing")
+            tbTreatingNo.Text = ""
+
+        End If
+
+    End Sub
+
+    Private Sub TextBox8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox8.Validating
+
+        ' An empty value leaves any existing error on this field unchanged.
+        If Len(TextBox8.Text) > 0 Then
+
+            ' This lookup shares tblMHCP with the group practice lookup.
+            Me.TblMHCPTableAdapter1.FillByPracticeNo(Me.DsClaims.tblMHCP, sender.text)
+
+            If Me.DsClaims.tblMHCP.Rows.Count > 0 Then
+                ErrMain.SetError(TextBox8, "")
+            Else
+
+                ErrMain.SetError(TextBox8, "Practise not found")
+
+            End If
+        Else
+
+        End If
+
+    End Sub
+End Class
