@@ -24,6 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.EnterClaimsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EnterPreAuthsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewClaimsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditClaimsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UploadClaimsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -33,13 +34,14 @@ Partial Class Form1
         Me.PrintLetterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ManageModifiersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EnterClaimsToolStripMenuItem, Me.ViewClaimsToolStripMenuItem, Me.EditClaimsToolStripMenuItem, Me.UploadClaimsToolStripMenuItem, Me.BatchControlToolStripMenuItem, Me.PrintLetterToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EnterClaimsToolStripMenuItem, Me.EnterPreAuthsToolStripMenuItem, Me.ViewClaimsToolStripMenuItem, Me.EditClaimsToolStripMenuItem, Me.UploadClaimsToolStripMenuItem, Me.BatchControlToolStripMenuItem, Me.PrintLetterToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(4, 2, 0, 2)
@@ -52,6 +54,12 @@ Partial Class Form1
         Me.EnterClaimsToolStripMenuItem.Name = "EnterClaimsToolStripMenuItem"
         Me.EnterClaimsToolStripMenuItem.Size = New System.Drawing.Size(85, 20)
         Me.EnterClaimsToolStripMenuItem.Text = "Enter Claims"
+        '
+        'EnterPreAuthsToolStripMenuItem
+        '
+        Me.EnterPreAuthsToolStripMenuItem.Name = "EnterPreAuthsToolStripMenuItem"
+        Me.EnterPreAuthsToolStripMenuItem.Size = New System.Drawing.Size(99, 20)
+        Me.EnterPreAuthsToolStripMenuItem.Text = "Enter Pre-Auths"
         '
         'ViewClaimsToolStripMenuItem
         '
@@ -98,7 +106,7 @@ Partial Class Form1
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ManageModifiersToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(98, 20)
         Me.ToolStripMenuItem1.Text = "Administration"
@@ -108,6 +116,12 @@ Partial Class Form1
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         Me.ToolStripMenuItem2.Size = New System.Drawing.Size(174, 22)
         Me.ToolStripMenuItem2.Text = "Update Member ID"
+        '
+        'ManageModifiersToolStripMenuItem
+        '
+        Me.ManageModifiersToolStripMenuItem.Name = "ManageModifiersToolStripMenuItem"
+        Me.ManageModifiersToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.ManageModifiersToolStripMenuItem.Text = "Manage Modifiers"
         '
         'Label1
         '
@@ -136,6 +150,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents EnterClaimsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnterPreAuthsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewClaimsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditClaimsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UploadClaimsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -145,6 +160,7 @@ Partial Class Form1
     Friend WithEvents PrintLetterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageModifiersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
 End Class

@@ -13,6 +13,12 @@ Public Class Form1
         claimform.Show()
     End Sub
 
+    Private Sub EnterPreAuthsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterPreAuthsToolStripMenuItem.Click
+        Dim preauthform As New frmPreAuth
+        preauthform.Tag = "2"
+        preauthform.Show()
+    End Sub
+
     Private Sub ViewOpenBatchesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewOpenBatchesToolStripMenuItem.Click
         Dim batchcontform As New frmBatchControl
         batchcontform.Show()
@@ -138,11 +144,11 @@ Public Class Form1
                                 If lenTotalClaims > dsCopyMember.Tables("tblClaimDetail").Rows.Count - 1 Then
                                     lenTotalClaims = 0
                                     Exit While
-                                Else
-                                    DepNo = dsCopyMember.Tables("tblClaimDetail").Rows(lenClaimDetail).Item("tDepNo")
                                 End If
 
                             End While
+                            ' Back to the last row handled, so Next lands on the next dependant's first row.
+                            lenClaimDetail = lenClaimDetail - 1
 
                         End If
                         dsCopyMember.Tables("tblMemDetails").Clear()
@@ -162,6 +168,11 @@ Public Class Form1
 
             dsCopyMember.Tables("tblClaimHeader").Clear()
         Next
+    End Sub
+
+    Private Sub ManageModifiersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManageModifiersToolStripMenuItem.Click
+        Dim modifierform As New frmAddModifier
+        modifierform.Show()
     End Sub
 
     Private Sub DoMultipleMemberEntries()

@@ -538,6 +538,10 @@ Partial Public Class MySundryCodeClass
             Next
             xConxLines.Close()
             CreateProviderLetter(xProviderAttr, xClaimAttr, xClLinesAttribs, xErrCodeMsg)
+            ' Fill appends, so the tables are emptied for the next claim's letter.
+            xDtSHead.Tables("ClaimInfo").Clear()
+            xDtSHead.Tables("ProvInfo").Clear()
+            xDtSHead.Tables("DetInfo").Clear()
 
         Next
     End Sub

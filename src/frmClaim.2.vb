@@ -74,8 +74,10 @@ Partial Public Class frmClaim
         xrowccount = TblClaimDetailBindingSource.Count
 
         ' A line with a blank amount is deleted and i is stepped back so the same index is read
-        ' again. A blank last line jumps straight to the detail save.
+        ' again; the loop stops at the shrunk count. A blank last line jumps straight to the
+        ' detail save.
         For i = 0 To xrowccount - 1
+            If i > xrowccount - 1 Then Exit For
             If IsDBNull(DsClaims.Tables("tblClaimDetail").Rows(i).Item("tLineAmt")) Then
                 MsgBox("The Claim has errors")
                 DsClaims.Tables("tblClaimDetail").Rows(i).Delete()
@@ -84,6 +86,7 @@ Partial Public Class frmClaim
                 Else
                     i = i - 1
                     xrowccount = xrowccount - 1
+                    Continue For
                 End If
             End If
             ' Lines are renumbered 1..n in table order on every save, replacing numbers set while

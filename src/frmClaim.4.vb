@@ -223,6 +223,7 @@ Partial Public Class frmClaim
             If DsClaims.lstMemberDependant.Rows.Count = 0 Then
                 MsgBox("Member / Dependant Combiniation not found")
                 e.Cancel = True
+                Exit Sub
             Else
                 'retrieves the person's details based on the service date to determine if the person is a dependant or main member
                 Dim dSchemeExitxxx As Date
@@ -483,7 +484,7 @@ Partial Public Class frmClaim
             'Unit code validation
             Dim tmpUnitField As String
             tmpUnitField = cell.EditedFormattedValue
-            If IsDBNull(tmpUnitField) Or CDec(tmpUnitField) = 0 Then
+            If tmpUnitField = "" OrElse CDec(tmpUnitField) = 0 Then
                 LineError(senderGrid, e)
                 senderGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "This tariff code demands units to be entered"
             Else
@@ -501,7 +502,7 @@ Partial Public Class frmClaim
             Dim tmpUnitField As String
             tmpUnitField = cell.EditedFormattedValue
             'ISSUE: UnitField must be greater than 0 but not more than 1
-            If IsDBNull(tmpUnitField) Or CDec(tmpUnitField) > 1 Or CDec(tmpUnitField) = 0 Then
+            If tmpUnitField = "" OrElse CDec(tmpUnitField) > 1 OrElse CDec(tmpUnitField) = 0 Then
                 LineError(senderGrid, e)
                 senderGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "The units can not be nothing or more than 1"
             Else
@@ -513,8 +514,8 @@ Partial Public Class frmClaim
 
         If cell.ColumnIndex = 9 Then
             ' xUnits is stored even when the checks above fail. It feeds the amount split and the
-            ' duplicate check in column 10.
-            xUnits = cell.EditedFormattedValue
+            ' duplicate check in column 10. A blank cell stores 0.
+            xUnits = If(cell.EditedFormattedValue = "", 0, cell.EditedFormattedValue)
         End If
 
         If cell.ColumnIndex = 10 Then
@@ -544,12 +545,12 @@ Partial Public Class frmClaim
                 Dim xTooth = TblClaimDetailDataGridView.CurrentRow.Cells(8).Value
                 Dim xDuplicated As String
 
-                ' A null tooth passes "" to CheckDup; otherwise the tariff's xFTooth flag is
+                ' A null tooth passes "" to CheckDup; otherwise the line's tooth number is
                 ' passed.
                 If IsDBNull(xTooth) Then
                     xDuplicated = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, "")
                 Else
-                    xDuplicated = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, xFTooth)
+                    xDuplicated = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, xTooth)
                 End If
 
                 ' A Nothing result ends validation without marking the row; a positive severity is
@@ -634,7 +635,7 @@ Partial Public Class frmClaim
                 xDuplicated2 = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, "")
 
             Else
-                xDuplicated2 = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, xFTooth)
+                xDuplicated2 = CheckDup(Me.TMemberNoTextBox.Text, Me.TPracticeNoTextBox.Text, tmpMember, ClaimEntryVariables.xServiceDT, ClaimEntryVariables.xTariff, xUnits, dupTariffAmt, xxTooth)
 
             End If
 
@@ -728,25 +729,25 @@ Partial Public Class frmClaim
 
         'ICD code column change from 29 to 34
         If cell.ColumnIndex = 34 Then
-            ' Column 34 holds the ICD text, but its errors are written to column 27. Empty text
-            ' sets the flag to "N" and exits without clearing errors.
+            ' Column 34 holds the ICD text and its errors. Empty text sets the flag to "N" and
+            ' exits without clearing errors.
             Dim xChecked As Boolean = True
             If Len(cell.EditedFormattedValue.ToString) > 0 Then
-                xChecked = CheckICD(cell.EditedFormattedValue.ToString)
+                xChecked = MySundryCodeClass.CheckICD(cell.EditedFormattedValue.ToString)
             Else
                 TblClaimDetailDataGridView.CurrentRow.Cells("dgvICDCode").Value = "N"
                 Exit Sub
             End If
 
             If xChecked Then
-                senderGrid.Rows(e.RowIndex).Cells(27).ErrorText = ""
+                senderGrid.Rows(e.RowIndex).Cells(34).ErrorText = ""
                 If xLineErr <> 0 Then xLineErr = xLineErr - 1
                 If xLineErr = 0 Then senderGrid.Rows(e.RowIndex).ErrorText = ""
                 TblClaimDetailDataGridView.CurrentRow.Cells("dgvICDCode").Value = "Y"
                 xICDset = True
             Else
                 LineError(senderGrid, e)
-                senderGrid.Rows(e.RowIndex).Cells(27).ErrorText = "An invalid ICD code was entered, please correct before proceeding"
+                senderGrid.Rows(e.RowIndex).Cells(34).ErrorText = "An invalid ICD code was entered, please correct before proceeding"
                 xICDset = False
                 TblClaimDetailDataGridView.CurrentRow.Cells("dgvICDCode").Value = "N"
                 ' An invalid code clears xICDset, so later rows stop copying ICD codes, and keeps

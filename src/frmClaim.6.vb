@@ -215,13 +215,13 @@ Partial Public Class frmClaim
                 Label9.Text = "Unknown Treating Practicioner or " & vbCrLf & "Treating Dr not part of the Group Practice"
                 Label3.Text = String.Empty
                 xPracType = Label3.Text
-                e.Cancel = True
+                If e IsNot Nothing Then e.Cancel = True
             End If
         Else
             ErrMain.SetError(sender, "Mandatory field - Must be completed with a valid entry")
             Label3.Text = String.Empty
             xPracType = Label3.Text
-            e.Cancel = True
+            If e IsNot Nothing Then e.Cancel = True
         End If
     End Sub
 

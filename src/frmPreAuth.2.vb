@@ -338,18 +338,18 @@ Partial Public Class frmPreAuth
         xRw = TblPADetailBindingSource.Current.row
         For xRnCnt = 0 To xCopyLines - 1
             'insert a new row and then change all the column entries
-            DsClaims.tblClaimDetail.Rows.Add()
+            ' PA_Number (the link to the header) is set before the row joins the table.
+            Dim CR As DataRow = DsPreAuth.tblPADetail.NewRow()
+            CR.Item("PA_Number") = IDTextBox.Text
+            DsPreAuth.tblPADetail.Rows.Add(CR)
             TblPADetailBindingSource.MoveNext() 'to the new line
-            Dim CR = TblPADetailBindingSource.Current.row
-            CR.Item("FK_HeaderID") = IDTextBox.Text
 
             Dim xColCnt As Integer
 
             For xColCnt = 0 To TblClaimDetailDataGridView.ColumnCount - 1
-                If TblClaimDetailDataGridView.Columns(xColCnt).Visible = True Then 'Copy only the visible columns of the grid
-                    ' Columns are copied by index, so the grid's column order must match the
-                    ' detail row's column order.
-                    CR.Item(xColCnt) = xRw.ItemArray(xColCnt)
+                If TblClaimDetailDataGridView.Columns(xColCnt).Visible = True And TblClaimDetailDataGridView.Columns(xColCnt).DataPropertyName <> "" Then 'Copy only the visible columns of the grid
+                    ' Each visible grid column is copied through the detail column it is bound to.
+                    CR.Item(TblClaimDetailDataGridView.Columns(xColCnt).DataPropertyName) = xRw.Item(TblClaimDetailDataGridView.Columns(xColCnt).DataPropertyName)
                 End If
             Next
             CR.Item("tOperator") = "0" 'Just in case that we get a line that is equal to "1" being copied

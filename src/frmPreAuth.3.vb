@@ -95,6 +95,7 @@ Partial Public Class frmPreAuth
                 If DsClaims.lstMemberDependant.Rows.Count = 0 Then
                     MsgBox("Member / Dependant Combiniation not found")
                     e.Cancel = True
+                    Exit Sub
                 Else
                     Dim lastDate As Date
                     If IsDBNull(DsClaims.lstMemberDependant.Rows(0)("dSchemeExit")) Then
@@ -278,7 +279,7 @@ Partial Public Class frmPreAuth
             ' Units are required only when the tariff's units flag is Y.
             If cell.ColumnIndex = 9 And xFUnits = "Y" Then
                 Dim units As String = cell.EditedFormattedValue
-                If IsDBNull(units) Or CDec(units) = 0 Then
+                If units = "" OrElse CDec(units) = 0 Then
                     LineError(dgv, e)
                     dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "This tariff code demands units to be entered"
                 Else
@@ -292,7 +293,7 @@ Partial Public Class frmPreAuth
             ' cell error text set by the check above.
             If cell.ColumnIndex = 9 Then
                 Dim units As String = cell.EditedFormattedValue
-                If IsDBNull(units) Or CDec(units) > 1 Then
+                If units = "" OrElse CDec(units) > 1 Then
                     LineError(dgv, e)
                     dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "The units can not be nothing or more than 1"
                 Else
@@ -304,8 +305,8 @@ Partial Public Class frmPreAuth
 
 
             If cell.ColumnIndex = 9 Then
-                ' Stored for the amount split in column 10.
-                xUnits = cell.EditedFormattedValue
+                ' Stored for the amount split in column 10. A blank cell stores 0.
+                xUnits = If(cell.EditedFormattedValue = "", 0, cell.EditedFormattedValue)
             End If
 
             'Get amount charged
@@ -381,7 +382,7 @@ Partial Public Class frmPreAuth
                 If IsDBNull(tooth) Then
                     dErr = CheckDup(TMemberNoTextBox.Text, TPracticeNoTextBox.Text, depno, PAEntryVariables.paServiceDT, PAEntryVariables.paTariff, xUnits, line, "")
                 Else
-                    dErr = CheckDup(TMemberNoTextBox.Text, TPracticeNoTextBox.Text, depno, PAEntryVariables.paServiceDT, PAEntryVariables.paTariff, xUnits, line, xFTooth)
+                    dErr = CheckDup(TMemberNoTextBox.Text, TPracticeNoTextBox.Text, depno, PAEntryVariables.paServiceDT, PAEntryVariables.paTariff, xUnits, line, tooth)
                 End If
                 ' Nothing means no duplicate was found. A positive severity is shown to the user
                 ' and stored in bErr.
@@ -436,10 +437,9 @@ Partial Public Class frmPreAuth
                         TblClaimDetailDataGridView.CurrentRow.Cells("dgvICD").Value = ""
                         cell.Value = False
                     End If
-                End If
-                ' First entry of ICD codes on this claim. Once accepted, xICDset makes later lines
-                ' copy them.
-                If cell.EditedFormattedValue = True And xICDset = False Then
+                    ' First entry of ICD codes on this claim. Once accepted, xICDset makes later lines
+                    ' copy them.
+                ElseIf cell.EditedFormattedValue = True And xICDset = False Then
                     TblClaimDetailDataGridView.CurrentRow.Cells("dgvICDCode").Value = "Y"
                     Dim showForm As New frmInsertString
                     showForm.Text = "Enter ICD Codes"

@@ -222,7 +222,7 @@ Partial Public Class frmPreAuth
         ' If the batch list is empty, the exception is swallowed and both counts show 0.
         Try
             iOfBatch = DsClaims.lstBatchNoWithLastClaim.Rows(0).Item("tEndClaim")
-            iNoInBatch = DsClaims.lstClaimHeaderperBatch.Count
+            iNoInBatch = DsPreAuth.lstPAHeaderperBatch.Count
         Catch ex As Exception
         End Try
         Me.tsl_BatchStatus.Text = "Processing Claim No " & Me.ClaimNoTextBox.Text & " of " & CStr(iOfBatch) & " claims" & ". (" & CStr(iNoInBatch) & " actual processed)"

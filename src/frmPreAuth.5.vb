@@ -214,7 +214,7 @@ Partial Public Class frmPreAuth
     End Function
 
 
-    Private Sub TblClaimDetailDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TblClaimDetailDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TblClaimDetailDataGridView.KeyDown
         If e.KeyCode = Keys.Escape Then
             '***************************************************
             '* Placing the escape test in the 'KeyDown' event instead of the 'CellKeyDown'
@@ -274,14 +274,15 @@ Partial Public Class frmPreAuth
                 ErrMain.SetError(sender, "Mandatory field - Must be completed with a valid entry")
                 Me.Label9.Text = "Unknown Treating Practicioner or " & vbCrLf & "Treating Dr not part of the Group Practice"
                 Me.Label3.Text = String.Empty
-                ' Cancelling keeps focus on the field until a known practitioner is entered.
-                e.Cancel = True
+                ' Cancelling keeps focus on the field until a known practitioner is entered
+                ' (callers that pass e = Nothing get the message only).
+                If e IsNot Nothing Then e.Cancel = True
 
             End If
         Else
             ErrMain.SetError(sender, "Mandatory field - Must be completed with a valid entry")
             Me.Label3.Text = String.Empty
-            e.Cancel = True
+            If e IsNot Nothing Then e.Cancel = True
         End If
 
 
@@ -305,10 +306,10 @@ Partial Public Class frmPreAuth
         xForm.Tag = Me.TPracticeNoTextBox.Text
         xForm.ShowDialog()
         If xForm.DialogResult = Windows.Forms.DialogResult.OK Then
-            ' After OK, the group and treating practice numbers come from paGrpPracNo and
-            ' paPracNo.
-            TPracticeNoTextBox.Text = paGrpPracNo
-            tTreatPracNo.Text = paPracNo
+            ' After OK, the group and treating practice numbers come from the dialog's
+            ' ClaimEntryVariables.xGrpPracNo and xPracNo.
+            TPracticeNoTextBox.Text = ClaimEntryVariables.xGrpPracNo
+            tTreatPracNo.Text = ClaimEntryVariables.xPracNo
             ' The member and reference fields are re-validated after the practice changes.
             Panel1_Validating(Panel1, Nothing)
             TRefNoTextBox_Validating(TRefNoTextBox, Nothing)
