@@ -1,11 +1,10 @@
 Imports System.Data.SqlClient
-Imports System.Configuration
 
 ''' <summary>The database of the tests: the SQL Server stand-in (stubs/SqlServer) with the project's schema.</summary>
 Public Module Db
     Public ReadOnly Property ConStr As String
         Get
-            Return ConfigurationManager.ConnectionStrings("galbeRio.My.MySettings.conEMED").ConnectionString
+            Return galbeRio.My.MySettings.Default.conEMED
         End Get
     End Property
 
