@@ -110,7 +110,7 @@ Partial Public Class frmClaimViewer
 
         If DsClaims.lstViewHCP.Count > 0 Then
             Me.Label3.Text = DsClaims.lstViewHCP(0).tTitle + " " + DsClaims.lstViewHCP(0).tInitials + " " + DsClaims.lstViewHCP(0).tSurname
-            Me.Label20.Text = MySundryCodeClass.GetNetworkLabel(TRefPracNoTextBox.Text, TPracticeNoTextBox.Text)
+            Me.Label20.Text = MySundryCodeClass.GetNetworkLabel(TPracticeNoTextBox.Text, TRefPracNoTextBox.Text)
 
         Else
             Me.Label3.Text = "Unknown Practicioner"
@@ -119,6 +119,18 @@ Partial Public Class frmClaimViewer
             Me.Label3.Visible = False
         End If
 
+    End Sub
+    Private Sub frmClaimViewer_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' The batch grid and the tabs are drawn wider than the form; they follow the window.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+        dgBatchHeader.Width = Me.ClientSize.Width - dgBatchHeader.Left * 2
+        TabControl1.Width = Me.ClientSize.Width - TabControl1.Left
+        TabControl1.Height = Me.ClientSize.Height - TabControl1.Top - StatusStrip1.Height
+    End Sub
+
+    Private Sub TblClaimDetailDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblClaimDetailDataGridView.DataError
+        ' A value the grid cannot show fails on every repaint, so only other data errors are shown.
+        If (e.Context And DataGridViewDataErrorContexts.Display) = 0 Then MsgBox(e.Exception.Message, MsgBoxStyle.Information, "Data Input Error" & e.ColumnIndex)
     End Sub
     Private Sub TabPage3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
         Try
@@ -178,7 +190,7 @@ Partial Public Class frmClaimViewer
              Me.DsClaims.tblMHCP(0).fk_Values_Dicipline & ")"
             ' The network label depends on both the referring and the treating practice numbers,
             ' and it is only set when the referring practitioner is found.
-            Me.Label20.Text = MySundryCodeClass.GetNetworkLabel(TRefPracNoTextBox.Text, TPracticeNoTextBox.Text)
+            Me.Label20.Text = MySundryCodeClass.GetNetworkLabel(TPracticeNoTextBox.Text, TRefPracNoTextBox.Text)
 
         Else
             Me.Label3.Text = "Unknown Practicioner"

@@ -103,11 +103,11 @@ Partial Public Class frmClaimViewer
                     Call RunClinicalRuleValidation.ClinValidation.RunClinValidation(My.Settings.conEMED, "", xCID, True, 0, Nothing, Nothing, Nothing)
 
                     Try
-                        Dim tmpStr As String = iToothSharedCode.MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", xCID, "tblClaimHeader", "", "", "FK_SchemeID", Nothing)
+                        Dim tmpStr As String = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", xCID, "tblClaimHeader", "", "", "FK_SchemeID", Nothing)
                         ' Index 1 of the pipe-separated result is used as the scheme table ID.
                         Dim range As Object = tmpStr.Split("|")
                         Dim rSchemeTableID As Integer = range(1)
-                        Dim tmpSchemeName As String = iToothSharedCode.MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", rSchemeTableID, "tblSchemeTable", "", "", "tSchemeName", "tSchemeCode")
+                        Dim tmpSchemeName As String = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", rSchemeTableID, "tblSchemeTable", "", "", "tSchemeName", "tSchemeCode")
                         range = tmpSchemeName.Split("|")
                         If range.length > 1 Then
                             ' Scheme limitations run only when the third field equals 10 or 12;
@@ -175,6 +175,52 @@ Partial Public Class frmClaimViewer
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The treating practitioner must belong to the group practice in tbPracticeNo; Label18 shows
+    ''' the one found, or why none was. Like the other checks here it only sets an error, so
+    ''' tbPracticeNo_Validating can call it with e = Nothing.
+    ''' </summary>
+    Private Sub tbTreatingNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbTreatingNo.Validating
+        Me.TblMHCPTableAdapter1.FillByTreatingDr(Me.DsClaims.tblMHCP, tbPracticeNo.Text, tbTreatingNo.Text)
+        If Me.DsClaims.tblMHCP.Count > 0 Then
+            ErrMain.SetError(tbTreatingNo, "")
+            ' A blank practice name means an individual, so the person's name is shown instead.
+            If Len(Me.DsClaims.tblMHCP(0).tPracticeName) = 0 Then
+                Label18.Text = Me.DsClaims.tblMHCP(0).tTitle & " " & Me.DsClaims.tblMHCP(0).tInitials & " " & Me.DsClaims.tblMHCP(0).tSurname
+            Else
+                Label18.Text = Me.DsClaims.tblMHCP(0).tPracticeName
+            End If
+            Label18.Text = Label18.Text & vbCrLf & Me.DsClaims.tblMHCP(0).fk_Values_Dicipline
+        Else
+            ErrMain.SetError(tbTreatingNo, "Unknown Treating Practicioner or Treating Dr not part of the Group Practice")
+            Label18.Text = "Unknown Treating Practicioner or " & vbCrLf & "Treating Dr not part of the Group Practice"
+        End If
+        Label18.Visible = True
+    End Sub
+
+    Private Sub TextBox9_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox9.Validating
+        ' The pay indicator box is upper case and accepts only Y or N.
+        If TextBox9.Text = "Y" Or TextBox9.Text = "N" Then
+            ErrMain.SetError(TextBox9, "")
+        Else
+            ErrMain.SetError(TextBox9, "Values must be Y or N")
+        End If
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Dim dia As New diaFindHCP
+        dia.Tag = tbPracticeNo.Text
+        dia.ShowDialog()
+        If dia.DialogResult = Windows.Forms.DialogResult.OK Then
+            ' The group check blanks the treating number of a group with several doctors, so the
+            ' chosen doctor is set after it.
+            tbPracticeNo.Text = ClaimEntryVariables.xGrpPracNo
+            tbPracticeNo_Validating(tbPracticeNo, Nothing)
+            tbTreatingNo.Text = ClaimEntryVariables.xPracNo
+            tbTreatingNo_Validating(tbTreatingNo, Nothing)
+        End If
     End Sub
 
     Private Sub TextBox8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox8.Validating

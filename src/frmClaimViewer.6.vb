@@ -45,7 +45,7 @@ Partial Public Class frmClaimViewer
         Else
             SchemeID = TextBox5.Text
         End If
-        ClaimViewerVariables.zSchemeCode = bdQuickFind(My.Settings.conEMED, "ID", SchemeID, "tblSchemetable", , , "tSchemeCode")
+        ClaimViewerVariables.zSchemeCode = bdQuickFind(My.Settings.conEMED, "ID", SchemeID, "tblSchemetable", "", "", "tSchemeCode")
         If Len(ClaimViewerVariables.zSchemeCode) > 0 Then
             ' Keeps the text after the first "|". For example "12|ABC" gives "ABC". With no "|",
             ' IndexOf is -1 and the whole string is kept.
@@ -94,14 +94,14 @@ Partial Public Class frmClaimViewer
         End If
 
         ' The dependant is looked up only when the mandatory check passed. On a match the name is
-        ' written into column 4.
-        If myCurrentCell.ColumnIndex = 3 And myCurrentCell.ErrorText = "" Then
+        ' written into column 5.
+        If myCurrentCell.ColumnIndex = 4 And myCurrentCell.ErrorText = "" Then
             Dim zDepNo As String
             zDepNo = myCurrentCell.EditedFormattedValue
-            LstMemberDependantTableAdapter1.FillByMemberID(DsClaims.lstMemberDependant, TMemberNoTextBox.Text, zDepNo)
+            LstMemberDependantTableAdapter1.FillByMemberDependant(DsClaims.lstMemberDependant, TMemberNoTextBox.Text, zDepNo)
             If DsClaims.lstMemberDependant.Count > 0 Then
-                dgv.Rows(e.RowIndex).Cells(4).Value = DsClaims.lstMemberDependant(0).tNames & ", " & DsClaims.lstMemberDependant(0).tSurname
-                dgv.Rows(e.RowIndex).Cells(3).Value = zDepNo
+                dgv.Rows(e.RowIndex).Cells(5).Value = DsClaims.lstMemberDependant(0).tNames & ", " & DsClaims.lstMemberDependant(0).tSurname
+                dgv.Rows(e.RowIndex).Cells(4).Value = zDepNo
             Else
                 Call LineError(dgv, e)
                 dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "Dependant does not exist for this Main Member"
@@ -113,7 +113,7 @@ Partial Public Class frmClaimViewer
             Dim zmsg As String = myCurrentCell.EditedFormattedValue
             If IsDate(zmsg) Then
                 ClaimViewerVariables.zServiceDT = zmsg
-                ' Reuses the dependant already loaded, for example by the column 3 lookup, and
+                ' Reuses the dependant already loaded, for example by the column 4 lookup, and
                 ' queries only when the table is empty. Row 0 supplies the birth date.
                 If DsClaims.lstMemberDependant.Rows.Count = 0 Then
                     Dim DepNo As Int32
@@ -482,6 +482,43 @@ NextDep1:
             End If
 
         End If
+    End Sub
+
+    Private Sub DataGridView2_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowLeave
+        ' The next line starts from the defaults, not from this line's error count and tariff flags.
+        xLineErr = 0
+        xFUnits = "Y"
+        xFTooth = "N"
+        xCharge = "T"
+    End Sub
+
+    Private Sub LineError(ByVal ThisView As DataGridView, ByVal e As DataGridViewCellValidatingEventArgs)
+        ' xLineErr accumulates across calls and is not reset here.
+        xLineErr = xLineErr + 1
+        ThisView.Rows(e.RowIndex).ErrorText = "The line has " & xLineErr & " errors."
+    End Sub
+
+    ''' <summary>
+    ''' Logs a modifier amount above the tariff as a scheme-limit ('SL') error of the line, under the
+    ''' scheme's overprice code (tblValueList gives its id and reason), as frmClaimEdit logs an
+    ''' overcharged line. A scheme without an overprice code logs nothing.
+    ''' </summary>
+    Private Sub InsertError(ByVal xHeaderID As Object, ByVal xDetailID As Object, ByVal xSchemeCode As String)
+        Dim StrSqlInsert As String = "Insert into tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, dLogDate, tLogUser, tLogMachine, tErrType) " &
+            "Select TOP 1 @HeaderID, @DetailID, ISNULL((Select TOP 1 v.id From tblValueList v Where v.tDes1 = s.tOverPriceCode), 0), s.tOverPriceCode, 0, " &
+            "(Select TOP 1 v.tValue From tblValueList v Where v.tDes1 = s.tOverPriceCode), @ErrMsg, GETDATE(), @User, @Machine, 'SL' " &
+            "From tblSchemeTable s Where s.tSchemeCode = @SchemeCode And ISNULL(s.tOverPriceCode, '') <> ''"
+        Using conErr As New SqlConnection(My.Settings.conEMED)
+            Dim SQLCmdInsert As New SqlCommand(StrSqlInsert, conErr)
+            SQLCmdInsert.Parameters.AddWithValue("@HeaderID", xHeaderID)
+            SQLCmdInsert.Parameters.AddWithValue("@DetailID", xDetailID)
+            SQLCmdInsert.Parameters.AddWithValue("@ErrMsg", "SL - Modifier amount above the tariff")
+            SQLCmdInsert.Parameters.AddWithValue("@User", My.User.Name)
+            SQLCmdInsert.Parameters.AddWithValue("@Machine", My.Computer.Name)
+            SQLCmdInsert.Parameters.AddWithValue("@SchemeCode", xSchemeCode)
+            conErr.Open()
+            SQLCmdInsert.ExecuteNonQuery()
+        End Using
     End Sub
 
 End Class
