@@ -106,6 +106,16 @@ Partial Public Class MySundryCodeClass
         Catch ex As Exception
         End Try
     End Sub
+    ''' <summary>
+    ''' Adds a new row through the grid's BindingSource. Mono's DataGridView throws when its list
+    ''' gets a new row while the grid shows its own new-row line, so that line is hidden meanwhile.
+    ''' </summary>
+    Public Shared Function GridAddNew(ByVal xSource As BindingSource, ByVal xGrid As DataGridView) As Object
+        Dim xAllowAdd As Boolean = xGrid.AllowUserToAddRows
+        xGrid.AllowUserToAddRows = False
+        GridAddNew = xSource.AddNew()
+        xGrid.AllowUserToAddRows = xAllowAdd
+    End Function
     Public Shared Function MNS(ByVal s As Object) As String
         If IsDBNull(s) Then
             Return String.Empty

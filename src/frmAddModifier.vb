@@ -204,7 +204,7 @@ Public Class frmAddModifier
         ' If the current row is already new, it is reused rather than adding another.
         If TblModifierBindingSource.Current.isnew = False Then
             xBusyCopy = True
-            TblModifierBindingSource.AddNew()
+            GridAddNew(TblModifierBindingSource, DataGridView1)
         End If
         xRow = DataGridView1.NewRowIndex
         xCurrentCellLocation = DataGridView1.CurrentCellAddress

@@ -140,7 +140,7 @@ SkipUpdate:
             DsClaims.Tables("tblClaimHeader").Clear()
             DsClaims.Tables("tblClaimDetail").Clear()
             TblClaimHeaderBindingSource.AddNew()
-            TblClaimDetailBindingSource.AddNew()
+            GridAddNew(TblClaimDetailBindingSource, TblClaimDetailDataGridView)
             ' This clears any error text left on the fresh blank line from the previous claim.
             TblClaimDetailDataGridView.Rows(0).ErrorText = ""
             PopulateHeaderWithNextClaim()
@@ -189,7 +189,7 @@ SkipUpdate:
                 Label3.Text = ""
                 tStatusLabel1.Text = "AddNew"
                 If Not IsDBNull(NTotAmtTextBox.Text) Then NTotAmtTextBox.Text = 0
-                TblClaimDetailBindingSource.AddNew()
+                GridAddNew(TblClaimDetailBindingSource, TblClaimDetailDataGridView)
                 Fill_Batch()
                 Fill_Scheme()
                 Try

@@ -928,7 +928,6 @@ Partial Class frmClaim
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TblClaimDetailDataGridView.AutoGenerateColumns = False
-        Me.TblClaimDetailDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.TblClaimDetailDataGridView.BackgroundColor = System.Drawing.Color.SkyBlue
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle8.BackColor = System.Drawing.Color.Transparent
@@ -941,6 +940,7 @@ Partial Class frmClaim
         Me.TblClaimDetailDataGridView.ColumnHeadersHeight = 46
         Me.TblClaimDetailDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.dgvnLineNo, Me.dgvDepNo, Me.dgvDepName, Me.dgvServiceDate, Me.dgvTariffCode, Me.dgvMod, Me.DataGridViewTextBoxColumn17, Me.dgvUnits, Me.dgvLineAmt, Me.TariffAmount, Me.TariffDiff, Me.check_Hospital, Me.dgvHospitalFlag, Me.check_Medicine, Me.dgvMedicineFlag, Me.dgvICDCode, Me.check_CPT, Me.dgv_CPTFlag, Me.check_PMB, Me.dgvPMBFlag, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn20, Me.tUser, Me.dUpdateDate, Me.dgvAddLines, Me.tFlagModifier, Me.dgvDepBirthDate, Me.dgvDepAge, Me.dgvnLineAmt_Member, Me.dgvnLineAmt_Benefit, Me.checkICD, Me.dgvICD, Me.bErr, Me.tModifier, Me.tError_Clinical, Me.FK_MemberDetailID, Me.FK_tblModifierID})
         Me.TblClaimDetailDataGridView.DataSource = Me.TblClaimDetailBindingSource
+        Me.TblClaimDetailDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.TblClaimDetailDataGridView.Location = New System.Drawing.Point(8, 177)
         Me.TblClaimDetailDataGridView.Margin = New System.Windows.Forms.Padding(2)
         Me.TblClaimDetailDataGridView.Name = "TblClaimDetailDataGridView"

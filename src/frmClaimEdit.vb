@@ -262,7 +262,7 @@ Public Class frmClaimEdit
         ' typed straight away.
         If TblClaimErrBindingSource.Count = 0 Then
             xRowInfo = "Something"
-            TblClaimErrBindingSource.AddNew()
+            GridAddNew(TblClaimErrBindingSource, DataGridView1)
 
             DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
             DataGridView1.CurrentCell.Selected = True

@@ -16,7 +16,8 @@ Partial Public Class frmClaimViewer
         For Each ctl As TabPage In TabControl1.TabPages
             ' Only direct children of each tab page are scanned, and only the first error text
             ' found is kept.
-            For Each Ctr As Control In ctl.Controls
+            ' A copy of the list: Mono's ErrorProvider adds its icon to the parent when asked.
+            For Each Ctr As Control In ctl.Controls.Cast(Of Control).ToList()
                 If ErrStr = "" Then
                     ErrStr = ErrMain.GetError(Ctr)
                 End If
@@ -201,8 +202,8 @@ Partial Public Class frmClaimViewer
     End Sub
 
     Private Sub TextBox9_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox9.Validating
-        ' The pay indicator box is upper case and accepts only Y or N.
-        If TextBox9.Text = "Y" Or TextBox9.Text = "N" Then
+        ' The pay indicator box is upper case and accepts only Y or N; with no claim shown it is empty.
+        If TextBox9.Text = "Y" Or TextBox9.Text = "N" Or TextBox9.Text = "" Then
             ErrMain.SetError(TextBox9, "")
         Else
             ErrMain.SetError(TextBox9, "Values must be Y or N")

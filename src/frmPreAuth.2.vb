@@ -126,7 +126,7 @@ Partial Public Class frmPreAuth
 
 
                 TblPAHeaderBindingSource.AddNew()
-                TblPADetailBindingSource.AddNew()
+                GridAddNew(TblPADetailBindingSource, TblClaimDetailDataGridView)
 
                 ' This clears any row error left on the first grid row by the previous claim.
                 TblClaimDetailDataGridView.Rows(0).ErrorText = ""

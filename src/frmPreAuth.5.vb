@@ -368,7 +368,7 @@ Partial Public Class frmPreAuth
 
 
                 ' The detail row is added after the header row, so it binds to the new header.
-                Me.TblPADetailBindingSource.AddNew()
+                GridAddNew(Me.TblPADetailBindingSource, Me.TblClaimDetailDataGridView)
                 Fill_Batch()
                 Fill_Scheme()
                 ' Selecting index 0 throws when the list has no items, so the failure is caught

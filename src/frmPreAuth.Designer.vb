@@ -377,7 +377,6 @@ Partial Class frmPreAuth
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TblClaimDetailDataGridView.AutoGenerateColumns = False
-        Me.TblClaimDetailDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.TblClaimDetailDataGridView.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
         Me.TblClaimDetailDataGridView.BackgroundColor = System.Drawing.Color.LemonChiffon
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -390,6 +389,7 @@ Partial Class frmPreAuth
         Me.TblClaimDetailDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.TblClaimDetailDataGridView.ColumnHeadersHeight = 46
         Me.TblClaimDetailDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.PANumberDataGridViewTextBoxColumn, Me.dgvmLineNo, Me.dgvDepNo, Me.dgvDepName, Me.dgvServiceDate, Me.dgvTariffCode, Me.dgvMod, Me.dgvToothNo, Me.dgvUnits, Me.dgvLineAmt, Me.TariffAmount, Me.TariffDiff, Me.check_Hospital, Me.dgvHospitalFlag, Me.check_Medicine, Me.dgvMedicineFlag, Me.checkICD, Me.dgvICDCode, Me.check_CPT, Me.dgv_CPTFlag, Me.check_PMB, Me.dgvPMBFlag, Me.tUser, Me.dUpdateDate, Me.dgvAddLines, Me.tFlagModifier, Me.dgvDepBirthDate, Me.dgvDepAge, Me.dgvnLineAmt_Member, Me.dgvnLineAmt_Benefit, Me.dgvICD, Me.bErr, Me.tModifier, Me.tError_Clinical, Me.FK_MemberDetailID, Me.tDepName, Me.DServOutDataGridViewTextBoxColumn, Me.TTariffCodeDataGridViewTextBoxColumn, Me.NUnitsDataGridViewTextBoxColumn, Me.TOperatorDataGridViewTextBoxColumn, Me.TFlagModifierDataGridViewTextBoxColumn, Me.TModifierDataGridViewTextBoxColumn, Me.TAuthCodeDataGridViewTextBoxColumn, Me.TRefNoDataGridViewTextBoxColumn, Me.TStatusDataGridViewTextBoxColumn, Me.TUserDataGridViewTextBoxColumn, Me.DUpdateDateDataGridViewTextBoxColumn, Me.BErrDataGridViewTextBoxColumn, Me.NLineAmtMemberDataGridViewTextBoxColumn, Me.NLineAmtBenefitDataGridViewTextBoxColumn, Me.NDepAgeDataGridViewTextBoxColumn, Me.DDepBirthdateDataGridViewTextBoxColumn, Me.TErrorClinicalDataGridViewTextBoxColumn, Me.FKMemberDetailIDDataGridViewTextBoxColumn, Me.dServIn})
+        Me.TblClaimDetailDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.TblClaimDetailDataGridView.DataSource = Me.TblPADetailBindingSource
         Me.TblClaimDetailDataGridView.Location = New System.Drawing.Point(5, 208)
         Me.TblClaimDetailDataGridView.Margin = New System.Windows.Forms.Padding(2)

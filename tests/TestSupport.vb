@@ -8,16 +8,31 @@ Public Module Db
         End Get
     End Property
 
+    ''' <summary>Mono's settings provider reads the test host's configuration, not the tests' own
+    ''' (App.config of src/): the program's settings take the tests' connection strings.</summary>
+    Sub New()
+        For Each name In {"conEMED", "conEDI"}
+            galbeRio.My.MySettings.Default(name) = Configuration.ConfigurationManager.ConnectionStrings("galbeRio.My.MySettings." & name).ConnectionString
+        Next
+    End Sub
+
     Private started As Process
+
+    ''' <summary>The stand-in's port, from the connection string (Data Source=127.0.0.1,port).</summary>
+    Private ReadOnly Property Port As Integer
+        Get
+            Return CInt(New SqlConnectionStringBuilder(ConStr).DataSource.Split(","c)(1))
+        End Get
+    End Property
 
     ''' <summary>Starts the stand-in on its port unless one already listens (.ci/run starts it).</summary>
     Public Sub EnsureServer()
         If Listening() Then Return
         Dim root = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
         Dim dbFile = IO.Path.Combine(IO.Path.GetTempPath(), "galbeRio-tests-" & Process.GetCurrentProcess().Id & ".db")
-        started = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" 14330 ""{1}"" ""{2}""",
+        started = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {3} ""{1}"" ""{2}""",
             IO.Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"), dbFile,
-            IO.Path.Combine(root, "src", "Database", "schema.sql"))) With {.UseShellExecute = False})
+            IO.Path.Combine(root, "src", "Database", "schema.sql"), Port)) With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not started.HasExited Then started.Kill()
         For i = 1 To 100
             If Listening() Then Return
@@ -28,7 +43,7 @@ Public Module Db
 
     Private Function Listening() As Boolean
         Try
-            Using c As New Net.Sockets.TcpClient("127.0.0.1", 14330)
+            Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
                 Return True
             End Using
         Catch ex As Net.Sockets.SocketException
@@ -126,4 +141,51 @@ Public Module Ui
             Threading.Thread.Sleep(5)
         Loop While DateTime.Now < until
     End Sub
+End Module
+
+''' <summary>Reference rows the jobs rest on, put in through SQL as a user of the stand-in would.</summary>
+Public Module Seed
+    Public SchemeID, MemberID, Member2ID, MemberDetailID As Long
+
+    ''' <summary>Empties every table, then puts in one scheme, two members with dependants, a
+    ''' practice, tariffs, a modifier, value lists, ICD codes, a network and error codes.</summary>
+    Public Sub Fresh()
+        EnsureServer()
+        For Each t In {"tblBatchSummary", "tblBatchDetails", "tblClaimHeader", "tblClaimDetail", "tblClaimErr", "tblPAHeader",
+                       "tblPADetail", "tblPAErr", "tblMemScheme", "tblMemDetails", "tblMemOrthodontics", "tblSchemeTable",
+                       "tblMHCP", "tblAddress", "tblNetwork", "tblNetworkDR", "tblTariff", "tblModifier", "tblValueList",
+                       "tblICDCodes", "tblErrCodeAdditional", "tblEDIOutputLog"}
+            Exec("DELETE FROM " & t)
+        Next
+        SchemeID = Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList, tOverPriceCode) VALUES ('10', 'DentalCare', 'STD', '10 - DentalCare', '555')")
+        MemberID = Insert("INSERT INTO tblMemScheme (tMemNumber, tMM_Surname, tMM_Name, tMM_Initials, tMM_Title, FK_SchemeID, tFund, tStatus) VALUES ('1001', 'Smith', 'John', 'J', 'Mr', @p0, 'DentalCare', 'Cur')", SchemeID)
+        Member2ID = Insert("INSERT INTO tblMemScheme (tMemNumber, tMM_Surname, tMM_Name, tMM_Initials, tMM_Title, FK_SchemeID, tFund, tStatus) VALUES ('1002', 'Jones', 'Mary', 'M', 'Mrs', @p0, 'DentalCare', 'Cur')", SchemeID)
+        MemberDetailID = Insert("INSERT INTO tblMemDetails (fk_MemberID, nDepID, tSurname, tNames, dDOB, dSchemeBen) VALUES (@p0, 0, 'Smith', 'John', '1970-05-01', '2000-01-01')", MemberID)
+        Insert("INSERT INTO tblMemDetails (fk_MemberID, nDepID, tSurname, tNames, dDOB, dSchemeBen) VALUES (@p0, 1, 'Smith', 'Anna', '2005-03-01', '2005-03-01')", MemberID)
+        Insert("INSERT INTO tblMemDetails (fk_MemberID, nDepID, tSurname, tNames, dDOB, dSchemeBen) VALUES (@p0, 0, 'Jones', 'Mary', '1980-02-02', '2001-01-01')", Member2ID)
+        Dim address = Insert("INSERT INTO tblAddress (tPosAd1, tPosAd2, tPosCode) VALUES ('PO Box 12', 'Pretoria', '0001')")
+        Insert("INSERT INTO tblMHCP (nGrpPracNo, nPracNo, fk_Values_Dicipline, tTitle, tPracticeName, tSurname, tInitials, tStatus, FK_AddressID, tPayStatus) VALUES ('7000001', '7000001', '54', 'Dr', 'Smile Dental', 'Brown', 'B', 'A', @p0, 'Provider')", address)
+        Dim network = Insert("INSERT INTO tblNetwork (txtNetworkName, tSchemeCode) VALUES ('DentNet', '10')")
+        Insert("INSERT INTO tblNetworkDR (FK_NetworkID, nGrpPracNo, nPracNo, NetworkStatus, dActiveDate) VALUES (@p0, '7000001', '7000001', 'Active', '2000-01-01')", network)
+        Insert("INSERT INTO tblTariff (tTariffCode, tSchemeCode, FK_ID_Dicipline, dActiveDate, dInActiveDate, nTariffNHRPLAmt, fCharge, fUnits, fTooth, fMOD) VALUES ('8101', '10', '54', '2000-01-01', '2099-12-31', 250, 'T', 'N', 'N', 'Y')")
+        Insert("INSERT INTO tblTariff (tTariffCode, tSchemeCode, FK_ID_Dicipline, dActiveDate, dInActiveDate, nTariffNHRPLAmt, fCharge, fUnits, fTooth, fMOD) VALUES ('8201', '10', '54', '2000-01-01', '2099-12-31', 400, 'T', 'N', 'Y', 'N')")
+        Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, fValueInd, fPercentageInd, nPercentage, nNHRPLamt, tSchemeCode, tPracType) VALUES ('8008', '8101', '2000-01-01', '2099-12-31', 'Add', 'Y', 50, 250, '10', '54')")
+        For Each q In {11, 12, 13, 14, 15, 16, 17, 18, 21, 22, 23, 24, 25, 26, 27, 28, 31, 32, 33, 34, 35, 36, 37, 38, 41, 42, 43, 44, 45, 46, 47, 48}
+            Insert("INSERT INTO tblValueList (tDescriptor, tValue) VALUES ('Tooth', @p0)", q.ToString)
+        Next
+        Insert("INSERT INTO tblValueList (tDescriptor, tValue, tDes1) VALUES ('Dicipline', 'Dental therapist', '54')")
+        For Each c In {"510|Invalid tooth number", "511|Invalid ICD code", "545|Tariff not on the scheme's list", "555|Amount above the scheme tariff"}
+            Dim part = c.Split("|"c)
+            Insert("INSERT INTO tblValueList (tDescriptor, tValue, tDes1, tDes2) VALUES ('Error', @p1, @p0, 'Msg')", part(0), part(1))
+            Insert("INSERT INTO tblErrCodeAdditional (tErrCode, tErrDesc) VALUES (@p0, @p1)", part(0), part(1))
+        Next
+        For Each icd In {"K02.1", "K04.7"}
+            Insert("INSERT INTO tblICDCodes (ICD_Code) VALUES (@p0)", icd)
+        Next
+    End Sub
+
+    ''' <summary>Runs an INSERT and gives the new row's id.</summary>
+    Public Function Insert(sql As String, ParamArray args() As Object) As Long
+        Return CLng(Scalar(sql & "; SELECT SCOPE_IDENTITY()", args))
+    End Function
 End Module
