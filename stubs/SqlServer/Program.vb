@@ -48,6 +48,11 @@ Friend Module Program
                     If r.ErrorText IsNot Nothing Then Return "schema error: " & r.ErrorText & vbLf & chunk.Trim()
                 Next
             Next
+            ' SQLite checks a view's columns only when it is used
+            For Each v In eng.Run("SELECT name FROM sqlite_master WHERE type = 'view'", Nothing)(0).Rows
+                Dim r = eng.Run("SELECT * FROM [" & v(0).ToString() & "] WHERE 0 = 1", Nothing)(0)
+                If r.ErrorText IsNot Nothing Then Return "schema error in view " & v(0).ToString() & ": " & r.ErrorText
+            Next
         Finally
             eng.Close()
         End Try
@@ -223,7 +228,6 @@ Friend Class Session
         Dim db = If(cch > 0, Encoding.Unicode.GetString(msg, ib, cch * 2), "master")
         Dim b As New Buf, t As New Buf
         t.B(1) : t.BVar(db) : t.BVar("master") : b.Token(&HE3, t)
-        b.Token(&HAB, Info(5701, "Changed database context to '" & db & "'.", 2, 0))
         t = New Buf : t.B(7) : t.B(5) : t.Bytes(Collation) : t.B(0) : b.Token(&HE3, t)
         t = New Buf : t.B(2) : t.BVar("us_english") : t.BVar("") : b.Token(&HE3, t)
         t = New Buf : t.B(1) : t.Bytes({&H74, 0, 0, 4}) : t.BVar("Microsoft SQL Server") : t.Bytes({16, 0, 0, 0}) : b.Token(&HAD, t)
@@ -232,9 +236,9 @@ Friend Class Session
         Return b
     End Function
 
-    Shared Function Info(number As Integer, text As String, state As Integer, cls As Integer) As Buf
+    Shared Function ErrorToken(text As String) As Buf
         Dim t As New Buf
-        t.I32(number) : t.B(state) : t.B(cls) : t.UsVar(text) : t.BVar("standin") : t.BVar("") : t.I32(1)
+        t.I32(50000) : t.B(1) : t.B(16) : t.UsVar(text) : t.BVar("standin") : t.BVar("") : t.I32(1)
         Return t
     End Function
 
@@ -290,13 +294,6 @@ Friend Class Session
         Dim t = r.B()
         Select Case t
             Case &H1F : Return Nothing
-            Case &H30 : Return CByte(r.B())
-            Case &H32 : Return r.B() <> 0
-            Case &H34 : Return BitConverter.ToInt16(r.Take(2), 0)
-            Case &H38 : Return r.I32()
-            Case &H7F : Return r.I64()
-            Case &H3B, &H3E, &H3C, &H7A, &H3D, &H3A
-                Return Fixed(t, r, Array.IndexOf({&H3B, &H3A, &H7A}, t) >= 0)
             Case &H26, &H68, &H6D, &H6E, &H6F, &H24
                 r.B()
                 Dim n = r.B()
@@ -305,8 +302,8 @@ Friend Class Session
                     Case &H26 : Return If(n = 1, CLng(r.B()), If(n = 2, CLng(BitConverter.ToInt16(r.Take(2), 0)), If(n = 4, CLng(r.I32()), r.I64())))
                     Case &H68 : Return r.B() <> 0
                     Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(r.Take(4), 0)), BitConverter.ToDouble(r.Take(8), 0))
-                    Case &H6E : Return Fixed(If(n = 4, &H7A, &H3C), r, False)
-                    Case &H6F : Return Fixed(If(n = 4, &H3A, &H3D), r, False)
+                    Case &H6E : Return Fixed(If(n = 4, &H7A, &H3C), r)
+                    Case &H6F : Return Fixed(If(n = 4, &H3A, &H3D), r)
                     Case Else : Return New Guid(r.Take(n))
                 End Select
             Case &H6A, &H6C
@@ -353,11 +350,9 @@ Friend Class Session
         Throw New NotSupportedException("parameter type 0x" & t.ToString("X2"))
     End Function
 
-    ' fixed-length float, money and datetime values
-    Shared Function Fixed(t As Integer, r As Rd, small As Boolean) As Object
+    ' money and datetime values (MONEYN, DATETIMN)
+    Shared Function Fixed(t As Integer, r As Rd) As Object
         Select Case t
-            Case &H3B : Return CDbl(BitConverter.ToSingle(r.Take(4), 0))
-            Case &H3E : Return BitConverter.ToDouble(r.Take(8), 0)
             Case &H7A : Return CDec(r.I32()) / 10000D
             Case &H3C
                 Dim hi As Long = r.I32(), lo As Long = r.Uint(4)
@@ -377,7 +372,7 @@ Friend Class Session
         For i = 0 To res.Count - 1
             Dim r = res(i), st = 0
             If r.ErrorText IsNot Nothing Then
-                b.Token(&HAA, Info(50000, r.ErrorText, 1, 16))
+                b.Token(&HAA, ErrorToken(r.ErrorText))
                 st = 2 : failed = True
             ElseIf r.Cols IsNot Nothing Then
                 WriteResultSet(b, r)

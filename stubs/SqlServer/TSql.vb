@@ -171,7 +171,6 @@ Friend Module TSql
             ElseIf k.K = "v"c Then
                 Select Case k.T.ToUpperInvariant()
                     Case "@@IDENTITY" : t(i) = New Tk("i"c, "last_insert_rowid()")
-                    Case "@@ROWCOUNT" : t(i) = New Tk("i"c, "changes()")
                 End Select
             ElseIf k.K = "p"c Then
                 Dim name = k.T.Substring(1).ToLowerInvariant()
@@ -202,21 +201,14 @@ Friend Module TSql
                             t.InsertRange(j + 1, ex)
                             t(i) = New Tk("i"c, "convert")
                         End If
-                    Case "WITH" ' table hints WITH (NOLOCK), index options WITH (PAD_INDEX = OFF, ...)
-                        Dim e = Close(t, j), inner = Join(t, j + 1, e, True)
-                        If inner.ToUpperInvariant() = "NOLOCK" OrElse inner.Contains("=") Then t.RemoveRange(i, Math.Min(e, t.Count - 1) - i + 1) : Continue While
                 End Select
-            ElseIf isDdl AndAlso (k.Kw("CLUSTERED") OrElse k.Kw("NONCLUSTERED") OrElse k.Kw("TEXTIMAGE_ON") OrElse
-                    (k.Kw("ON") AndAlso j >= 0 AndAlso t(j).T.Equals("[PRIMARY]", StringComparison.OrdinalIgnoreCase)) OrElse
-                    (k.T.Equals("[PRIMARY]", StringComparison.OrdinalIgnoreCase))) Then
-                t(i) = New Tk("w"c, " ")
             End If
             i += 1
         End While
         TopToLimit(t)
         PlusToConcat(t, prm)
         If first = "CREATE" AndAlso FirstWord(t, 2) = "TABLE" Then Return CreateTable(t, cx)
-        If first = "INSERT" OrElse first = "UPDATE" Then FixDml(t, cx, first)
+        If first = "INSERT" Then FixInsert(t, cx)
         Return Join(t, 0, t.Count)
     End Function
 
@@ -305,7 +297,7 @@ Friend Module TSql
 
     ' Positional INSERT gets the non-identity column list; values for datetime columns are
     ' normalised ('' -> 1900-01-01, dd/MM/yyyy -> yyyy-MM-dd HH:mm:ss) as SQL Server stores them.
-    Sub FixDml(t As List(Of Tk), cx As Engine, first As String)
+    Sub FixInsert(t As List(Of Tk), cx As Engine)
         Dim f = Nx(t, -1), j = Nx(t, f)
         If j < 0 Then Return
         If t(j).Kw("INTO") Then j = Nx(t, j)
@@ -314,59 +306,32 @@ Friend Module TSql
         If cols Is Nothing Then Return
         Dim types As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         For Each c In cols : types(c(0)) = c(1) : Next
-        If first = "INSERT" Then
-            Dim k = Nx(t, j), names As New List(Of String), addList = False, v As Integer
-            If k >= 0 AndAlso t(k).K = "("c Then
-                For Each p In Parts(t, k) : names.Add(Unq(Join(t, p(0), p(1), True))) : Next
-                v = Nx(t, Close(t, k))
-            Else
-                For Each c In cols
-                    If c(2) Is Nothing Then names.Add(c(0))
-                Next
-                addList = True : v = k
-            End If
-            If v < 0 OrElse Not t(v).Kw("VALUES") Then
-                If addList Then t.Insert(j + 1, New Tk("i"c, " (" & String.Join(", ", names) & ")"))
-                Return
-            End If
-            Dim tuples As New List(Of Integer), m = Nx(t, v)
-            While m >= 0 AndAlso t(m).K = "("c
-                tuples.Add(m) : m = Nx(t, Close(t, m))
-                If m >= 0 AndAlso t(m).K = ","c Then m = Nx(t, m) Else Exit While
-            End While
-            For x = tuples.Count - 1 To 0 Step -1
-                Dim ps = Parts(t, tuples(x))
-                For y = ps.Count - 1 To 0 Step -1
-                    If y < names.Count AndAlso types.ContainsKey(names(y)) AndAlso IsDateType(types(names(y))) Then WrapDate(t, ps(y)(0), ps(y)(1))
-                Next
-            Next
-            If addList Then t.Insert(j + 1, New Tk("i"c, " (" & String.Join(", ", names) & ")"))
+        Dim k = Nx(t, j), names As New List(Of String), addList = False, v As Integer
+        If k >= 0 AndAlso t(k).K = "("c Then
+            For Each p In Parts(t, k) : names.Add(Unq(Join(t, p(0), p(1), True))) : Next
+            v = Nx(t, Close(t, k))
         Else
-            Dim s = Nx(t, j)
-            If s < 0 OrElse Not t(s).Kw("SET") Then Return
-            Dim asg As New List(Of Integer()), a = s + 1, d = 0, m = s + 1
-            While True
-                Dim stopHere = m >= t.Count OrElse (d = 0 AndAlso (t(m).Kw("WHERE") OrElse t(m).Kw("FROM") OrElse t(m).Kw("OUTPUT")))
-                If stopHere OrElse (d = 0 AndAlso t(m).K = ","c) Then
-                    asg.Add({a, m}) : a = m + 1
-                    If stopHere Then Exit While
-                ElseIf t(m).K = "("c Then
-                    d += 1
-                ElseIf t(m).K = ")"c Then
-                    d -= 1
-                End If
-                m += 1
-            End While
-            For x = asg.Count - 1 To 0 Step -1
-                Dim eq = -1
-                For y = asg(x)(0) To asg(x)(1) - 1
-                    If t(y).K = "o"c AndAlso t(y).T = "=" Then eq = y : Exit For
-                Next
-                If eq < 0 Then Continue For
-                Dim col = Unq(t(Pv(t, eq)).T)
-                If types.ContainsKey(col) AndAlso IsDateType(types(col)) Then WrapDate(t, eq + 1, asg(x)(1))
+            For Each c In cols
+                If c(2) Is Nothing Then names.Add(c(0))
             Next
+            addList = True : v = k
         End If
+        If v < 0 OrElse Not t(v).Kw("VALUES") Then
+            If addList Then t.Insert(j + 1, New Tk("i"c, " (" & String.Join(", ", names) & ")"))
+            Return
+        End If
+        Dim tuples As New List(Of Integer), m = Nx(t, v)
+        While m >= 0 AndAlso t(m).K = "("c
+            tuples.Add(m) : m = Nx(t, Close(t, m))
+            If m >= 0 AndAlso t(m).K = ","c Then m = Nx(t, m) Else Exit While
+        End While
+        For x = tuples.Count - 1 To 0 Step -1
+            Dim ps = Parts(t, tuples(x))
+            For y = ps.Count - 1 To 0 Step -1
+                If y < names.Count AndAlso types.ContainsKey(names(y)) AndAlso IsDateType(types(names(y))) Then WrapDate(t, ps(y)(0), ps(y)(1))
+            Next
+        Next
+        If addList Then t.Insert(j + 1, New Tk("i"c, " (" & String.Join(", ", names) & ")"))
     End Sub
 
     ' CREATE TABLE: IDENTITY -> INTEGER PRIMARY KEY AUTOINCREMENT (its T-SQL type is noted aside),
@@ -406,14 +371,12 @@ Friend Module TSql
 
     ' ---- values ----
     ReadOnly Styles As New Dictionary(Of Integer, String) From {
-        {1, "MM/dd/yy"}, {3, "dd/MM/yy"}, {23, "yyyy-MM-dd"}, {101, "MM/dd/yyyy"}, {103, "dd/MM/yyyy"}, {104, "dd.MM.yyyy"},
-        {105, "dd-MM-yyyy"}, {106, "dd MMM yyyy"}, {107, "MMM dd, yyyy"}, {108, "HH:mm:ss"}, {111, "yyyy/MM/dd"},
-        {112, "yyyyMMdd"}, {113, "dd MMM yyyy HH:mm:ss:fff"}, {120, "yyyy-MM-dd HH:mm:ss"}, {121, "yyyy-MM-dd HH:mm:ss.fff"}}
+        {23, "yyyy-MM-dd"}, {101, "MM/dd/yyyy"}, {103, "dd/MM/yyyy"}, {106, "dd MMM yyyy"}, {108, "HH:mm:ss"},
+        {111, "yyyy/MM/dd"}, {112, "yyyyMMdd"}, {120, "yyyy-MM-dd HH:mm:ss"}, {121, "yyyy-MM-dd HH:mm:ss.fff"}}
     ReadOnly IsoFormats As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss",
         "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm", "yyyyMMdd", "yyyy/MM/dd", "yyyy/MM/dd HH:mm:ss"}
     ReadOnly DmyFormats As String() = {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d/M/yyyy H:mm", "d/M/yyyy h:mm:ss tt", "d-MMM-yyyy",
         "d-MMM-yyyy H:mm:ss", "d MMM yyyy", "d MMM yyyy H:mm:ss", "MMM d yyyy", "MMM d yyyy h:mmtt", "d.M.yyyy", "d-M-yyyy", "d/M/yy"}
-    ReadOnly MdyFormats As String() = {"M/d/yyyy", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt", "M/d/yy"}
     Public Const DateFmt As String = "yyyy-MM-dd HH:mm:ss"
     Public ReadOnly Zero As New DateTime(1900, 1, 1)
 
@@ -424,7 +387,7 @@ Friend Module TSql
         Dim s = Convert.ToString(v, Inv).Trim(), d As DateTime
         If s = "" Then Return Zero
         If DateTime.TryParseExact(s, IsoFormats, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
-        If DateTime.TryParseExact(s, If(style = 101, MdyFormats, DmyFormats), Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
+        If DateTime.TryParseExact(s, If(style = 101, {"M/d/yyyy", "M/d/yyyy H:mm:ss"}, DmyFormats), Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         If DateTime.TryParse(s, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         Return Nothing
     End Function
