@@ -236,14 +236,17 @@ Public Class frmBatchAdd
 			' An empty End value creates no rows and leaves the group box enabled.
 			If Len(TextBox3.Text) > 0 Then xMaxNum = CInt(TextBox3.Text) Else Exit Sub
 			For xNum = 1 To xMaxNum Step 1
-				TblBatchDetailsBindingSource.AddNew()
-				xView = CType(TblBatchDetailsBindingSource.Current, DataRowView)
+				' The row AddNew returns: Mono's BindingSource leaves Current on the first row.
+				xView = CType(TblBatchDetailsBindingSource.AddNew(), DataRowView)
 				xView("FK_tblBatchSummary") = tb_BatchID.Text
 				xView("tBatchNo") = TextBox1.Text
 				xView("tClaimNo") = xRowX
+				xView.EndEdit()
 				xRowX = xRowX + 1
 			Next
 			TblBatchDetailsBindingSource.EndEdit()
+			' Mono's grid keeps a blank line for each added row; rebinding shows only the rows of the list.
+			TblBatchDetailsBindingSource.ResetBindings(False)
 			' Column 4 is the member number column, the first one the user fills in.
 			DataGridView1.CurrentCell = DataGridView1(4, 0)
 			ts_Save.Enabled = True
@@ -346,7 +349,7 @@ Public Class frmBatchAdd
         End If
 
         '...HCP/Practice No validation 
-        If IsDBNull(DataGridView1.CurrentRow.Cells("dg_PracNo").Value) = False Or Len(DataGridView1.CurrentRow.Cells("dg_PracNo").Value) > 7 Then
+        If IsDBNull(DataGridView1.CurrentRow.Cells("dg_PracNo").Value) = False Or Len(MNS(DataGridView1.CurrentRow.Cells("dg_PracNo").Value)) > 7 Then
             sPracnum = DataGridView1.CurrentRow.Cells("dg_PracNo").Value
             Me.LstLookupHCPTableAdapter1.FindHCP(Me.dsbatch1.lstLookupHCP, sPracnum)
             If Me.dsbatch1.lstLookupHCP.Count > 0 Then
@@ -370,6 +373,14 @@ Public Class frmBatchAdd
         End If
 
 	End Sub
+
+    ''' <summary>
+    ''' Mono's DataGridView raises no RowValidating; it raises RowLeave while the row left is still
+    ''' current, so the row checks run from here.
+    ''' </summary>
+    Private Sub DataGridView1_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowLeave
+        DataGridView1_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
+    End Sub
 
 #End Region
 

@@ -114,7 +114,8 @@ Public Class frmBatchControl
         Dim xErr As String = String.Empty
 
         For Each dr As DataGridViewRow In Me.DataGridView2.Rows
-            xErr = dr.GetErrorText(dr.Index)
+            ' ErrorText: Mono's DataGridViewRow.GetErrorText always gives an empty string.
+            xErr = dr.ErrorText
             If Not String.IsNullOrEmpty(xErr) Then
                 xErr = "At least one row of the datagrid has errors"
                 MsgBox(xErr)
@@ -254,7 +255,7 @@ Public Class frmBatchControl
         Else
             Me.DataGridView2.CurrentRow.ErrorText = "Could not determine validity of Dependant"
         End If
-        If Not IsDBNull(Me.DataGridView2.CurrentRow.Cells("dg_PracNo").Value) Or Len(Me.DataGridView2.CurrentRow.Cells("dg_PracNo").Value) > 7 Then
+        If Not IsDBNull(Me.DataGridView2.CurrentRow.Cells("dg_PracNo").Value) Or Len(MNS(Me.DataGridView2.CurrentRow.Cells("dg_PracNo").Value)) > 7 Then
             xNewPracNo = CStr(Me.DataGridView2.CurrentRow.Cells("dg_PracNo").Value)
             Me.LstLookupHCPTableAdapter1.FindHCP(Me.DsBatch1.lstLookupHCP, xNewPracNo)
             If Me.DsBatch1.lstLookupHCP.Count > 0 Then
@@ -282,5 +283,13 @@ Public Class frmBatchControl
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGridView raises no RowValidating; it raises RowLeave while the row left is still
+    ''' current, so the row checks run from here.
+    ''' </summary>
+    Private Sub DataGridView2_RowLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowLeave
+        DataGridView2_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
     End Sub
 End Class
