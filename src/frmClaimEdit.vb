@@ -23,6 +23,9 @@ Public Class frmClaimEdit
     Private Sub frmClaimEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set before PopulateTree1 because every tree query filters on tbYear.Text.
         tbYear.Text = Year(Now).ToString
+        ' Mono's grid adds list rows of its own through its new-row line (also when its list is
+        ' refilled while the line shows), so there the line stays off.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then DataGridView1.AllowUserToAddRows = False
         ' PopulateTree1 restores the arrow cursor when it finishes.
         Cursor = Cursors.WaitCursor
         Tree1.Nodes.Clear()
@@ -48,9 +51,9 @@ Public Class frmClaimEdit
         da1.Fill(ds, "BatchStatus")
         Dim i As Integer = ds.Tables("BatchStatus").Rows.Count
         dt = ds.Tables("BatchStatus")
-        ' The combo is filled only once. Posted is preselected when present, otherwise the first
-        ' status. With no status rows for the year, Items(z) throws.
-        If xNewCombo = True Then
+        ' The combo is filled once, from the first year that has batches. Posted is preselected when
+        ' present, otherwise the first status.
+        If xNewCombo = True And dt.Rows.Count > 0 Then
 
             For Each Row In dt.Rows
                 ComboBox1.Items.Add(Row(0))
@@ -386,7 +389,7 @@ Public Class frmClaimEdit
             Dim tmpInfo As Object
             ' Field 2 of the reply fills the tariff cell, field 3 the claim detail id and field 0
             ' the header id. An empty reply means the line number does not exist on this claim.
-            Dim strItem As String = MySundryCodeClass.MNS(MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "FK_HeaderID", xSel(1), "tblClaimDetail", "nLineNo", MySundryCodeClass.MNS(crntCell.Value), "tTariffCode", "id"))
+            Dim strItem As String = MySundryCodeClass.MNS(MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "FK_HeaderID", xSel(1), "tblClaimDetail", "nLineNo", MySundryCodeClass.MNS(crntCell.EditedFormattedValue), "tTariffCode", "id"))
             If Len(strItem) > 0 Then
                 tmpInfo = strItem.Split("|")
                 DataGridView1.CurrentRow.Cells(crntCell.ColumnIndex + 1).Value = tmpInfo(2)
@@ -395,7 +398,6 @@ Public Class frmClaimEdit
                 DataGridView1.CurrentRow.Cells("DLogDateDataGridViewTextBoxColumn").Value = Now()
                 DataGridView1.CurrentRow.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
                 DataGridView1.CurrentRow.Cells("TLogMachineDataGridViewTextBoxColumn").Value = My.Computer.Name
-                DataGridView1.EndEdit()
                 'Lets now see if there is a Full or partial clipboard paste underway
                 Dim Clipboard As String = String.Empty
                 Dim strColumns() As String
@@ -453,13 +455,13 @@ Public Class frmClaimEdit
             Dim strTmp As String
             ' These two codes are refused on manual edits. The message tells the user to delete
             ' the line instead.
-            If crntCell.FormattedValue.ToString = "585" Or crntCell.FormattedValue.ToString = "526" Then
+            If crntCell.EditedFormattedValue.ToString = "585" Or crntCell.EditedFormattedValue.ToString = "526" Then
                 MsgBox("Not allowed to use these codes on manual changes - Delete the line and it will calculate automatically")
                 DataGridView1.CancelEdit()
                 Exit Sub
             End If
 
-            strTmp = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "tDes1", crntCell.FormattedValue.ToString, "tblValueList", "tDes2", "Msg", "tValue", "tDescriptor")
+            strTmp = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "tDes1", crntCell.EditedFormattedValue.ToString, "tblValueList", "tDes2", "Msg", "tValue", "tDescriptor")
             strErrText = strTmp.Split("|")
             ' Field 2 of the lookup fills both reason and message, and the first two characters of
             ' field 3 become the type. A field 3 shorter than two characters throws.
@@ -897,8 +899,10 @@ Public Class frmClaimEdit
         ' row removals do not trigger a reload.
         If DataGridView1.Tag Is Nothing = False Then
             TblClaimErrBindingSource.EndEdit()
-            TblClaimErrTableAdapter.FillByErrTar(DsClaims.tblClaimErr, DataGridView1.Tag)
+            ' Cleared before the refill: Mono's grid raises RowsRemoved again as the refill clears it.
+            Dim xHeaderID As Object = DataGridView1.Tag
             DataGridView1.Tag = Nothing
+            TblClaimErrTableAdapter.FillByErrTar(DsClaims.tblClaimErr, xHeaderID)
             TblClaimErrBindingSource.ResetBindings(False)
         End If
     End Sub
@@ -1105,6 +1109,37 @@ Public Class frmClaimEdit
                 DataGridView1.CurrentRow.ErrorText = String.Empty
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGridView raises neither RowValidating nor RowValidated; it raises RowLeave (on every
+    ''' cell change) once the cell edit is committed, so there the row is checked, committed to the
+    ''' binding source as the grid does on leaving a row, and saved as RowValidating/RowValidated do
+    ''' once the move is over.
+    ''' </summary>
+    Private Sub DataGridView1_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowLeave
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse DataGridView1.CurrentRow Is Nothing Then Exit Sub
+        ' Only a row being added or edited, not one being deleted or merely passed through.
+        Dim xView As DataRowView = TryCast(DataGridView1.CurrentRow.DataBoundItem, DataRowView)
+        If xView Is Nothing OrElse Not (xView.IsNew Or xView.IsEdit Or xView.Row.RowState = DataRowState.Modified) Then Exit Sub
+        DataGridView1_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
+        If Len(DataGridView1.CurrentRow.ErrorText) = 0 Then TblClaimErrBindingSource.EndEdit()
+        ' Saving refills the grid, which Mono's grid does not survive in the middle of a cell move.
+        BeginInvoke(New MethodInvoker(Sub() DataGridView1_RowValidated(sender, e)))
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGridView removes the selected rows on the Delete key without raising
+    ''' UserDeletingRow, so here each is handed to UserDeletingRow first; a cancel keeps the rows.
+    ''' </summary>
+    Private Sub DataGridView1_DeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse e.KeyCode <> Keys.Delete OrElse DataGridView1.IsCurrentCellInEditMode Then Exit Sub
+        For Each xRow As DataGridViewRow In DataGridView1.SelectedRows
+            Dim xArgs As New DataGridViewRowCancelEventArgs(xRow)
+            If Not xRow.IsNewRow Then DataGridView1_UserDeletingRow(sender, xArgs)
+            If xArgs.Cancel Then DataGridView1.AllowUserToDeleteRows = False
+        Next
+        BeginInvoke(New MethodInvoker(Sub() DataGridView1.AllowUserToDeleteRows = True))
     End Sub
 
     Private Sub ComboBox1_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedValueChanged
