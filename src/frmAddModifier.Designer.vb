@@ -399,7 +399,7 @@ Partial Class frmAddModifier
         'LstHCPTypesBindingSource
         '
         Me.LstHCPTypesBindingSource.DataMember = "lstHCPTypes"
-        Me.LstHCPTypesBindingSource.DataSource = Me.DsTariffAddBindingSource1
+        Me.LstHCPTypesBindingSource.DataSource = Me.DsTariffAdd
         '
         'DsTariffAddBindingSource1
         '

@@ -5,12 +5,16 @@ Public Class frmAddModifier
     Private xLineErr As Integer = 0
     Private xBusyCopy As Boolean
     Private xIsNewRow As Boolean
+    Private xStamping As Boolean
 
     Private Sub frmAddModifier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         ' The tables must be filled before the combos are indexed and FillGrid reads their values.
         Me.TblSchemeTableTableAdapter.FillByScheme(Me.DsClaims.tblSchemeTable)
+        ' Mono's grid takes its list being filled under the new-row line for a user entering that line.
+        DataGridView1.AllowUserToAddRows = False
         Me.TblModifierTableAdapter.Fill(Me.DsTariffAdd.tblModifier)
+        DataGridView1.AllowUserToAddRows = True
         Me.TblTariffTableAdapter.FillByDistinctTariff(Me.DsTariffAdd.tblTariff)
         Me.LstHCPTypesTableAdapter1.Fill(Me.DsTariffAdd.lstHCPTypes)
         ' Index 0 needs each bound table to have returned at least one row.
@@ -144,26 +148,33 @@ Public Class frmAddModifier
         Dim OldDgr As DataGridViewRow
         OldDgr = DataGridView1.CurrentRow
         Dgr = DataGridView1.Rows(e.RowIndex)
-        If Dgr.IsNewRow Then
+        ' Mono's grid raises RowEnter before it adds the list row behind its new-row line, so there
+        ' the defaults wait until the move is over (sender Nothing); the row already counts as new.
+        If Dgr.IsNewRow AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso sender IsNot Nothing Then
+            xIsNewRow = True
+            BeginInvoke(New MethodInvoker(Sub() DataGridView1_RowEnter(Nothing, e)))
+            Exit Sub
+        End If
+        If Dgr.IsNewRow Or sender Is Nothing Then
             ' CDate uses the current culture, so "31/12/yyyy" parses only under a day-first date
             ' format.
             Dgr.Cells("DActiveDateDataGridViewTextBoxColumn").Value = CDate("01/01/" & DateTime.Now.Year)
-            Dgr.Cells("DInActiveDateDataGridViewTextBoxColumn").Value = CDate("31/12/" & DateTime.Now.Year)
+            Dgr.Cells("DInactiveDateDataGridViewTextBoxColumn").Value = CDate("31/12/" & DateTime.Now.Year)
             Dgr.Cells("TTariffCodeDataGridViewTextBoxColumn").Value = ComboBox1.SelectedValue
             Dgr.Cells("TSchemeCodeDataGridViewTextBoxColumn").Value = ComboBox2.SelectedValue
             Dgr.Cells("tPracType").Value = ComboBox3.SelectedValue
             Dgr.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
-            Dgr.Cells("dLogDateDataGridViewTextBoxColumn").Value = Now()
-            Dgr.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Add"
+            Dgr.Cells("DLogDateDataGridViewTextBoxColumn").Value = Now()
+            Dgr.Cells("TLogActivityDataGridViewTextBoxColumn").Value = "Add"
             Dim nNppAmt As Double
             ' This queries conEMED each time the new-row placeholder is entered.
             nNppAmt = TariffCalcs.CalcTariffAmt(My.Settings.conEMED, ComboBox1.SelectedValue, CDate("01/01/" & DateTime.Now.Year), ComboBox3.SelectedValue, 100000, 1, ComboBox2.SelectedValue, True)
             Dgr.Cells("NNHRPLamtDataGridViewTextBoxColumn").Value = nNppAmt
-            Dgr.Cells("NNHRPLmaxDataGridViewTextBoxColumn").Value = 0
-            Dgr.Cells("NNHRPLminDataGridViewTextBoxColumn").Value = 0
-            Dgr.Cells("nSADAamtDataGridViewTextBoxColumn").Value = 0
-            Dgr.Cells("nSADAmaxDataGridViewTextBoxColumn").Value = 0
-            Dgr.Cells("nSADAminDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NNHRPLMaxDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NNHRPLMinDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NSADAAmtDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NSADAMaxDataGridViewTextBoxColumn").Value = 0
+            Dgr.Cells("NSADAMinDataGridViewTextBoxColumn").Value = 0
             ' Stops ListChanged from overwriting this row's log fields with "Changed".
             xIsNewRow = True
         End If
@@ -222,11 +233,12 @@ Public Class frmAddModifier
             xCurrentCell.Value = xCopyArray(col)
             xCurrentCell = Nothing
         Next
-        Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow
+        ' The row written above (Mono's grid has no current row right after the add).
+        Dim x3Row As DataGridViewRow = DataGridView1.Rows(xRow - 1)
         x3Row.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
         ' Date only here, while RowEnter stamps the full time with Now().
-        x3Row.Cells("dLogDateDataGridViewTextBoxColumn").Value = Date.Today
-        x3Row.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Add"
+        x3Row.Cells("DLogDateDataGridViewTextBoxColumn").Value = Date.Today
+        x3Row.Cells("TLogActivityDataGridViewTextBoxColumn").Value = "Add"
         xBusyCopy = False 'reset
         xIsNewRow = True
         DataGridView1.BeginEdit(True)
@@ -262,12 +274,15 @@ Public Class frmAddModifier
         'as they can still be edited until the change has been committed.
         'xIsnewRow variable is set in the datagridview row enter sub.
         ' This prevents changes to the log fields for an entry that has only been added.
-        If DsTariffAdd.HasChanges And Not (xIsNewRow) Then
+        ' Mono's DataView reports each stamp below as a list change again: xStamping stops the loop.
+        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping Then
+            xStamping = True
             ' Stamps the grid's current row, whatever row raised the list change.
             Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow
             x3Row.Cells("TLogUserDataGridViewTextBoxColumn").Value = My.User.Name
-            x3Row.Cells("dLogDateDataGridViewTextBoxColumn").Value = Date.Today
-            x3Row.Cells("tLogActivityDataGridViewTextBoxColumn").Value = "Changed"
+            x3Row.Cells("DLogDateDataGridViewTextBoxColumn").Value = Date.Today
+            x3Row.Cells("TLogActivityDataGridViewTextBoxColumn").Value = "Changed"
+            xStamping = False
         End If
     End Sub
 End Class
