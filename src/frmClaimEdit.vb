@@ -446,7 +446,8 @@ Public Class frmClaimEdit
                 If sender.currentrow.isnewRow = False Then
                     crntRow.ErrorText = "The line number entered is not valid for this claim"
                     MsgBox("The line number entered is not valid for this claim", MsgBoxStyle.Information, "I-Tooth Error Messages")
-                    TblClaimErrBindingSource.RemoveCurrent()
+                    ' Mono's grid commits the cell only after CellValidated, so there the row goes once it has.
+                    If Type.GetType("Mono.Runtime") Is Nothing Then TblClaimErrBindingSource.RemoveCurrent() Else BeginInvoke(New MethodInvoker(AddressOf TblClaimErrBindingSource.RemoveCurrent))
                 End If
             End If
         End If
