@@ -46,6 +46,11 @@ Partial Public Class frmClaim
             End If
         End If
 
+        ' Mono's EndEdit does not pull the boxes into the row as .NET's does, so the boxes that the
+        ' code filled (batch, claim, member, practice, scheme) are written to it here.
+        For Each xBinding As Binding In TblClaimHeaderBindingSource.CurrencyManager.Bindings
+            xBinding.WriteValue()
+        Next
         Dim curRow As DataRow = CType(TblClaimHeaderBindingSource.Current, DataRowView).Row
         Dim curRowDetail As DataRow
         Dim xrowccount As Integer

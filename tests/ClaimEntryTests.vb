@@ -1,0 +1,201 @@
+''' <summary>Job 4, Enter Claims (frmClaim opened from Form1 with Tag "2"), the checks it rests on and the
+''' issue-7 mends in frmClaim.</summary>
+<Collection("db")>
+Public Class ClaimEntryTests
+    Public Const BatchNo As String = "2011/223-C"
+    Private ReadOnly BatchID As Long
+
+    ''' <summary>A claim batch of two, as Add New Batch leaves it: 'Open', Man, with its register.</summary>
+    Public Sub New()
+        For Each screen In Application.OpenForms.OfType(Of galbeRio.frmClaim).ToList()
+            screen.Dispose()
+        Next
+        Seed.Fresh()
+        Ui.Reset()
+        ' The form checks that the regional short date is dd/MM/yyyy.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        BatchID = Seed.Insert("INSERT INTO tblBatchSummary (tBatchNo, tBatchUse, nBatchYear, nBatchNo, tStartClaim, tEndClaim, dBatchReceive, dBatchRegistered, tBatchType, tStatus, tLogUser, tLogDate) VALUES (@p0, 'C', 2011, 223, '1', '2', '2011-06-20 00:00:00', '2011-06-20 00:00:00', 'Man', 'Open', 'clerk', '2011-06-20 00:00:00')", BatchNo)
+        For Each reg In {"1|1001", "2|1002"}
+            Seed.Insert("INSERT INTO tblBatchDetails (FK_tblBatchSummary, tBatchNo, tClaimNo, tMemberNo, nDepID, nPracNo) VALUES (@p0, @p1, @p2, @p3, 0, '7000001')", BatchID, BatchNo, reg.Split("|"c)(0), reg.Split("|"c)(1))
+        Next
+    End Sub
+
+    ''' <summary>Form1 > Enter Claims, then the batch picked from its list as a user picks it.</summary>
+    Private Function OpenWithBatch() As galbeRio.frmClaim
+        Dim menu As New galbeRio.Form1
+        menu.Show()
+        menu.EnterClaimsToolStripMenuItem.PerformClick()
+        Ui.Pump(200)
+        Dim f = Application.OpenForms.OfType(Of galbeRio.frmClaim).Single()
+        f.cb_BatchNo.Focus()
+        f.cb_BatchNo.SelectedIndex = 0
+        Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
+        Ui.Pump(100)
+        Return f
+    End Function
+
+    ''' <summary>Account number and control total typed in, then into the lines.</summary>
+    Private Sub Header(f As galbeRio.frmClaim, total As String)
+        f.TRefNoTextBox.Focus()
+        f.TRefNoTextBox.Text = "ACC-77"
+        f.NTotAmtTextBox.Focus()
+        Ui.Pump(20)
+        f.NTotAmtTextBox.Text = total
+        f.TblClaimDetailDataGridView.Focus()
+        Ui.Pump(50)
+    End Sub
+
+    ''' <summary>Goes to a cell and types into it; the cell left is validated as it is left.</summary>
+    Private Sub Type(f As galbeRio.frmClaim, row As Integer, col As String, text As String)
+        Dim g = f.TblClaimDetailDataGridView
+        g.CurrentCell = g.Rows(row).Cells(col)
+        Ui.Pump(20)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>Leaves the line. Mono's DataGridView validates the cell left but never raises
+    ''' RowValidating or RowValidated, nor commits the line: that is done here as .NET's grid does it
+    ''' (and its rows, doubled by Mono on the commit, are refreshed).</summary>
+    Private Sub LeaveLine(f As galbeRio.frmClaim)
+        Dim g = f.TblClaimDetailDataGridView
+        g.EndEdit()
+        Dim row = g.CurrentCellAddress.Y
+        Raise(g, GetType(DataGridView), "OnRowValidating", New DataGridViewCellCancelEventArgs(0, row))
+        f.TblClaimDetailBindingSource.EndEdit()
+        f.TblClaimDetailBindingSource.ResetBindings(False)
+        Raise(g, GetType(DataGridView), "OnRowValidated", New DataGridViewCellEventArgs(0, row))
+        Ui.Pump(50)
+    End Sub
+
+    Private Shared Sub Raise(control As Control, type As System.Type, method As String, e As EventArgs)
+        type.GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>One line: dependant, service date, tariff, tooth, units, amount, ICD codes.</summary>
+    Private Sub Line(f As galbeRio.frmClaim, row As Integer, dep As String, tariff As String, tooth As String, amount As String, icd As String)
+        Type(f, row, "dgvDepNo", dep)
+        Type(f, row, "dgvServiceDate", "15/06/2011")
+        Type(f, row, "dgvTariffCode", tariff)
+        If tooth <> "" Then Type(f, row, "DataGridViewTextBoxColumn17", tooth)
+        Type(f, row, "dgvUnits", "1")
+        Type(f, row, "dgvLineAmt", amount)
+        Type(f, row, "dgvICD", icd)
+    End Sub
+
+    <Fact>
+    Public Sub EnterClaimsSavesEachClaimAndPostsTheBatch()
+        Dim f = OpenWithBatch()
+        Assert.Equal({"1", "1001", "7000001", "7000001", "Mr J Smith", "54"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text, f.Label1.Text, f.Label3.Text})
+        Assert.Equal("Processing Claim No 1 of 2 claims. (0 actual processed)", f.tsl_BatchStatus.Text)
+
+        Header(f, "300")
+        Line(f, 0, "1", "8101", "", "300", "K02.1")
+        LeaveLine(f)
+        Assert.Equal({"300", "Y"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Assert.Equal({"2", "1002", "Mrs M Jones"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.Label1.Text})
+
+        Header(f, "400")
+        Line(f, 0, "0", "8201", "11", "400", "K04.7")
+        LeaveLine(f)
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+
+        Assert.Equal({"Batch Completed", "Clinical and Scheme limitation validation Completed"}, Ui.Messages)
+        Dim lines = Db.Rows("SELECT h.tClaimNo, h.tMemberNo, h.tPracticeNo, h.tRefNo, h.nTotAmt, h.tInBalance, h.tStatus, h.FK_MemberID, d.nLineNo, d.tDepNo, d.tDepName, d.tTariffCode, d.tToothNo, d.tLineAmt, d.nLineAmt_Benefit, d.nLineAmt_Member, d.tICD FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id WHERE h.tBatchNo = @p0 ORDER BY h.tClaimNo, d.nLineNo", BatchNo).Rows
+        Assert.Equal(2, lines.Count)
+        Assert.Equal({"1", "1001", "7000001", "ACC-77", "300", "Y", "Added", "1", "1", "Anna, Smith", "8101", "300", "250", "50", "K02.1"},
+                     {lines(0)("tClaimNo"), lines(0)("tMemberNo"), lines(0)("tPracticeNo"), lines(0)("tRefNo"), CDec(lines(0)("nTotAmt")).ToString("0"), lines(0)("tInBalance"), lines(0)("tStatus"), lines(0)("nLineNo").ToString, lines(0)("tDepNo").ToString, lines(0)("tDepName"), lines(0)("tTariffCode"), CDec(lines(0)("tLineAmt")).ToString("0"), CDec(lines(0)("nLineAmt_Benefit")).ToString("0"), CDec(lines(0)("nLineAmt_Member")).ToString("0"), lines(0)("tICD")})
+        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400", "K04.7"}, {lines(1)("tClaimNo"), lines(1)("tMemberNo"), lines(1)("tDepName"), lines(1)("tTariffCode"), lines(1)("tToothNo"), CDec(lines(1)("tLineAmt")).ToString("0"), lines(1)("tICD")})
+        Assert.Equal(Seed.MemberID, CLng(lines(0)("FK_MemberID")))
+        Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
+        Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2011_223-C.txt"))
+        Assert.Contains("Member 1002", report)
+        f.Close()
+    End Sub
+
+    ''' <summary>The header checks: an empty account number and an unknown member show the code's
+    ''' own messages; an unknown tariff marks its cell.</summary>
+    <Fact>
+    Public Sub HeaderAndTariffMistakesShowTheirMessages()
+        Dim f = OpenWithBatch()
+        Header(f, "300")
+        Type(f, 0, "dgvDepNo", "0")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Type(f, 0, "dgvTariffCode", "7777")
+        Type(f, 0, "dgvUnits", "1")
+        Assert.Empty(Ui.Messages)
+        Assert.Equal("The tariff code does not exist", f.TblClaimDetailDataGridView.Rows(0).Cells("dgvTariffCode").ErrorText)
+        f.TMemberNoTextBox.Focus()
+        f.TMemberNoTextBox.Text = "9999"
+        f.TRefNoTextBox.Focus()
+        Ui.Pump(20)
+        Assert.Equal("The Member Number is invalid - Please correct", ErrorOf(f, f.TMemberNoTextBox))
+        f.TRefNoTextBox.Text = ""
+        f.NTotAmtTextBox.Focus()
+        Ui.Pump(20)
+        Assert.Equal("The Account number field is mandatory", ErrorOf(f, f.TRefNoTextBox))
+        f.Close()
+    End Sub
+
+    Private Function ErrorOf(f As galbeRio.frmClaim, c As Control) As String
+        Dim p = GetType(galbeRio.frmClaim).GetProperty("ErrMain", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return CType(p.GetValue(f), ErrorProvider).GetError(c)
+    End Function
+
+    ''' <summary>Issue 7.2: a dependant that does not exist, then its service date: the message and the
+    ''' cancel, no IndexOutOfRangeException from the empty member/dependant table.</summary>
+    <Fact>
+    Public Sub UnknownDependantShowsItsMessageOnTheServiceDate()
+        Dim f = OpenWithBatch()
+        Header(f, "300")
+        Type(f, 0, "dgvDepNo", "5")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Assert.Equal("Dependant does not exist for this Main Member", f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepNo").ErrorText)
+        Type(f, 0, "dgvTariffCode", "8101")
+        Assert.Equal({"Member / Dependant Combiniation not found"}, Ui.Messages)
+        Assert.Equal("dgvServiceDate", f.TblClaimDetailDataGridView.CurrentCell.OwningColumn.Name)
+        f.Close()
+    End Sub
+
+    ''' <summary>Issue 7.7: the duplicate check gets the line's tooth number, so the same line already
+    ''' claimed for that tooth is found (severity 9) and marked.</summary>
+    <Fact>
+    Public Sub SameLineForTheSameToothIsMarkedAsDuplicate()
+        Dim claimId = Seed.Insert("INSERT INTO tblClaimHeader (tBatchNo, tClaimNo, tMemberNo, tPracticeNo, tStatus) VALUES ('2011/200-C', '1', '1001', '7000001', 'Added')")
+        Seed.Insert("INSERT INTO tblClaimDetail (FK_HeaderID, nLineNo, tDepNo, dServIn, tTariffCode, tToothNo, nUnits, tLineAmt) VALUES (@p0, 1, 0, '2011-06-15 00:00:00', '8201', '11', 1, 400)", claimId)
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Type(f, 0, "dgvDepNo", "0")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Type(f, 0, "dgvTariffCode", "8201")
+        Type(f, 0, "DataGridViewTextBoxColumn17", "11")
+        Type(f, 0, "dgvUnits", "1")
+        Type(f, 0, "dgvLineAmt", "400")
+        Type(f, 0, "dgvICD", "K04.7")
+        Assert.Equal({"Duplication with severity of 9 was found.  The record is marked as such"}, Ui.Messages)
+        Assert.Equal("9", f.TblClaimDetailDataGridView.Rows(0).Cells("bErr").Value.ToString)
+        f.Close()
+    End Sub
+
+    ''' <summary>Issue 7.8: an invalid ICD code puts its message on the ICD cell (not on Add Lines)
+    ''' and keeps the user there.</summary>
+    <Fact>
+    Public Sub InvalidIcdIsMarkedOnTheIcdCell()
+        Dim f = OpenWithBatch()
+        Header(f, "300")
+        Type(f, 0, "dgvDepNo", "0")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Type(f, 0, "dgvTariffCode", "8101")
+        Type(f, 0, "dgvUnits", "1")
+        Type(f, 0, "dgvLineAmt", "300")
+        Type(f, 0, "dgvICD", "K02.1,Z99.9")
+        Type(f, 0, "dgvDepNo", "0")
+        Dim row = f.TblClaimDetailDataGridView.Rows(0)
+        Assert.Equal({"An invalid ICD code was entered, please correct before proceeding", ""}, {row.Cells("dgvICD").ErrorText, row.Cells("dgvAddLines").ErrorText})
+        Assert.Equal("dgvICD", f.TblClaimDetailDataGridView.CurrentCell.OwningColumn.Name)
+        f.Close()
+    End Sub
+End Class
