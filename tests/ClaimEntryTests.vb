@@ -198,4 +198,31 @@ Public Class ClaimEntryTests
         Assert.Equal("dgvICD", f.TblClaimDetailDataGridView.CurrentCell.OwningColumn.Name)
         f.Close()
     End Sub
+
+    ''' <summary>The modifier box of a line ticked: frmModifier opens on the line's tariff, and the chosen
+    ''' modifier's code and amounts come back into the line.</summary>
+    <Fact>
+    Public Sub TickedModifierTakesTheChosenModifier()
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Type(f, 0, "dgvDepNo", "0")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Type(f, 0, "dgvTariffCode", "8101")
+        Ui.OnDialog("frmModifier", Sub(d)
+                                       Dim m = CType(d, galbeRio.frmModifier)
+                                       m.DataGridView1.CurrentCell = m.DataGridView1.Rows(0).Cells("colModifierCode")
+                                       m.TextBox1.Text = "400"
+                                       m.OK_Button.PerformClick()
+                                   End Sub)
+        Dim g = f.TblClaimDetailDataGridView
+        g.CurrentCell = g.Rows(0).Cells("dgvMod")
+        g.BeginEdit(False)
+        CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+        g.NotifyCurrentCellDirty(True)
+        Type(f, 0, "dgvUnits", "1")
+        Dim row = g.Rows(0)
+        Assert.Empty(Ui.Messages)
+        Assert.Equal({"8008", "Y", "400", "375", "25"}, {row.Cells("tModifier").Value.ToString, row.Cells("tFlagModifier").Value.ToString, CDec(row.Cells("dgvLineAmt").Value).ToString("0"), CDec(row.Cells("TariffAmount").Value).ToString("0"), CDec(row.Cells("TariffDiff").Value).ToString("0")})
+        f.Close()
+    End Sub
 End Class
