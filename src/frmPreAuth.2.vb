@@ -43,6 +43,11 @@ Partial Public Class frmPreAuth
                 MsgBox("The claim has tariff code errors." & "  It will be saved but should be added to the tariff master")
             End If
             'Save the Header
+            ' Mono's EndEdit does not pull the boxes into the row as .NET's does, so the boxes that the
+            ' code filled (batch, claim, member, practice) are written to it here.
+            For Each xBinding As Binding In TblPAHeaderBindingSource.CurrencyManager.Bindings
+                xBinding.WriteValue()
+            Next
             row = TblPAHeaderBindingSource.Current.row
             row("tStatus") = "Added"
             row("tLastUser") = My.User.Name.ToString
@@ -217,7 +222,9 @@ Partial Public Class frmPreAuth
                 ' and refilled while this event is still being handled.
                 If xY = 1 Then
                     SavePreAuth()
-
+                    ' The save clears the lines and starts the next pre-auth, so the checks below,
+                    ' made for the line just saved, would read the new empty header.
+                    Exit Sub
                 Else
 
                 End If

@@ -1,0 +1,118 @@
+''' <summary>Job 5, Enter Pre-Auths (frmPreAuth opened from Form1 with Tag "2"), its rules and the mends of
+''' issues 6 and 7 in frmPreAuth.</summary>
+<Collection("db")>
+Public Class PreAuthTests
+    Public Const BatchNo As String = "2026/1-A"
+    Private ReadOnly BatchID As Long
+
+    ''' <summary>A pre-auth batch of two, as Add New Batch leaves it: 'Open', use A, Man, with its register.</summary>
+    Public Sub New()
+        Seed.Fresh()
+        Ui.Reset()
+        BatchID = Seed.Insert("INSERT INTO tblBatchSummary (tBatchNo, tBatchUse, nBatchYear, nBatchNo, tStartClaim, tEndClaim, dBatchReceive, dBatchRegistered, tBatchType, tStatus, tLogUser, tLogDate) VALUES (@p0, 'A', 2026, 1, '1', '2', '2026-01-10 00:00:00', '2026-01-10 00:00:00', 'Man', 'Open', 'clerk', '2026-01-10 00:00:00')", BatchNo)
+        Register("1", "1001")
+        Register("2", "1002")
+    End Sub
+
+    Private Sub Register(claim As String, member As String)
+        Seed.Insert("INSERT INTO tblBatchDetails (FK_tblBatchSummary, tBatchNo, tClaimNo, tMemberNo, nDepID, nPracNo) VALUES (@p0, @p1, @p2, @p3, 0, '7000001')", BatchID, BatchNo, claim, member)
+    End Sub
+
+    ''' <summary>Form1 > Enter Pre-Auths, then the batch picked from the list as a user picks it.</summary>
+    Private Function OpenWithBatch() As galbeRio.frmPreAuth
+        Dim menu As New galbeRio.Form1
+        menu.Show()
+        menu.EnterPreAuthsToolStripMenuItem.PerformClick()
+        Ui.Pump(200)
+        Dim f = Application.OpenForms.OfType(Of galbeRio.frmPreAuth).Single()
+        f.cb_BatchNo.Focus()
+        f.cb_BatchNo.SelectedIndex = 0
+        Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
+        Ui.Pump(100)
+        Return f
+    End Function
+
+    ''' <summary>Control total and account number typed in, then into the lines.</summary>
+    Private Sub Header(f As galbeRio.frmPreAuth, total As String)
+        f.NTotAmtTextBox.Focus()
+        f.NTotAmtTextBox.Text = total
+        f.TRefNoTextBox.Focus()
+        f.TRefNoTextBox.Text = "ACC1"
+        f.TblClaimDetailDataGridView.Focus()
+        Ui.Pump(50)
+    End Sub
+
+    ''' <summary>Goes to a cell and types into it; the previous cell is validated on leaving it.</summary>
+    Private Sub Type(f As galbeRio.frmPreAuth, row As Integer, col As String, text As String)
+        Dim g = f.TblClaimDetailDataGridView
+        g.CurrentCell = g.Rows(row).Cells(col)
+        Ui.Pump(20)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>Ticks a check box cell.</summary>
+    Private Sub Tick(f As galbeRio.frmPreAuth, row As Integer, col As String)
+        Dim g = f.TblClaimDetailDataGridView
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(False)
+        g.CurrentCell.Value = True
+    End Sub
+
+    ''' <summary>Leaves the line. Mono's DataGridView validates the cell being left but never raises
+    ''' RowValidating or RowValidated, nor commits the line: that is done here as the .NET grid does it
+    ''' (and its rows, doubled by Mono on the commit, are refreshed).</summary>
+    Private Sub LeaveLine(f As galbeRio.frmPreAuth)
+        Dim g = f.TblClaimDetailDataGridView
+        g.EndEdit()
+        Dim row = g.CurrentCellAddress.Y
+        Raise(g, GetType(DataGridView), "OnRowValidating", New DataGridViewCellCancelEventArgs(0, row))
+        f.TblPADetailBindingSource.EndEdit()
+        f.TblPADetailBindingSource.ResetBindings(False)
+        Raise(g, GetType(DataGridView), "OnRowValidated", New DataGridViewCellEventArgs(0, row))
+        Ui.Pump(100)
+    End Sub
+
+    Private Shared Sub Raise(control As Control, type As System.Type, method As String, e As EventArgs)
+        type.GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>One line: dependant, service date, tariff, tooth, units, amount.</summary>
+    Private Sub Line(f As galbeRio.frmPreAuth, row As Integer, dep As String, tariff As String, tooth As String, amount As String)
+        Type(f, row, "dgvDepNo", dep)
+        Type(f, row, "dgvServiceDate", "2011-06-01")
+        Type(f, row, "dgvTariffCode", tariff)
+        Type(f, row, "dgvToothNo", tooth)
+        Type(f, row, "dgvUnits", "1")
+        Type(f, row, "dgvLineAmt", amount)
+    End Sub
+
+    <Fact>
+    Public Sub EnterPreAuthsSavesEachAndPostsTheBatch()
+        Dim f = OpenWithBatch()
+        Assert.Equal({"1", "1001", "7000001", "7000001", "Mr J Smith"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text, f.Label1.Text})
+        Assert.Equal("Processing Claim No 1 of 2 claims. (0 actual processed)", f.tsl_BatchStatus.Text)
+
+        Header(f, "250")
+        Line(f, 0, "0", "8101", "", "250")
+        Ui.Answer("OK")
+        LeaveLine(f)
+        Assert.Equal({"2", "1002"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text})
+
+        Header(f, "400")
+        Line(f, 0, "0", "8201", "11", "400")
+        Ui.Answer("OK")
+        LeaveLine(f)
+
+        Assert.Equal({"The pre-Auth is in balance  Do you want to save it", "The pre-Auth is in balance  Do you want to save it", "Batch Completed"}, Ui.Messages)
+        Dim pas = Db.Rows("SELECT h.PA_Number, h.tClaimNo, h.tMemberNo, h.tPracticeNo, h.tRefNo, h.nTotAmt, h.tStatus, h.FK_MemberID, d.PA_Number AS LinePA, d.tDepName, d.tTariffCode, d.tToothNo, d.tLineAmt, d.nLineNo FROM tblPAHeader h INNER JOIN tblPADetail d ON d.PA_Number = h.PA_Number ORDER BY h.tClaimNo").Rows
+        Assert.Equal(2, pas.Count)
+        Assert.Equal({"1", "1001", "7000001", "ACC1", "Added", "John, Smith", "8101", "250"}, {pas(0)("tClaimNo"), pas(0)("tMemberNo"), pas(0)("tPracticeNo"), pas(0)("tRefNo"), pas(0)("tStatus"), pas(0)("tDepName"), pas(0)("tTariffCode"), CDec(pas(0)("tLineAmt")).ToString("0")})
+        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400"}, {pas(1)("tClaimNo"), pas(1)("tMemberNo"), pas(1)("tDepName"), pas(1)("tTariffCode"), pas(1)("tToothNo"), CDec(pas(1)("tLineAmt")).ToString("0")})
+        Assert.Equal(Seed.MemberID, CLng(pas(0)("FK_MemberID")))
+        Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
+        Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2026_1-A.txt"))
+        Assert.Contains("Claim 2   Member 1002", report)
+        f.Close()
+    End Sub
+End Class
