@@ -367,6 +367,9 @@ Partial Public Class frmPreAuth
 
 
 
+                ' Mono's grid commits a line still being added when one of its cells is left with an
+                ' error; new lines carry the placeholder PA_Number that RowValidating gives (xID).
+                Me.DsPreAuth.tblPADetail.PA_NumberColumn.DefaultValue = xID
                 ' The detail row is added after the header row, so it binds to the new header.
                 GridAddNew(Me.TblPADetailBindingSource, Me.TblClaimDetailDataGridView)
                 Fill_Batch()

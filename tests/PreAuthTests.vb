@@ -7,6 +7,10 @@ Public Class PreAuthTests
 
     ''' <summary>A pre-auth batch of two, as Add New Batch leaves it: 'Open', use A, Man, with its register.</summary>
     Public Sub New()
+        For Each screen In Application.OpenForms.OfType(Of galbeRio.frmPreAuth).ToList()
+            screen.Dispose()
+        Next
+        Ui.Pump(50)
         Seed.Fresh()
         Ui.Reset()
         BatchID = Seed.Insert("INSERT INTO tblBatchSummary (tBatchNo, tBatchUse, nBatchYear, nBatchNo, tStartClaim, tEndClaim, dBatchReceive, dBatchRegistered, tBatchType, tStatus, tLogUser, tLogDate) VALUES (@p0, 'A', 2026, 1, '1', '2', '2026-01-10 00:00:00', '2026-01-10 00:00:00', 'Man', 'Open', 'clerk', '2026-01-10 00:00:00')", BatchNo)
@@ -24,7 +28,7 @@ Public Class PreAuthTests
         menu.Show()
         menu.EnterPreAuthsToolStripMenuItem.PerformClick()
         Ui.Pump(200)
-        Dim f = Application.OpenForms.OfType(Of galbeRio.frmPreAuth).Single()
+        Dim f = Application.OpenForms.OfType(Of galbeRio.frmPreAuth).Last()
         f.cb_BatchNo.Focus()
         f.cb_BatchNo.SelectedIndex = 0
         Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
@@ -49,14 +53,6 @@ Public Class PreAuthTests
         Ui.Pump(20)
         g.BeginEdit(True)
         g.EditingControl.Text = text
-    End Sub
-
-    ''' <summary>Ticks a check box cell.</summary>
-    Private Sub Tick(f As galbeRio.frmPreAuth, row As Integer, col As String)
-        Dim g = f.TblClaimDetailDataGridView
-        g.CurrentCell = g.Rows(row).Cells(col)
-        g.BeginEdit(False)
-        g.CurrentCell.Value = True
     End Sub
 
     ''' <summary>Leaves the line. Mono's DataGridView validates the cell being left but never raises
@@ -113,6 +109,105 @@ Public Class PreAuthTests
         Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
         Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2026_1-A.txt"))
         Assert.Contains("Claim 2   Member 1002", report)
-        f.Close()
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BatchStatusCountsThePreAuthsAlreadyEntered()
+        ' Batch of 3 with pre-auths 1 and 3 entered: the gap, 2, is next, and both count as processed.
+        Db.Exec("UPDATE tblBatchSummary SET tEndClaim = '3' WHERE id = @p0", BatchID)
+        Register("3", "1001")
+        For Each claim In {"1", "3"}
+            Seed.Insert("INSERT INTO tblPAHeader (tBatchNo, tClaimNo, tMemberNo, tStatus) VALUES (@p0, @p1, '1001', 'Added')", BatchNo, claim)
+        Next
+        Dim f = OpenWithBatch()
+        Assert.Equal({"2", "1002", "Mrs M Jones"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.Label1.Text})
+        Assert.Equal("Processing Claim No 2 of 3 claims. (2 actual processed)", f.tsl_BatchStatus.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PracticeFromTheFinderReachesThePracticeBoxes()
+        Seed.Insert("INSERT INTO tblMHCP (nGrpPracNo, nPracNo, fk_Values_Dicipline, tTitle, tPracticeName, tSurname, tInitials, tStatus, tPayStatus) VALUES ('7000002', '7000003', '54', 'Dr', 'Tooth Care', 'Green', 'G', 'A', 'Provider')")
+        Dim f = OpenWithBatch()
+        Ui.OnDialog("diaFindHCP", Sub(d)
+                                      Dim finder = CType(d, galbeRio.diaFindHCP)
+                                      finder.tbGrpPracNo.Text = "7000002"
+                                      Raise(finder.tbGrpPracNo, GetType(Control), "OnValidating", New ComponentModel.CancelEventArgs)
+                                      finder.DataGridView1.CurrentCell = finder.DataGridView1.Rows(0).Cells("NGrpPracNoDataGridViewTextBoxColumn")
+                                      finder.DataGridView1.Rows(0).Selected = True
+                                      finder.OK_Button.PerformClick()
+                                  End Sub)
+        Raise(f.PictureBox2, GetType(Control), "OnClick", EventArgs.Empty)
+        Ui.Pump(100)
+        Assert.Equal({"7000002", "7000003"}, {f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text})
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub UnknownTariffIsMarkedAndEscapeClearsIt()
+        Dim f = OpenWithBatch()
+        Header(f, "250")
+        Type(f, 0, "dgvDepNo", "0")
+        Type(f, 0, "dgvServiceDate", "2011-06-01")
+        Type(f, 0, "dgvTariffCode", "9999")
+        Type(f, 0, "dgvUnits", "1")
+        Dim g = f.TblClaimDetailDataGridView
+        Dim tariff = g.Rows(0).Cells("dgvTariffCode")
+        Assert.Equal("The tariff code does not exist", tariff.ErrorText)
+        g.CurrentCell = tariff
+        Raise(g, GetType(Control), "OnKeyDown", New KeyEventArgs(Keys.Escape))
+        Assert.Equal("", tariff.ErrorText)
+        Assert.True(IsDBNull(tariff.Value) OrElse tariff.Value Is Nothing)
+        Assert.Equal("dgvDepNo", g.CurrentCell.OwningColumn.Name)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub UnknownDependantShowsTheMessageWithoutFailing()
+        Dim f = OpenWithBatch()
+        Header(f, "250")
+        Type(f, 0, "dgvDepNo", "5")
+        Type(f, 0, "dgvServiceDate", "2011-06-01")
+        Type(f, 0, "dgvTariffCode", "8101")
+        Assert.Equal("Dependant does not exist for this Main Member", f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepNo").ErrorText)
+        Assert.Equal({"Member / Dependant Combiniation not found"}, Ui.Messages)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateCheckComparesTheToothNumber()
+        Dim claimHeader = Seed.Insert("INSERT INTO tblClaimHeader (tBatchNo, tClaimNo, tMemberNo, tPracticeNo) VALUES ('2011/223-C', '1', '1001', '7000001')")
+        Seed.Insert("INSERT INTO tblClaimDetail (FK_HeaderID, nLineNo, tDepNo, dServIn, tTariffCode, nUnits, tLineAmt, tToothNo) VALUES (@p0, 1, 0, '2011-06-01 00:00:00', '8201', 1, 400, '11')", claimHeader)
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Line(f, 0, "0", "8201", "11", "400")
+        Type(f, 0, "dgvAddLines", "")
+        Assert.Equal({"Duplication with severity of 9 was found.  The record is marked as such"}, Ui.Messages)
+        Assert.Equal("9", CStr(f.TblClaimDetailDataGridView.Rows(0).Cells("bErr").Value))
+        f.Dispose()
+    End Sub
+
+    ''' <summary>A line of 250 with Add Lines 1, left: the copy is the second line.</summary>
+    Private Function LineWithCopy() As galbeRio.frmPreAuth
+        Dim f = OpenWithBatch()
+        Header(f, "500")
+        Line(f, 0, "0", "8101", "", "250")
+        Type(f, 0, "dgvAddLines", "1")
+        LeaveLine(f)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AddLinesCopiesTheLineIntoThePreAuth()
+        Dim f = LineWithCopy()
+        Ui.Answer("OK")
+        LeaveLine(f)
+        Assert.Contains("The pre-Auth is in balance  Do you want to save it", Ui.Messages)
+        Dim lines = Db.Rows("SELECT d.nLineNo, d.tTariffCode, d.tLineAmt, d.tOperator, d.PA_Number, h.tClaimNo FROM tblPADetail d INNER JOIN tblPAHeader h ON h.PA_Number = d.PA_Number ORDER BY d.nLineNo").Rows
+        Assert.Equal(2, lines.Count)
+        Assert.Equal({"1", "8101", "250", "1"}, {CStr(lines(0)("nLineNo")), lines(0)("tTariffCode"), CDec(lines(0)("tLineAmt")).ToString("0"), lines(0)("tClaimNo")})
+        Assert.Equal({"2", "8101", "250", "0"}, {CStr(lines(1)("nLineNo")), lines(1)("tTariffCode"), CDec(lines(1)("tLineAmt")).ToString("0"), lines(1)("tOperator")})
+        f.Dispose()
     End Sub
 End Class
