@@ -29,6 +29,11 @@ Partial Public Class frmClaimViewer
 
     End Sub
 
+    Public Overrides Function ValidateChildren() As Boolean
+        ' Mono's Close validates every control, also those of the hidden tabs; .NET validates the active one.
+        Return Me.Validate()
+    End Function
+
     Private Sub frmClaim_GotFocus(sender As Object, e As System.EventArgs) Handles Me.GotFocus
 
 

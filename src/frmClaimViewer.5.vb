@@ -202,8 +202,8 @@ Partial Public Class frmClaimViewer
     End Sub
 
     Private Sub TextBox9_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox9.Validating
-        ' The pay indicator box is upper case and accepts only Y or N; with no claim shown it is empty.
-        If TextBox9.Text = "Y" Or TextBox9.Text = "N" Or TextBox9.Text = "" Then
+        ' The pay indicator box is upper case and accepts only Y or N.
+        If TextBox9.Text = "Y" Or TextBox9.Text = "N" Then
             ErrMain.SetError(TextBox9, "")
         Else
             ErrMain.SetError(TextBox9, "Values must be Y or N")
