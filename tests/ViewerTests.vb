@@ -1,0 +1,118 @@
+''' <summary>Job 6, View Claims: a posted batch of two claims, as claim entry and the validation leave them.</summary>
+<Collection("db")>
+Public Class ViewerTests
+    Public Const BatchNo As String = "2011/223-C"
+    Private Claim1, Claim2, Line1, Line2, Line3 As Long
+
+    Public Sub New()
+        Seed.Fresh()
+        Ui.Reset()
+        ' A second doctor of the group practice, in the network with it; claim 2 is his.
+        Seed.Insert("INSERT INTO tblMHCP (nGrpPracNo, nPracNo, fk_Values_Dicipline, tTitle, tPracticeName, tSurname, tInitials, tStatus, tPayStatus) VALUES ('7000001', '7000002', '54', 'Dr', '', 'Green', 'G', 'A', 'Provider')")
+        Seed.Insert("INSERT INTO tblNetworkDR (FK_NetworkID, nGrpPracNo, nPracNo, NetworkStatus, dActiveDate) VALUES ((SELECT TOP 1 id FROM tblNetwork), '7000001', '7000002', 'Active', '2000-01-01')")
+        Seed.Insert("INSERT INTO tblBatchSummary (tBatchNo, tBatchUse, nBatchYear, nBatchNo, tStartClaim, tEndClaim, dBatchReceive, dProcessed, dBatchRegistered, tBatchType, tStatus, tLogUser, tLogDate) VALUES (@p0, 'C', 2011, 223, '1', '2', '2011-05-10 00:00:00', '2011-05-12 00:00:00', '2011-05-10 00:00:00', 'Man', 'Posted', 'clerk', '2011-05-12 00:00:00')", BatchNo)
+        Claim1 = Header("1", "1001", Seed.MemberID, "REF1", 650, "7000001")
+        Claim2 = Header("2", "1002", Seed.Member2ID, "REF2", 300, "7000002")
+        Line1 = Line(Claim1, 1, 0, "Smith, John", "8101", "", 250, 250, 0)
+        Line2 = Line(Claim1, 2, 1, "Smith, Anna", "8201", "11", 400, 400, 0)
+        Line3 = Line(Claim2, 1, 0, "Jones, Mary", "8101", "", 300, 250, 50)
+        Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, dLogDate, tLogUser, tLogMachine, tErrType) VALUES (@p0, @p1, 0, '510', 1, 'Invalid tooth number', 'CR - Tooth', '2011-05-12 00:00:00', 'clerk', 'pc1', 'CR')", Claim1, Line2)
+        Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, dLogDate, tLogUser, tLogMachine, tErrType) VALUES (@p0, @p1, 0, '555', 1, 'Amount above the scheme tariff', 'SL - Over tariff', '2011-05-12 00:00:00', 'clerk', 'pc1', 'SL')", Claim2, Line3)
+    End Sub
+
+    Private Function Header(claimNo As String, member As String, memberID As Long, refNo As String, amount As Decimal, treating As String) As Long
+        Return Seed.Insert("INSERT INTO tblClaimHeader (tBatchNo, tClaimNo, tMemberNo, tPracticeNo, tTreatingPracNo, dServIn, tRefNo, nTotAmt, nLineAmtTot, tInBalance, tLastUser, dLastUpdate, tPayInd, tStatus, FK_SchemeID, FK_MemberID) VALUES (@p0, @p1, @p2, '7000001', @p7, '2011-05-02 00:00:00', @p3, @p4, @p4, 'Y', 'clerk', '2011-05-11 00:00:00', 'Y', 'Added', @p5, @p6)",
+                           BatchNo, claimNo, member, refNo, amount, Seed.SchemeID, memberID, treating)
+    End Function
+
+    Private Function Line(header As Long, lineNo As Integer, dep As Integer, depName As String, tariff As String, tooth As String, amount As Decimal, benefit As Decimal, member As Decimal) As Long
+        Return Seed.Insert("INSERT INTO tblClaimDetail (FK_HeaderID, nLineNo, tDepNo, tDepName, dServIn, dServOut, tTariffCode, nUnits, tOperator, tFlagModifier, tToothNo, tLineAmt, tStatus, tUser, dUpdateDate, nLineAmt_Member, nLineAmt_Benefit, tICD) VALUES (@p0, @p1, @p2, @p3, '2011-05-02 00:00:00', '2011-05-02 00:00:00', @p4, 1, '0', 'N', @p5, @p6, 'Added', 'clerk', '2011-05-11 00:00:00', @p8, @p7, 'K02.1')",
+                           header, lineNo, dep, depName, tariff, tooth, amount, benefit, member)
+    End Function
+
+    ''' <summary>The viewer as Form1's View Claims opens it, with the batch picked from its list.</summary>
+    Private Function Open() As galbeRio.frmClaimViewer
+        Dim menu As New galbeRio.Form1
+        menu.Show()
+        menu.ViewClaimsToolStripMenuItem.PerformClick()
+        Ui.Pump(100)
+        Dim viewer = Application.OpenForms.OfType(Of galbeRio.frmClaimViewer).Single()
+        viewer.cb_BatchSelect.SelectedValue = BatchNo
+        Raise(viewer.cb_BatchSelect, "OnSelectionChangeCommitted")
+        Ui.Pump(100)
+        Return viewer
+    End Function
+
+    ''' <summary>What a mouse pick or click does: the control's protected On… method.</summary>
+    Private Shared Sub Raise(target As Control, method As String)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types into a box and moves the focus on, so its Validating runs.</summary>
+    Private Shared Sub Type(box As Control, text As String, nextBox As Control)
+        box.Select()
+        box.Text = text
+        nextBox.Select()
+        Ui.Pump(50)
+    End Sub
+
+    ''' <summary>Types into a cell of a grid and leaves it, so its CellValidating runs on the typed value.</summary>
+    Private Shared Sub EditCell(grid As DataGridView, row As Integer, column As String, text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+        Ui.Pump(50)
+    End Sub
+
+    Private Shared Sub SelectClaim(viewer As galbeRio.frmClaimViewer, row As Integer)
+        viewer.dgBatchHeader.CurrentCell = viewer.dgBatchHeader.Rows(row).Cells(2)
+        Ui.Pump(100)
+    End Sub
+
+    Private Shared Sub CloseAll(viewer As Form)
+        viewer.Close()
+        For Each f In Application.OpenForms.OfType(Of galbeRio.Form1).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ViewClaimsShowsTheBatchAndSavesAnEditedHeader()
+        Dim viewer = Open()
+        Assert.Equal(2, viewer.dgBatchHeader.Rows.Count)
+        Assert.Equal(2, viewer.TblClaimDetailDataGridView.Rows.Count)
+        Assert.Equal("Mr J Smith", viewer.Label1.Text)
+        Assert.Equal("DentNet", viewer.Label20.Text)
+        Assert.Equal("Not Transmitted", viewer.ListBox1.Items(0))
+        Assert.Equal("Batch Status: Posted", viewer.tsl_BatchStatus.Text)
+        viewer.TabControl1.SelectedTab = viewer.TabPage3
+        Ui.Pump(50)
+        Assert.Equal("510", viewer.DataGridView1.Rows(0).Cells("TErrCodeDataGridViewTextBoxColumn").Value)
+        Assert.Empty(Ui.Messages)
+
+        ' The reference of claim 1 edited, then claim 2 chosen: the change is saved and re-validation offered.
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Type(viewer.TextBox6, "REF1B", viewer.TextBox9)
+        Ui.Answer("OK", "Yes")
+        SelectClaim(viewer, 1)
+        Assert.Equal({"Changes has been made - Select Cancel if you do not want to save the changes",
+                      "You probably need to recalulate the clinical rejections and scheme limitations, Click Yes to recalcuate now"}, Ui.Messages)
+        Dim saved = Db.Rows("SELECT tRefNo, tStatus FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0)
+        Assert.Equal({"REF1B", "Changed"}, {saved(0), saved(1)})
+        Assert.Equal(1, viewer.TblClaimDetailBindingSource.Count)
+        Assert.Equal("300.00", viewer.TblClaimDetailDataGridView.Rows(0).Cells("dgvLineAmt").FormattedValue)
+        Assert.Equal("Mrs M Jones", viewer.Label1.Text)
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub NetworkLabelOfATreatingDoctorInAGroup()
+        Dim viewer = Open()
+        SelectClaim(viewer, 1)
+        Assert.Equal("7000002", viewer.TRefPracNoTextBox.Text)
+        Assert.Equal("DentNet", viewer.Label20.Text)
+        CloseAll(viewer)
+    End Sub
+End Class
