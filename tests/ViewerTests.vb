@@ -1,6 +1,7 @@
 ''' <summary>Job 6, View Claims: a posted batch of two claims, as claim entry and the validation leave them.</summary>
 <Collection("db")>
 Public Class ViewerTests
+    Implements IDisposable
     Public Const BatchNo As String = "2011/223-C"
     Private Claim1, Claim2, Line1, Line2, Line3 As Long
 
@@ -18,6 +19,12 @@ Public Class ViewerTests
         Line3 = Line(Claim2, 1, 0, "Jones, Mary", "8101", "", 300, 250, 50)
         Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, dLogDate, tLogUser, tLogMachine, tErrType) VALUES (@p0, @p1, 0, '510', 1, 'Invalid tooth number', 'CR - Tooth', '2011-05-12 00:00:00', 'clerk', 'pc1', 'CR')", Claim1, Line2)
         Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, dLogDate, tLogUser, tLogMachine, tErrType) VALUES (@p0, @p1, 0, '555', 1, 'Amount above the scheme tariff', 'SL - Over tariff', '2011-05-12 00:00:00', 'clerk', 'pc1', 'SL')", Claim2, Line3)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+            f.Close()
+        Next
     End Sub
 
     Private Function Header(claimNo As String, member As String, memberID As Long, refNo As String, amount As Decimal, treating As String) As Long
@@ -52,6 +59,7 @@ Public Class ViewerTests
     Private Shared Sub Type(box As Control, text As String, nextBox As Control)
         box.Select()
         box.Text = text
+        If TypeOf box Is TextBox Then CType(box, TextBox).SelectionStart = text.Length
         nextBox.Select()
         Ui.Pump(50)
     End Sub
@@ -113,6 +121,129 @@ Public Class ViewerTests
         SelectClaim(viewer, 1)
         Assert.Equal("7000002", viewer.TRefPracNoTextBox.Text)
         Assert.Equal("DentNet", viewer.Label20.Text)
+        CloseAll(viewer)
+    End Sub
+    <Fact>
+    Public Sub ReverseLinesWritesTheTickedLineAndCancelDropsTheTick()
+        Dim viewer = Open()
+        Dim grid = viewer.TblClaimDetailDataGridView
+        viewer.Button1.PerformClick()
+        Assert.True(grid.Columns("blnReverseRequestCol").Visible)
+        Assert.Equal("Submit Reversal", viewer.Button1.Text)
+        grid.Rows(0).Cells("blnReverseRequestCol").Value = True
+        Ui.Answer("OK", "No")
+        viewer.Button1.PerformClick()
+        Assert.Equal("Reverse Lines", viewer.Button1.Text)
+        Assert.False(grid.Columns("blnReverseRequestCol").Visible)
+        Assert.True(CBool(Db.Scalar("SELECT blnReverseRequest FROM tblClaimDetail WHERE id = @p0", Line1)))
+        Assert.True(IsDBNull(Db.Scalar("SELECT blnReverseRequest FROM tblClaimDetail WHERE id = @p0", Line2)))
+
+        ' Cancel: the tick taken off line 1 is dropped, and closing has nothing to save.
+        viewer.Button1.PerformClick()
+        grid.Rows(0).Cells("blnReverseRequestCol").Value = False
+        viewer.Button2.PerformClick()
+        Assert.False(viewer.Button2.Visible)
+        Assert.False(grid.Columns("blnReverseRequestCol").Visible)
+        CloseAll(viewer)
+        Assert.Equal(2, Ui.Messages.Count)
+        Assert.True(CBool(Db.Scalar("SELECT blnReverseRequest FROM tblClaimDetail WHERE id = @p0", Line1)))
+    End Sub
+
+    <Fact>
+    Public Sub UnknownTreatingPractitionerIsShownAndBlocksTheSave()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Type(viewer.tbTreatingNo, "7000009", viewer.TextBox9)
+        Assert.Equal("Unknown Treating Practicioner or Treating Dr not part of the Group Practice", viewer.ErrMain.GetError(viewer.tbTreatingNo))
+        Assert.Equal("Unknown Treating Practicioner or " & vbCrLf & "Treating Dr not part of the Group Practice", viewer.Label18.Text)
+        SelectClaim(viewer, 1)
+        Assert.Equal({"Ooops there are errors, the data changes has not been saved"}, Ui.Messages)
+        Assert.Equal("7000001", Db.Scalar("SELECT tTreatingPracNo FROM tblClaimHeader WHERE id = @p0", Claim1))
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub PayIndicatorMustBeYOrN()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Type(viewer.TextBox9, "X", viewer.TextBox6)
+        Assert.Equal("Values must be Y or N", viewer.ErrMain.GetError(viewer.TextBox9))
+        Type(viewer.TextBox9, "N", viewer.TextBox6)
+        Assert.Equal("", viewer.ErrMain.GetError(viewer.TextBox9))
+        Ui.Answer("OK", "No")
+        SelectClaim(viewer, 1)
+        Assert.Equal("N", Db.Scalar("SELECT tPayInd FROM tblClaimHeader WHERE id = @p0", Claim1))
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub SchemeMustBeChosenFromTheList()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Type(viewer.TextBox6, "REF1B", viewer.ComboBox1)
+        viewer.ComboBox1.Text = "99 - None"
+        viewer.TextBox6.Select()
+        Assert.Equal("A Scheme must be selected", viewer.ErrMain.GetError(viewer.ComboBox1))
+        CloseAll(viewer)
+        Assert.Equal({"Ooops there are errors, the data changes has not been saved"}, Ui.Messages)
+        Assert.Equal("REF1", Db.Scalar("SELECT tRefNo FROM tblClaimHeader WHERE id = @p0", Claim1))
+    End Sub
+
+    <Fact>
+    Public Sub PracticeFinderSetsGroupAndTreatingPractice()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Ui.OnDialog("diaFindHCP", Sub(f)
+                                      Dim finder = CType(f, galbeRio.diaFindHCP)
+                                      Dim row = finder.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("NPracNoDataGridViewTextBoxColumn").Value) = "7000002")
+                                                                    finder.DataGridView1.CurrentCell = row.Cells("NPracNoDataGridViewTextBoxColumn")
+                                                                    row.Selected = True
+                                                                    finder.OK_Button.PerformClick()
+                                  End Sub)
+        Raise(viewer.PictureBox2, "OnClick")
+        Type(viewer.tbTreatingNo, viewer.tbTreatingNo.Text, viewer.TextBox9)
+        Assert.Equal("7000001", viewer.tbPracticeNo.Text)
+        Assert.Equal("7000002", viewer.tbTreatingNo.Text)
+        Assert.Equal("Dr G Green" & vbCrLf & "54", viewer.Label18.Text)
+        Ui.Answer("OK", "No")
+        SelectClaim(viewer, 1)
+        Assert.Equal("7000002", Db.Scalar("SELECT tTreatingPracNo FROM tblClaimHeader WHERE id = @p0", Claim1))
+        CloseAll(viewer)
+    End Sub
+
+    <Fact(Skip:="Mono: DataGridView2, on a hidden tab, keeps a current cell past its rows after the lines are refilled; showing its tab throws in OnCellLeave")>
+    Public Sub LineErrorCountStartsAfreshOnTheNextLine()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        EditCell(grid, 0, "TToothNoDataGridViewTextBoxColumn", "99")
+        Assert.Equal("The line has 1 errors.", grid.Rows(0).ErrorText)
+        EditCell(grid, 1, "TToothNoDataGridViewTextBoxColumn", "99")
+        Assert.Equal("The line has 1 errors.", grid.Rows(1).ErrorText)
+        EditCell(grid, 1, "TToothNoDataGridViewTextBoxColumn", "12")
+        Assert.Equal("", grid.Rows(1).ErrorText)
+        CloseAll(viewer)
+    End Sub
+
+    <Fact(Skip:="Mono: DataGridView2, on a hidden tab, keeps a current cell past its rows after the lines are refilled; showing its tab throws in OnCellLeave")>
+    Public Sub DependantLookupNamesTheLinesPatient()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        EditCell(grid, 0, "dgv2Dep", "7")
+        Assert.Equal("Dependant does not exist for this Main Member", grid.Rows(0).Cells("dgv2Dep").ErrorText)
+        EditCell(grid, 0, "dgv2Dep", "1")
+        Assert.Equal("Anna, Smith", grid.Rows(0).Cells("TDepNameDataGridViewTextBoxColumn").Value)
+        Ui.Answer("OK", "No")
+        SelectClaim(viewer, 1)
+        Dim saved = Db.Rows("SELECT tDepNo, tDepName FROM tblClaimDetail WHERE id = @p0", Line1).Rows(0)
+        Assert.Equal({"1", "Anna, Smith"}, {saved(0).ToString, saved(1).ToString})
         CloseAll(viewer)
     End Sub
 End Class
