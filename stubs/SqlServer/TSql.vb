@@ -389,6 +389,8 @@ Friend Module TSql
         If DateTime.TryParseExact(s, IsoFormats, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         If DateTime.TryParseExact(s, If(style = 101, {"M/d/yyyy", "M/d/yyyy H:mm:ss"}, DmyFormats), Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         If DateTime.TryParse(s, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
+        ' SQL Server's hh:mi:ss:mmm form, month first as us_english reads it
+        If DateTime.TryParseExact(s, "M/d/yyyy H:mm:ss:fff", Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         Return Nothing
     End Function
 
