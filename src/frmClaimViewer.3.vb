@@ -42,6 +42,7 @@ Partial Public Class frmClaimViewer
     Private Sub frmClaim_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' With no Tag, the form loads the batch and scheme lists for browsing. Tag "1" opens it on
         ' a given batch and claim. Any other Tag loads nothing.
+        AddHandler DsClaims.tblClaimDetail.TableClearing, AddressOf tblClaimDetail_TableClearing
         If Me.Tag = Nothing Then
             Fill_Batch()
             Fill_Scheme()
@@ -85,6 +86,12 @@ Partial Public Class frmClaimViewer
             End If
 
         End If
+    End Sub
+
+    Private Sub tblClaimDetail_TableClearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
+        ' Mono keeps a grid's current cell once its rows are gone; emptied, DataGridView2 (on a tab
+        ' not yet shown) then throws on the next move and stops taking the lines. It lets go first.
+        DataGridView2.CurrentCell = Nothing
     End Sub
 
     ''' <summary>

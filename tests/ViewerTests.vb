@@ -215,7 +215,7 @@ Public Class ViewerTests
         CloseAll(viewer)
     End Sub
 
-    <Fact(Skip:="Mono: DataGridView2, on a hidden tab, keeps a current cell past its rows after the lines are refilled; showing its tab throws in OnCellLeave")>
+    <Fact>
     Public Sub LineErrorCountStartsAfreshOnTheNextLine()
         Dim viewer = Open()
         viewer.TabControl1.SelectedTab = viewer.TabPage5
@@ -230,7 +230,7 @@ Public Class ViewerTests
         CloseAll(viewer)
     End Sub
 
-    <Fact(Skip:="Mono: DataGridView2, on a hidden tab, keeps a current cell past its rows after the lines are refilled; showing its tab throws in OnCellLeave")>
+    <Fact>
     Public Sub DependantLookupNamesTheLinesPatient()
         Dim viewer = Open()
         viewer.TabControl1.SelectedTab = viewer.TabPage5
