@@ -264,6 +264,11 @@ Public Class frmAddModifier
         ' inserts, updates and deletes. An exception here is not caught.
         Me.Validate()
         TblModifierBindingSource.EndEdit()
+        ' Mono's grid adds a list row more than once for one entry on its new-row line; the extra
+        ' rows stay empty and are dropped here.
+        For Each drX As DataRow In DsTariffAdd.tblModifier.Select("tModifierCode IS NULL", "", DataViewRowState.Added)
+            drX.Delete()
+        Next
         Me.TblModifierTableAdapter.Update(Me.DsTariffAdd.tblModifier)
         xIsNewRow = False
         Me.Close()

@@ -293,4 +293,22 @@ Public Class AdminTests
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
         Assert.Empty(Ui.Messages)
     End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_AddingAModifierSavesOneRowWithItsDefaults()
+        Dim f = Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        TypeCell(g, g.NewRowIndex, 1, "8010")
+        MoveTo(g, 5)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Assert.True(f.IsDisposed)
+        ' Mono's grid adds the list row behind its new-row line more than once; only the typed one is saved.
+        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, dActiveDate, tLogActivity FROM tblModifier WHERE tModifierCode IS NULL OR tModifierCode <> '8008'")
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal({"8010", "8101", "10", "54", "Add"}, {rows.Rows(0)(0), rows.Rows(0)(1), rows.Rows(0)(2), rows.Rows(0)(3), rows.Rows(0)(5)})
+        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(4)))
+        Assert.Empty(Ui.Messages)
+    End Sub
 End Class
