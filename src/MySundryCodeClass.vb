@@ -116,6 +116,35 @@ Partial Public Class MySundryCodeClass
         GridAddNew = xSource.AddNew()
         xGrid.AllowUserToAddRows = xAllowAdd
     End Function
+    ''' <summary>
+    ''' Mono's DataGridView raises neither RowValidating nor RowValidated, and on entering its new-row
+    ''' line it adds a row through the binding source, which cancels a line still being added. Under
+    ''' Mono, a move to another row (RowLeave, then RowEnter of another row) therefore validates the
+    ''' row left and commits it, as .NET's grid does before it moves.
+    ''' </summary>
+    Public Shared Sub GridRowValidation(ByVal xSource As BindingSource, ByVal xGrid As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        Dim xLeft As Integer = -1
+        AddHandler xGrid.RowLeave, Sub(sender, e) xLeft = e.RowIndex
+        AddHandler xGrid.RowEnter, Sub(sender, e)
+                                       Dim xRow As Integer = xLeft
+                                       xLeft = -1
+                                       ' The handlers read the binding source's current row, which is still the row
+                                       ' left when the move goes on to the new-row line.
+                                       If xRow < 0 OrElse xRow = e.RowIndex OrElse xRow <> xSource.Position Then Exit Sub
+                                       Dim xArgs As New DataGridViewCellCancelEventArgs(e.ColumnIndex, xRow)
+                                       GridRaise(xGrid, "OnRowValidating", xArgs)
+                                       If xArgs.Cancel Then Exit Sub
+                                       xSource.EndEdit()
+                                       ' A line the grid itself added is now committed; Mono's grid would otherwise go
+                                       ' on taking it for its uncommitted new row and cancel it at the next AddNew.
+                                       GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(xGrid, False)
+                                       GridRaise(xGrid, "OnRowValidated", New DataGridViewCellEventArgs(e.ColumnIndex, xRow))
+                                   End Sub
+    End Sub
+    Private Shared Sub GridRaise(ByVal xGrid As DataGridView, ByVal xMethod As String, ByVal e As EventArgs)
+        GetType(DataGridView).GetMethod(xMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xGrid, New Object() {e})
+    End Sub
     Public Shared Function MNS(ByVal s As Object) As String
         If IsDBNull(s) Then
             Return String.Empty

@@ -8,6 +8,7 @@ Partial Public Class frmClaim
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        GridRowValidation(TblClaimDetailBindingSource, TblClaimDetailDataGridView)
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -54,17 +54,11 @@ Public Class ClaimEntryTests
         g.EditingControl.Text = text
     End Sub
 
-    ''' <summary>Leaves the line. Mono's DataGridView validates the cell left but never raises
-    ''' RowValidating or RowValidated, nor commits the line: that is done here as .NET's grid does it
-    ''' (and its rows, doubled by Mono on the commit, are refreshed).</summary>
-    Private Sub LeaveLine(f As galbeRio.frmClaim)
+    ''' <summary>Goes on to the next line (the grid's new-row line), as a user does after a line.</summary>
+    Private Sub NextLine(f As galbeRio.frmClaim, row As Integer)
         Dim g = f.TblClaimDetailDataGridView
         g.EndEdit()
-        Dim row = g.CurrentCellAddress.Y
-        Raise(g, GetType(DataGridView), "OnRowValidating", New DataGridViewCellCancelEventArgs(0, row))
-        f.TblClaimDetailBindingSource.EndEdit()
-        f.TblClaimDetailBindingSource.ResetBindings(False)
-        Raise(g, GetType(DataGridView), "OnRowValidated", New DataGridViewCellEventArgs(0, row))
+        g.CurrentCell = g.Rows(row + 1).Cells("dgvDepNo")
         Ui.Pump(50)
     End Sub
 
@@ -89,26 +83,30 @@ Public Class ClaimEntryTests
         Assert.Equal({"1", "1001", "7000001", "7000001", "Mr J Smith", "54"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text, f.Label1.Text, f.Label3.Text})
         Assert.Equal("Processing Claim No 1 of 2 claims. (0 actual processed)", f.tsl_BatchStatus.Text)
 
-        Header(f, "300")
+        Header(f, "700")
         Line(f, 0, "1", "8101", "", "300", "K02.1")
-        LeaveLine(f)
-        Assert.Equal({"300", "Y"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
+        NextLine(f, 0)
+        Assert.Equal({"300", "N"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
+        Line(f, 1, "0", "8201", "11", "400", "K04.7")
+        NextLine(f, 1)
+        Assert.Equal({"700", "Y"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
         Assert.Equal({"2", "1002", "Mrs M Jones"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.Label1.Text})
 
         Header(f, "400")
         Line(f, 0, "0", "8201", "11", "400", "K04.7")
-        LeaveLine(f)
+        NextLine(f, 0)
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
 
         Assert.Equal({"Batch Completed", "Clinical and Scheme limitation validation Completed"}, Ui.Messages)
         Dim lines = Db.Rows("SELECT h.tClaimNo, h.tMemberNo, h.tPracticeNo, h.tRefNo, h.nTotAmt, h.tInBalance, h.tStatus, h.FK_MemberID, d.nLineNo, d.tDepNo, d.tDepName, d.tTariffCode, d.tToothNo, d.tLineAmt, d.nLineAmt_Benefit, d.nLineAmt_Member, d.tICD FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id WHERE h.tBatchNo = @p0 ORDER BY h.tClaimNo, d.nLineNo", BatchNo).Rows
-        Assert.Equal(2, lines.Count)
-        Assert.Equal({"1", "1001", "7000001", "ACC-77", "300", "Y", "Added", "1", "1", "Anna, Smith", "8101", "300", "250", "50", "K02.1"},
+        Assert.Equal(3, lines.Count)
+        Assert.Equal({"1", "1001", "7000001", "ACC-77", "700", "Y", "Added", "1", "1", "Anna, Smith", "8101", "300", "250", "50", "K02.1"},
                      {lines(0)("tClaimNo"), lines(0)("tMemberNo"), lines(0)("tPracticeNo"), lines(0)("tRefNo"), CDec(lines(0)("nTotAmt")).ToString("0"), lines(0)("tInBalance"), lines(0)("tStatus"), lines(0)("nLineNo").ToString, lines(0)("tDepNo").ToString, lines(0)("tDepName"), lines(0)("tTariffCode"), CDec(lines(0)("tLineAmt")).ToString("0"), CDec(lines(0)("nLineAmt_Benefit")).ToString("0"), CDec(lines(0)("nLineAmt_Member")).ToString("0"), lines(0)("tICD")})
-        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400", "K04.7"}, {lines(1)("tClaimNo"), lines(1)("tMemberNo"), lines(1)("tDepName"), lines(1)("tTariffCode"), lines(1)("tToothNo"), CDec(lines(1)("tLineAmt")).ToString("0"), lines(1)("tICD")})
+        Assert.Equal({"1", "2", "John, Smith", "8201", "11", "400", "K04.7"}, {lines(1)("tClaimNo"), lines(1)("nLineNo").ToString, lines(1)("tDepName"), lines(1)("tTariffCode"), lines(1)("tToothNo"), CDec(lines(1)("tLineAmt")).ToString("0"), lines(1)("tICD")})
+        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400", "K04.7"}, {lines(2)("tClaimNo"), lines(2)("tMemberNo"), lines(2)("tDepName"), lines(2)("tTariffCode"), lines(2)("tToothNo"), CDec(lines(2)("tLineAmt")).ToString("0"), lines(2)("tICD")})
         Assert.Equal(Seed.MemberID, CLng(lines(0)("FK_MemberID")))
         Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
         Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2011_223-C.txt"))
@@ -226,3 +224,4 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 End Class
+
