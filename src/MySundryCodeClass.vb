@@ -140,6 +140,9 @@ Partial Public Class MySundryCodeClass
                                        ' on taking it for its uncommitted new row and cancel it at the next AddNew.
                                        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(xGrid, False)
                                        GridRaise(xGrid, "OnRowValidated", New DataGridViewCellEventArgs(e.ColumnIndex, xRow))
+                                       ' A message box shown by the handlers takes the mouse button's release, which
+                                       ' would leave the grid holding the mouse.
+                                       xGrid.Capture = False
                                    End Sub
     End Sub
     Private Shared Sub GridRaise(ByVal xGrid As DataGridView, ByVal xMethod As String, ByVal e As EventArgs)
