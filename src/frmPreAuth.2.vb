@@ -218,10 +218,14 @@ Partial Public Class frmPreAuth
                 TInBalanceTextBox.BackColor = Color.LightGreen
 
                 xY = MsgBox("The pre-Auth is in balance  Do you want to save it", MsgBoxStyle.OkCancel)
-                ' OK returns 1. The save runs from inside row validation, so the grid is cleared
-                ' and refilled while this event is still being handled.
+                ' OK returns 1. The save runs once the grid has finished moving off the line: Mono's
+                ' grid goes on into the row it was moving to and fails when the lines are cleared.
                 If xY = 1 Then
-                    SavePreAuth()
+                    BeginInvoke(New MethodInvoker(Sub()
+                                                      ' The line Mono's grid began on the new-row line is not part of the pre-auth.
+                                                      TblPADetailBindingSource.CancelEdit()
+                                                      SavePreAuth()
+                                                  End Sub))
                     ' The save clears the lines and starts the next pre-auth, so the checks below,
                     ' made for the line just saved, would read the new empty header.
                     Exit Sub

@@ -59,5 +59,6 @@ Partial Public Class frmPreAuth
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        GridRowValidation(TblPADetailBindingSource, TblClaimDetailDataGridView)
     End Sub
 End Class
