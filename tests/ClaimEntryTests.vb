@@ -45,13 +45,8 @@ Public Class ClaimEntryTests
         Ui.Pump(50)
     End Sub
 
-    ''' <summary>Goes to a cell and types into it; the cell left is validated as it is left.</summary>
     Private Sub Type(f As galbeRio.frmClaim, row As Integer, col As String, text As String)
-        Dim g = f.TblClaimDetailDataGridView
-        g.CurrentCell = g.Rows(row).Cells(col)
-        Ui.Pump(20)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
+        Ui.TypeIntoCell(f.TblClaimDetailDataGridView, row, col, text)
     End Sub
 
     ''' <summary>Goes on to the next line (the grid's new-row line), as a user does after a line.</summary>

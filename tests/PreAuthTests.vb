@@ -46,26 +46,15 @@ Public Class PreAuthTests
         Ui.Pump(50)
     End Sub
 
-    ''' <summary>Goes to a cell and types into it; the previous cell is validated on leaving it.</summary>
     Private Sub Type(f As galbeRio.frmPreAuth, row As Integer, col As String, text As String)
-        Dim g = f.TblClaimDetailDataGridView
-        g.CurrentCell = g.Rows(row).Cells(col)
-        Ui.Pump(20)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
+        Ui.TypeIntoCell(f.TblClaimDetailDataGridView, row, col, text)
     End Sub
 
-    ''' <summary>Leaves the line. Mono's DataGridView validates the cell being left but never raises
-    ''' RowValidating or RowValidated, nor commits the line: that is done here as the .NET grid does it
-    ''' (and its rows, doubled by Mono on the commit, are refreshed).</summary>
-    Private Sub LeaveLine(f As galbeRio.frmPreAuth)
+    ''' <summary>Goes on to the next line (the grid's new-row line), as a user does after a line.</summary>
+    Private Sub NextLine(f As galbeRio.frmPreAuth, row As Integer)
         Dim g = f.TblClaimDetailDataGridView
         g.EndEdit()
-        Dim row = g.CurrentCellAddress.Y
-        Raise(g, GetType(DataGridView), "OnRowValidating", New DataGridViewCellCancelEventArgs(0, row))
-        f.TblPADetailBindingSource.EndEdit()
-        f.TblPADetailBindingSource.ResetBindings(False)
-        Raise(g, GetType(DataGridView), "OnRowValidated", New DataGridViewCellEventArgs(0, row))
+        g.CurrentCell = g.Rows(row + 1).Cells("dgvDepNo")
         Ui.Pump(100)
     End Sub
 
@@ -89,22 +78,26 @@ Public Class PreAuthTests
         Assert.Equal({"1", "1001", "7000001", "7000001", "Mr J Smith"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text, f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text, f.Label1.Text})
         Assert.Equal("Processing Claim No 1 of 2 claims. (0 actual processed)", f.tsl_BatchStatus.Text)
 
-        Header(f, "250")
-        Line(f, 0, "0", "8101", "", "250")
+        Header(f, "650")
+        Line(f, 0, "1", "8101", "", "250")
+        NextLine(f, 0)
+        Assert.Equal({"250", "N"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
+        Line(f, 1, "0", "8201", "11", "400")
         Ui.Answer("OK")
-        LeaveLine(f)
+        NextLine(f, 1)
         Assert.Equal({"2", "1002"}, {f.ClaimNoTextBox.Text, f.TMemberNoTextBox.Text})
 
         Header(f, "400")
         Line(f, 0, "0", "8201", "11", "400")
         Ui.Answer("OK")
-        LeaveLine(f)
+        NextLine(f, 0)
 
         Assert.Equal({"The pre-Auth is in balance  Do you want to save it", "The pre-Auth is in balance  Do you want to save it", "Batch Completed"}, Ui.Messages)
-        Dim pas = Db.Rows("SELECT h.PA_Number, h.tClaimNo, h.tMemberNo, h.tPracticeNo, h.tRefNo, h.nTotAmt, h.tStatus, h.FK_MemberID, d.PA_Number AS LinePA, d.tDepName, d.tTariffCode, d.tToothNo, d.tLineAmt, d.nLineNo FROM tblPAHeader h INNER JOIN tblPADetail d ON d.PA_Number = h.PA_Number ORDER BY h.tClaimNo").Rows
-        Assert.Equal(2, pas.Count)
-        Assert.Equal({"1", "1001", "7000001", "ACC1", "Added", "John, Smith", "8101", "250"}, {pas(0)("tClaimNo"), pas(0)("tMemberNo"), pas(0)("tPracticeNo"), pas(0)("tRefNo"), pas(0)("tStatus"), pas(0)("tDepName"), pas(0)("tTariffCode"), CDec(pas(0)("tLineAmt")).ToString("0")})
-        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400"}, {pas(1)("tClaimNo"), pas(1)("tMemberNo"), pas(1)("tDepName"), pas(1)("tTariffCode"), pas(1)("tToothNo"), CDec(pas(1)("tLineAmt")).ToString("0")})
+        Dim pas = Db.Rows("SELECT h.PA_Number, h.tClaimNo, h.tMemberNo, h.tPracticeNo, h.tRefNo, h.nTotAmt, h.tStatus, h.FK_MemberID, d.PA_Number AS LinePA, d.tDepName, d.tTariffCode, d.tToothNo, d.tLineAmt, d.nLineNo FROM tblPAHeader h INNER JOIN tblPADetail d ON d.PA_Number = h.PA_Number ORDER BY h.tClaimNo, d.nLineNo").Rows
+        Assert.Equal(3, pas.Count)
+        Assert.Equal({"1", "1001", "7000001", "ACC1", "Added", "1", "Anna, Smith", "8101", "250"}, {pas(0)("tClaimNo"), pas(0)("tMemberNo"), pas(0)("tPracticeNo"), pas(0)("tRefNo"), pas(0)("tStatus"), CStr(pas(0)("nLineNo")), pas(0)("tDepName"), pas(0)("tTariffCode"), CDec(pas(0)("tLineAmt")).ToString("0")})
+        Assert.Equal({"1", "2", "John, Smith", "8201", "11", "400"}, {pas(1)("tClaimNo"), CStr(pas(1)("nLineNo")), pas(1)("tDepName"), pas(1)("tTariffCode"), pas(1)("tToothNo"), CDec(pas(1)("tLineAmt")).ToString("0")})
+        Assert.Equal({"2", "1002", "Mary, Jones", "8201", "11", "400"}, {pas(2)("tClaimNo"), pas(2)("tMemberNo"), pas(2)("tDepName"), pas(2)("tTariffCode"), pas(2)("tToothNo"), CDec(pas(2)("tLineAmt")).ToString("0")})
         Assert.Equal(Seed.MemberID, CLng(pas(0)("FK_MemberID")))
         Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
         Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2026_1-A.txt"))
@@ -194,15 +187,18 @@ Public Class PreAuthTests
         Header(f, "500")
         Line(f, 0, "0", "8101", "", "250")
         Type(f, 0, "dgvAddLines", "1")
-        LeaveLine(f)
+        NextLine(f, 0)
         Return f
     End Function
 
     <Fact>
     Public Sub AddLinesCopiesTheLineIntoThePreAuth()
         Dim f = LineWithCopy()
+        ' The copy is made as the line is left, and the user goes on to the empty line after it;
+        ' on leaving that, the lines balance.
+        Assert.Equal({"8101", "250"}, {CStr(f.TblClaimDetailDataGridView.Rows(1).Cells("dgvTariffCode").Value), CDec(f.TblClaimDetailDataGridView.Rows(1).Cells("dgvLineAmt").Value).ToString("0")})
         Ui.Answer("OK")
-        LeaveLine(f)
+        NextLine(f, 2)
         Assert.Contains("The pre-Auth is in balance  Do you want to save it", Ui.Messages)
         Dim lines = Db.Rows("SELECT d.nLineNo, d.tTariffCode, d.tLineAmt, d.tOperator, d.PA_Number, h.tClaimNo FROM tblPADetail d INNER JOIN tblPAHeader h ON h.PA_Number = d.PA_Number ORDER BY d.nLineNo").Rows
         Assert.Equal(2, lines.Count)

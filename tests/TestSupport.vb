@@ -133,6 +133,14 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Goes to a grid cell and types into it; the cell left is validated as it is left.</summary>
+    Public Sub TypeIntoCell(grid As DataGridView, row As Integer, column As String, text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Pump(20)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
     ''' <summary>Lets the message loop run for a while (events, validation, timers).</summary>
     Public Sub Pump(Optional ms As Integer = 100)
         Dim until = DateTime.Now.AddMilliseconds(ms)
