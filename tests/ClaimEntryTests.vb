@@ -109,6 +109,27 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
+    ''' <summary>Issue 7 item 3: a first line left without an amount is dropped on Save with the code's
+    ''' message, and the line after it is saved as line 1.</summary>
+    <Fact>
+    Public Sub SaveDropsAFirstLineWithoutAmount()
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Type(f, 0, "dgvDepNo", "1")
+        Type(f, 0, "dgvServiceDate", "15/06/2011")
+        Type(f, 0, "dgvTariffCode", "8101")
+        NextLine(f, 0)
+        Line(f, 1, "0", "8201", "11", "400", "K04.7")
+        NextLine(f, 1)
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Assert.Contains("The Claim has errors", Ui.Messages)
+        Dim lines = Db.Rows("SELECT d.nLineNo, d.tTariffCode FROM tblClaimDetail d INNER JOIN tblClaimHeader h ON h.id = d.FK_HeaderID WHERE h.tClaimNo = '1'").Rows
+        Assert.Equal(1, lines.Count)
+        Assert.Equal({"1", "8201"}, {lines(0)("nLineNo").ToString, lines(0)("tTariffCode")})
+        f.Close()
+    End Sub
+
     ''' <summary>The header checks: an empty account number and an unknown member show the code's
     ''' own messages; an unknown tariff marks its cell.</summary>
     <Fact>
