@@ -25,12 +25,6 @@ Public Class AdminTests
         Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
-    Private Function Open(Of T As Form)(item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Ui.Pump(200)
-        Return Application.OpenForms.OfType(Of T).Last()
-    End Function
-
     ''' <summary>Types into a grid cell as a user would: the cell becomes current and is edited.</summary>
     Private Shared Sub TypeCell(g As DataGridView, row As Integer, col As Integer, text As String)
         g.Focus()
@@ -87,7 +81,7 @@ Public Class AdminTests
         Dim batchNo = thisYear & "/1-C"
         Batch(batchNo, "Open")
         Dim header = Claim(1, batchNo, "1", 300)
-        Dim f = Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
         SelectNode(f, "1 - (" & header & ")")
@@ -114,7 +108,7 @@ Public Class AdminTests
         Dim batchNo = thisYear & "/1-C"
         Batch(batchNo, "Open")
         Dim header = Claim(1, batchNo, "1", 300)
-        Dim f = Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
         SelectNode(f, "1 - (" & header & ")")
@@ -136,7 +130,7 @@ Public Class AdminTests
         Dim detail = CLng(Db.Scalar("SELECT id FROM tblClaimDetail WHERE FK_HeaderID = @p0", header))
         Db.Exec("UPDATE tblClaimDetail SET nLineAmt_Benefit = 0, nLineAmt_Member = 300 WHERE id = @p0", detail)
         Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, '510', 0, 'Invalid tooth number', 'Invalid tooth number', 'CR')", header, detail)
-        Dim f = Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
         SelectNode(f, "1 - (" & header & ")")
@@ -165,7 +159,7 @@ Public Class AdminTests
         Dim first = Claim(1, openNo, "1", 250)
         Dim second = Claim(1, openNo, "2", 250, 100)
         Dim posted = Claim(2, postedNo, "1", 250)
-        Dim f = Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
 
@@ -207,7 +201,7 @@ Public Class AdminTests
     Public Sub EditClaims_OpensWhenThisYearHasNoBatchesAndShowsAnotherYear()
         Dim id = Batch("2011/223-C", "Closed")
         Dim header = Claim(id, "2011/223-C", "1", 250)
-        Dim f = Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         Assert.False(f.IsDisposed)
         Assert.Equal(0, f.Tree1.Nodes(0).Nodes.Count)
         f.tbYear.Focus()
@@ -278,7 +272,7 @@ Public Class AdminTests
     <Fact>
     Public Sub ManageModifiers_ListsTheTariffsModifiersAndSavesAnEdit()
         Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, fValueInd, fPercentageInd, nPercentage, tSchemeCode, tPracType) VALUES ('8009', '8201', '2000-01-01', '2099-12-31', 'Add', 'Y', 20, '10', '54')")
-        Dim f = Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Assert.Equal({"8101", "10", "54"}, {CStr(f.ComboBox1.SelectedValue), CStr(f.ComboBox2.SelectedValue), CStr(f.ComboBox3.SelectedValue)})
         Dim g = f.DataGridView1
         Assert.Equal({"8008"}, g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
@@ -296,7 +290,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub ManageModifiers_AddingAModifierSavesOneRowWithItsDefaults()
-        Dim f = Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
         TypeCell(g, g.NewRowIndex, 1, "8010")
         MoveTo(g, 5)

@@ -25,13 +25,6 @@ Public Class BatchTests
         Next
     End Sub
 
-    ''' <summary>Opens a screen through its Form1 menu item, as a user does.</summary>
-    Private Function Open(Of T As Form)(item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Ui.Pump(200)
-        Return Application.OpenForms.OfType(Of T).Last()
-    End Function
-
     ''' <summary>Types a value into a grid cell and ends the edit.</summary>
     Private Shared Sub Type(grid As DataGridView, row As Integer, column As String, value As Object)
         grid.CurrentCell = grid.Rows(row).Cells(column)
@@ -62,7 +55,7 @@ Public Class BatchTests
 
     <Fact>
     Public Sub AddNewBatch_ReservesNumber_SavesHeaderAndTwoRegisterRows()
-        Dim f = Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         StartClaimBatch(f, "2")
         Dim batchNo = Date.Now.Year & "/1-C"
         Assert.Equal(batchNo, f.TextBox1.Text)
@@ -91,14 +84,14 @@ Public Class BatchTests
         For Each b In {"C|41", "A|7", "O|3"}
             Db.Exec("INSERT INTO tblBatchSummary (tBatchNo, tBatchUse, nBatchYear, nBatchNo, tStatus) VALUES ('old', @p0, 2020, @p1, 'Closed')", b.Split("|"c)(0), CInt(b.Split("|"c)(1)))
         Next
-        Dim claim = Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        Dim claim = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         claim.RadioButton1.Checked = True
         Ui.Pump(50)
-        Dim ortho = Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        Dim ortho = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         ortho.RadioButton2.Checked = True
         ortho.ComboBox2.SelectedItem = "Ortho"
         Ui.Pump(50)
-        Dim preAuth = Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        Dim preAuth = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         preAuth.RadioButton2.Checked = True
         preAuth.ComboBox2.SelectedItem = "Pre Auth"
         Ui.Pump(50)
@@ -120,7 +113,7 @@ Public Class BatchTests
     ''' no practice, an inactive practice (message only); a row with an error is not saved.</summary>
     <Fact>
     Public Sub AddNewBatch_Checks_ShowTheirMessagesAndRowErrors()
-        Dim f = Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         StartClaimBatch(f, "60")
         Assert.Equal("Value must be between 1 and 50", f.Err_frmBatchAdd.GetError(f.TextBox3))
         Assert.Equal({"The form contains input errors.  The record can not be saved"}, Ui.Messages)
@@ -168,7 +161,7 @@ Public Class BatchTests
         Dim id = Batch(5, "Man", "Open")
         Batch(6, "EDI", "Open")
         Batch(7, "Man", "Posted")
-        Dim f = Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
         Assert.Equal(1, f.DataGridView1.RowCount)
         Assert.Equal({"5", "1", "2", "clerk", "Open", "Man"}, {f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text, f.TextBox10.Text, f.TextBox12.Text, f.TextBox13.Text})
         f.ts_Add.PerformClick()
@@ -193,7 +186,7 @@ Public Class BatchTests
     <Fact>
     Public Sub ViewOpenBatches_EditChecks_BlockSave()
         Dim id = Batch(5, "Man", "Open")
-        Dim f = Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
+        Dim f = Ui.Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
         f.ts_Edit.PerformClick()
         Ui.Pump(100)
         FillRow(f.DataGridView2, 0, "1001", "0", "7000001")

@@ -29,7 +29,7 @@ Public Class ClaimEntryTests
         Dim f = Application.OpenForms.OfType(Of galbeRio.frmClaim).Single()
         f.cb_BatchNo.Focus()
         f.cb_BatchNo.SelectedIndex = 0
-        Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
+        Ui.Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
         Ui.Pump(100)
         Return f
     End Function
@@ -55,10 +55,6 @@ Public Class ClaimEntryTests
         g.EndEdit()
         g.CurrentCell = g.Rows(row + 1).Cells("dgvDepNo")
         Ui.Pump(50)
-    End Sub
-
-    Private Shared Sub Raise(control As Control, type As System.Type, method As String, e As EventArgs)
-        type.GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     ''' <summary>One line: dependant, service date, tariff, tooth, units, amount, ICD codes.</summary>

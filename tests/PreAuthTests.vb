@@ -31,7 +31,7 @@ Public Class PreAuthTests
         Dim f = Application.OpenForms.OfType(Of galbeRio.frmPreAuth).Last()
         f.cb_BatchNo.Focus()
         f.cb_BatchNo.SelectedIndex = 0
-        Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
+        Ui.Raise(f.cb_BatchNo, GetType(ComboBox), "OnSelectionChangeCommitted", EventArgs.Empty)
         Ui.Pump(100)
         Return f
     End Function
@@ -56,10 +56,6 @@ Public Class PreAuthTests
         g.EndEdit()
         g.CurrentCell = g.Rows(row + 1).Cells("dgvDepNo")
         Ui.Pump(100)
-    End Sub
-
-    Private Shared Sub Raise(control As Control, type As System.Type, method As String, e As EventArgs)
-        type.GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     ''' <summary>One line: dependant, service date, tariff, tooth, units, amount.</summary>
@@ -126,12 +122,12 @@ Public Class PreAuthTests
         Ui.OnDialog("diaFindHCP", Sub(d)
                                       Dim finder = CType(d, galbeRio.diaFindHCP)
                                       finder.tbGrpPracNo.Text = "7000002"
-                                      Raise(finder.tbGrpPracNo, GetType(Control), "OnValidating", New ComponentModel.CancelEventArgs)
+                                      Ui.Raise(finder.tbGrpPracNo, GetType(Control), "OnValidating", New ComponentModel.CancelEventArgs)
                                       finder.DataGridView1.CurrentCell = finder.DataGridView1.Rows(0).Cells("NGrpPracNoDataGridViewTextBoxColumn")
                                       finder.DataGridView1.Rows(0).Selected = True
                                       finder.OK_Button.PerformClick()
                                   End Sub)
-        Raise(f.PictureBox2, GetType(Control), "OnClick", EventArgs.Empty)
+        Ui.Raise(f.PictureBox2, GetType(Control), "OnClick", EventArgs.Empty)
         Ui.Pump(100)
         Assert.Equal({"7000002", "7000003"}, {f.TPracticeNoTextBox.Text, f.tTreatPracNo.Text})
         f.Dispose()
@@ -149,7 +145,7 @@ Public Class PreAuthTests
         Dim tariff = g.Rows(0).Cells("dgvTariffCode")
         Assert.Equal("The tariff code does not exist", tariff.ErrorText)
         g.CurrentCell = tariff
-        Raise(g, GetType(Control), "OnKeyDown", New KeyEventArgs(Keys.Escape))
+        Ui.Raise(g, GetType(Control), "OnKeyDown", New KeyEventArgs(Keys.Escape))
         Assert.Equal("", tariff.ErrorText)
         Assert.True(IsDBNull(tariff.Value) OrElse tariff.Value Is Nothing)
         Assert.Equal("dgvDepNo", g.CurrentCell.OwningColumn.Name)

@@ -141,6 +141,18 @@ Public Module Ui
         grid.EditingControl.Text = text
     End Sub
 
+    ''' <summary>Opens a screen through its Form1 menu item, as a user does.</summary>
+    Public Function Open(Of T As Form)(item As ToolStripMenuItem) As T
+        item.PerformClick()
+        Pump(200)
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
+
+    ''' <summary>Raises a control's event through its protected On… method, as Windows Forms does.</summary>
+    Public Sub Raise(control As Control, type As System.Type, method As String, e As EventArgs)
+        type.GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ''' <summary>Lets the message loop run for a while (events, validation, timers).</summary>
     Public Sub Pump(Optional ms As Integer = 100)
         Dim until = DateTime.Now.AddMilliseconds(ms)
