@@ -498,6 +498,12 @@ Public Class frmBatchAdd
 
             Me.TblBatchSummaryTableAdapter2.Fill(Me.dsbatch1.tblBatchSummary)
             Me.TextBox3.Text = String.Empty
+            ' The refill blanks the bound Start No and Batch Type. Mono's combo box keeps its old
+            ' item selected under the blank text, and then neither choosing that item nor setting
+            ' it shows it, so the selection is cleared before "Man" is set again.
+            Me.TextBox2.Text = "1"
+            Me.ComboBox1.SelectedIndex = -1
+            Me.ComboBox1.SelectedItem = "Man"
         Catch ex As Exception
             ' On failure xPublicID keeps its previous value.
             MsgBox("Could not save the batch - Might cause duplications")

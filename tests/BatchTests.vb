@@ -156,6 +156,48 @@ Public Class BatchTests
         Return id
     End Function
 
+    ''' <summary>Picks an item from a combo box's drop-down list with the mouse: the click that Mono's list takes.</summary>
+    Private Shared Sub Pick(box As ComboBox, item As String)
+        box.DroppedDown = True
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box), Control)
+        Ui.Raise(list, list.GetType(), "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, box.ItemHeight * box.Items.IndexOf(item) + box.ItemHeight \ 2, 0))
+        Ui.Pump(50)
+    End Sub
+
+    ''' <summary>Batches added after an earlier one, whose type the form shows first (issue 11): the refill on
+    ''' reserving the number blanks the bound Batch Type, while Mono's combo box keeps "Man" selected under it.
+    ''' A pre-auth batch takes "Man" picked from the list after its Authority Type; a claim batch keeps the "Man"
+    ''' the code sets; View Open Batches lists both.</summary>
+    <Fact>
+    Public Sub AddNewBatch_BatchTypeSetOrPicked_IsSavedAndListed()
+        Batch(5, "Man", "Posted")
+        Dim preAuth = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        preAuth.RadioButton2.Checked = True
+        Ui.Pump(50)
+        Pick(preAuth.ComboBox2, "Pre Auth")
+        Pick(preAuth.ComboBox1, "Man")
+        preAuth.TextBox3.Focus()
+        preAuth.TextBox3.Text = "2"
+        preAuth.DataGridView1.Focus()
+        Ui.Pump(100)
+        FillRow(preAuth.DataGridView1, 0, "1001", "0", "7000001")
+        FillRow(preAuth.DataGridView1, 1, "1002", "0", "7000001")
+        preAuth.ts_Save.PerformClick()
+        Ui.Pump(100)
+        Batch(6, "Man", "Posted")
+        Dim claim = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
+        StartClaimBatch(claim, "2")
+        FillRow(claim.DataGridView1, 0, "1001", "0", "7000001")
+        FillRow(claim.DataGridView1, 1, "1002", "0", "7000001")
+        claim.ts_Save.PerformClick()
+        Ui.Pump(100)
+
+        Assert.Equal({"A 1 Man", "C 1 Man"}, Db.Rows("SELECT tBatchUse, tStartClaim, tBatchType FROM tblBatchSummary WHERE tStatus = 'Open' ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        Dim f = Ui.Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
+        Assert.Equal(2, f.DataGridView1.RowCount)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub ViewOpenBatches_ListsOpenManualBatches_EditSavesRegisterRows_AddOpensAddNewBatch()
         Dim id = Batch(5, "Man", "Open")
