@@ -90,7 +90,10 @@ Partial Public Class frmClaimViewer
 
     Private Sub tblClaimDetail_TableClearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
         ' Mono keeps a grid's current cell once its rows are gone; emptied, DataGridView2 (on a tab
-        ' not yet shown) then throws on the next move and stops taking the lines. It lets go first.
+        ' not yet shown) then throws on the next move and stops taking the lines. It lets go first,
+        ' after dropping its edit: an edit Mono cannot commit (the Override Flag check box, entered
+        ' by Tab from the ICD code) would keep the cell.
+        DataGridView2.CancelEdit()
         DataGridView2.CurrentCell = Nothing
     End Sub
 

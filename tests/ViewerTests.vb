@@ -78,6 +78,16 @@ Public Class ViewerTests
         Ui.Pump(100)
     End Sub
 
+    ''' <summary>A mouse click on a cell, as the grid gets it from the window system (WM_LBUTTONDOWN/UP).</summary>
+    Private Shared Sub Click(grid As DataGridView, row As Integer, column As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(column, row, False)
+        Dim at = New IntPtr((cell.Top + cell.Height \ 2) << 16 Or (cell.Left + cell.Width \ 2))
+        Dim wndProc = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        wndProc.Invoke(grid, {Message.Create(grid.Handle, &H201, New IntPtr(1), at)})
+        wndProc.Invoke(grid, {Message.Create(grid.Handle, &H202, IntPtr.Zero, at)})
+        Ui.Pump(100)
+    End Sub
+
     Private Shared Sub CloseAll(viewer As Form)
         viewer.Close()
         For Each f In Application.OpenForms.OfType(Of galbeRio.Form1).ToList()
@@ -244,6 +254,25 @@ Public Class ViewerTests
         SelectClaim(viewer, 1)
         Dim saved = Db.Rows("SELECT tDepNo, tDepName FROM tblClaimDetail WHERE id = @p0", Line1).Rows(0)
         Assert.Equal({"1", "Anna, Smith"}, {saved(0).ToString, saved(1).ToString})
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub ClaimsBrowseBackAndForthAfterASavedLineEdit()
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        Ui.TypeIntoCell(grid, 0, "TICDDataGridViewTextBoxColumn", "K04.7")
+        ' Tab moves on to the Override Flag check box, an edit Mono's grid cannot commit.
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Tab})
+        Ui.Answer("OK", "Yes")
+        Click(viewer.dgBatchHeader, 1, 2)
+        Assert.Equal("K04.7", Db.Scalar("SELECT tICD FROM tblClaimDetail WHERE id = @p0", Line1))
+        Assert.Equal(1, viewer.TblClaimDetailDataGridView.Rows.Count)
+        Click(viewer.dgBatchHeader, 0, 2)
+        Assert.Equal(2, viewer.TblClaimDetailDataGridView.Rows.Count)
+        Assert.Equal("K04.7", viewer.TblClaimDetailDataGridView.Rows(0).Cells("tICD").Value)
         CloseAll(viewer)
     End Sub
 End Class
