@@ -60,6 +60,12 @@ Partial Public Class frmClaimViewer
         Else
             Me.Validate()
             TblClaimHeaderBindingSource.EndEdit()
+            ' Mono's bound boxes and grid cells write back every value they showed, edited or not, an
+            ' empty one as "" (.NET only an edited one); a row still holding its original values has
+            ' no change.
+            For Each r As DataRow In DsClaims.tblClaimHeader.Select("", "", DataViewRowState.ModifiedCurrent).Concat(DsClaims.tblClaimDetail.Select("", "", DataViewRowState.ModifiedCurrent))
+                If r.Table.Columns.Cast(Of DataColumn).All(Function(c) r(c).Equals(r(c, DataRowVersion.Original)) Or (r(c).ToString = "" And r(c, DataRowVersion.Original).ToString = "")) Then r.RejectChanges()
+            Next
 
             If DsClaims.HasChanges() Then
                 If MessageBox.Show("Changes has been made - Select Cancel if you do not want to save the changes", "ITooth Messages", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.Cancel Then

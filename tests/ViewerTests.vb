@@ -275,4 +275,22 @@ Public Class ViewerTests
         Assert.Equal("K04.7", viewer.TblClaimDetailDataGridView.Rows(0).Cells("tICD").Value)
         CloseAll(viewer)
     End Sub
+
+    <Fact>
+    Public Sub LeavingAnUneditedClaimAsksNothing()
+        ' Edit Header Info puts the focus in the member number; line cells are clicked, one empty, nothing typed.
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        Click(grid, 0, grid.Columns("TAuthCodeDataGridViewTextBoxColumn").Index)
+        Click(grid, 1, grid.Columns("TICDDataGridViewTextBoxColumn").Index)
+        Click(viewer.dgBatchHeader, 1, 2)
+        Assert.Empty(Ui.Messages)
+        Assert.Equal("Added", Db.Scalar("SELECT tStatus FROM tblClaimHeader WHERE id = @p0", Claim1))
+        Assert.Equal(1, viewer.TblClaimDetailDataGridView.Rows.Count)
+        CloseAll(viewer)
+    End Sub
 End Class
