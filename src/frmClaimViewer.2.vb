@@ -14,7 +14,39 @@ Partial Public Class frmClaimViewer
 
     Public Sub New()
         InitializeComponent()
+        ' The Y/N flags of the lines: Mono's check box cell knows no TrueValue/FalseValue (YNCheckBoxCell).
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each col As DataGridViewCheckBoxColumn In {dgv2MOD, blnFlagMed}
+                col.CellTemplate = New YNCheckBoxCell With {.TrueValue = col.TrueValue, .FalseValue = col.FalseValue}
+            Next
+        End If
     End Sub
+
+    ''' <summary>
+    ''' Mono's check box cell knows only Booleans: it hands back a stored "Y", "N" or DBNull as its
+    ''' formatted value, draws and starts an edit of "Y" unticked and writes True/False back, where
+    ''' .NET maps TrueValue and FalseValue both ways. This cell maps them as .NET does.
+    ''' </summary>
+    Private Class YNCheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+        Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As System.ComponentModel.TypeConverter, formattedValueTypeConverter As System.ComponentModel.TypeConverter, context As DataGridViewDataErrorContexts) As Object
+            Return Object.Equals(value, TrueValue)
+        End Function
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As System.ComponentModel.TypeConverter, valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            ' A box left as it was keeps its value (also DBNull): .NET commits no unchanged box.
+            If formattedValue.Equals(Me.FormattedValue) Then Return Value
+            Return If(CBool(formattedValue), TrueValue, FalseValue)
+        End Function
+        ' Mono draws and toggles the box from its editing value only while that is marked changed.
+        Public Overrides Sub PrepareEditingCellForEdit(selectAll As Boolean)
+            EditingCellFormattedValue = FormattedValue
+            EditingCellValueChanged = True
+        End Sub
+        Protected Overrides Sub Paint(graphics As Graphics, clipBounds As Rectangle, cellBounds As Rectangle, rowIndex As Integer, elementState As DataGridViewElementStates, value As Object, formattedValue As Object, errorText As String, cellStyle As DataGridViewCellStyle, advancedBorderStyle As DataGridViewAdvancedBorderStyle, paintParts As DataGridViewPaintParts)
+            If Not IsInEditMode Then PrepareEditingCellForEdit(False)
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+        End Sub
+    End Class
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

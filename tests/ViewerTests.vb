@@ -88,6 +88,14 @@ Public Class ViewerTests
         Ui.Pump(100)
     End Sub
 
+    ''' <summary>The Tab key as the focused control passes it on (its ProcessDialogKey, up to the grid or the form).</summary>
+    Private Shared Sub PressTab(target As Control, Optional times As Integer = 1)
+        For i = 1 To times
+            GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Keys.Tab})
+            Ui.Pump(30)
+        Next
+    End Sub
+
     Private Shared Sub CloseAll(viewer As Form)
         viewer.Close()
         For Each f In Application.OpenForms.OfType(Of galbeRio.Form1).ToList()
@@ -273,6 +281,36 @@ Public Class ViewerTests
         Click(viewer.dgBatchHeader, 0, 2)
         Assert.Equal(2, viewer.TblClaimDetailDataGridView.Rows.Count)
         Assert.Equal("K04.7", viewer.TblClaimDetailDataGridView.Rows(0).Cells("tICD").Value)
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub TabGoesThroughTheCheckBoxesAndTheAmountOfALine()
+        ' Mono's check box cell gave "N"/DBNull for Y/N flags; the line's checks threw and its cells could not be left.
+        Db.Exec("UPDATE tblClaimDetail SET tFlagModifier = NULL, tFlagMed = 'Y' WHERE id = @p0", Line2)
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        Click(grid, 0, grid.Columns("dgv2Tariff").Index)
+        PressTab(grid, 4)
+        Assert.Equal("dgv2Amount", grid.CurrentCell.OwningColumn.Name)
+        grid.EditingControl.Text = "300"
+        PressTab(grid, 3)
+        Assert.Equal(50D, grid.Rows(0).Cells("dgv2MemberAmount").Value)
+        Click(grid, 0, grid.Columns("blnFlagMed").Index)
+        PressTab(grid)
+        Assert.False(grid.Rows(0).Cells("dgv2TariffAmount").ReadOnly)
+        ' Line 2: Tab goes through its empty Modifier flag; its ticked Override Flag is unticked.
+        Click(grid, 1, grid.Columns("dgv2Tariff").Index)
+        PressTab(grid, 7)
+        Assert.Equal("blnFlagMed", grid.CurrentCell.OwningColumn.Name)
+        Click(grid, 1, grid.Columns("blnFlagMed").Index)
+        PressTab(grid)
+        Ui.Answer("OK", "No")
+        Click(viewer.dgBatchHeader, 1, 2)
+        Dim saved = Db.Rows("SELECT tLineAmt, nLineAmt_Member, tFlagMed, tFlagModifier FROM tblClaimDetail WHERE id IN (@p0, @p1) ORDER BY id", Line1, Line2)
+        Assert.Equal({"300.00", "50.00", "Y", "N", "400.00", "0.00", "N", ""}, saved.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray).Select(Function(v) v.ToString))
         CloseAll(viewer)
     End Sub
 
