@@ -211,6 +211,37 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
+    Public Sub TheSchemeListShowsTheClaimsSchemeAndKeepsItWhenTabbedThrough()
+        ' Mono's lists matched the scheme id as text or Integer against the ids (Long) by Equals and selected nothing.
+        ' The list is tabbed into, moved up a scheme and back down with the keys, and left.
+        Seed.Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList) VALUES ('05', 'BasicCare', 'STD', '05 - BasicCare')")
+        Dim viewer = Open()
+        Assert.Equal("10 - DentalCare", viewer.cb_Scheme.Text)
+        viewer.TabControl1.SelectedTab = viewer.TabPage4
+        Ui.Pump(50)
+        Assert.Equal("10 - DentalCare", viewer.ComboBox1.Text)
+        ' Leaving the group practice blanks the treating number of a group of two; it is typed again.
+        Dim typed As New Dictionary(Of Control, String) From {{viewer.tbTreatingNo, "7000001"}, {viewer.TextBox9, "N"}}
+        For Each box As Control In {viewer.TextBox4, viewer.ComboBox1, viewer.TextBox6, viewer.tbPracticeNo, viewer.tbTreatingNo, viewer.TextBox9}
+            Assert.Same(box, viewer.ActiveControl)
+            If typed.ContainsKey(box) Then box.Text = typed(box)
+            If box Is viewer.ComboBox1 Then
+                For Each key In {Keys.Up, Keys.Down}
+                    GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
+                Next
+            End If
+            PressTab(box)
+        Next
+        Assert.Equal("10 - DentalCare", viewer.ComboBox1.Text)
+        Assert.Equal("", viewer.ErrMain.GetError(viewer.ComboBox1))
+        Ui.Answer("OK", "No")
+        Click(viewer.dgBatchHeader, 1, 2)
+        Assert.Equal("Changes has been made - Select Cancel if you do not want to save the changes", Ui.Messages(0))
+        Assert.Equal({"N", Seed.SchemeID.ToString}, Db.Rows("SELECT tPayInd, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0).ItemArray.Select(Function(v) v.ToString))
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
     Public Sub PracticeFinderSetsGroupAndTreatingPractice()
         Dim viewer = Open()
         viewer.TabControl1.SelectedTab = viewer.TabPage4
