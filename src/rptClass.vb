@@ -63,7 +63,7 @@ Namespace Global.ITooth_Reports
                     TextOf(xClaim.Item("tTreatingPracNo")), TextOf(xClaim.Item("tRefNo")), Amount(xClaim.Item("nTotAmt")).ToString("0.00")))
                 xOut.AppendLine(String.Format("  {0,-4} {1,-24} {2,-11} {3,-8} {4,-8} {5,-10} {6,6} {7,10} {8,10} {9,10}",
                     "Line", "Dependant", "Service", "Tariff", "Modifier", "Tooth", "Units", "Claimed", "Benefit", "Member"))
-                Dim xClaimed, xBenefit, xMember As Decimal
+                Dim xClaimed As Decimal = 0, xBenefit As Decimal = 0, xMember As Decimal = 0
                 For Each xLine As DataRow In xLines.Select("HeaderID = " & xClaim.Item("HeaderID").ToString, "nLineNo")
                     xOut.AppendLine(String.Format("  {0,-4} {1,-24} {2,-11} {3,-8} {4,-8} {5,-10} {6,6} {7,10} {8,10} {9,10}",
                         TextOf(xLine.Item("nLineNo")), Left(TextOf(xLine.Item("tDepNo")) & " " & TextOf(xLine.Item("tDepName")), 24),

@@ -102,6 +102,9 @@ Public Class ClaimEntryTests
         Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
         Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2011_223-C.txt"))
         Assert.Contains("Member 1002", report)
+        ' Issue 14.7: each claim's total is its own, and the batch total their sum.
+        Assert.Equal({"700.00", "400.00"}, report.Split({vbCrLf, vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("Claim total")).Select(Function(l) l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)(2)))
+        Assert.Contains("Batch total: 2 claims   Claimed 1100.00", report)
         f.Close()
     End Sub
 
