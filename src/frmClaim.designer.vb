@@ -563,7 +563,7 @@ Partial Class frmClaim
         Me.TPayIndListBox.Location = New System.Drawing.Point(142, 72)
         Me.TPayIndListBox.Margin = New System.Windows.Forms.Padding(2)
         Me.TPayIndListBox.Name = "TPayIndListBox"
-        Me.TPayIndListBox.Size = New System.Drawing.Size(67, 17)
+        Me.TPayIndListBox.Size = New System.Drawing.Size(67, 21)
         Me.TPayIndListBox.TabIndex = 26
         '
         'TInBalanceTextBox

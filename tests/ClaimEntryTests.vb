@@ -108,6 +108,18 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
+    ''' <summary>Issue 14.5: the Paid box shows its choice under Mono, and Y is picked with the keys.</summary>
+    <Fact>
+    Public Sub PaidBoxShowsItsChoiceAndTakesY()
+        Dim f = OpenWithBatch()
+        Dim paid = f.TPayIndListBox
+        Assert.True(paid.ClientSize.Height >= paid.ItemHeight, "Paid box " & paid.ClientSize.Height & " px high")
+        Ui.Click(paid, New Drawing.Point(5, paid.ClientSize.Height \ 2))
+        Ui.Key(paid, Keys.Down)
+        Assert.Equal("Y", paid.SelectedItem)
+        f.Close()
+    End Sub
+
     ''' <summary>Issue 7 item 3: a first line left without an amount is dropped on Save with the code's
     ''' message, and the line after it is saved as line 1.</summary>
     <Fact>

@@ -141,6 +141,24 @@ Public Module Ui
         grid.EditingControl.Text = text
     End Sub
 
+    ''' <summary>A left click at a point of a control, through its window procedure as the mouse's
+    ''' messages arrive (WM_LBUTTONDOWN, WM_LBUTTONUP).</summary>
+    Public Sub Click(c As Control, p As Drawing.Point)
+        For Each msg In {&H201, &H202}
+            Dim m = Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((p.Y << 16) Or p.X))
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
+        Next
+        Pump(20)
+    End Sub
+
+    ''' <summary>A key pressed in a control: its WM_KEYDOWN goes through the key pre-processing of the
+    ''' control and its parents (ProcessCmdKey, ProcessDialogKey), as the message loop does.</summary>
+    Public Sub Key(c As Control, k As Keys)
+        Dim m = Message.Create(c.Handle, &H100, New IntPtr(k), IntPtr.Zero)
+        If Not c.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
+        Pump(20)
+    End Sub
+
     ''' <summary>Opens a screen through its Form1 menu item, as a user does.</summary>
     Public Function Open(Of T As Form)(item As ToolStripMenuItem) As T
         item.PerformClick()
