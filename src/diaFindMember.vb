@@ -38,10 +38,12 @@ Public Class diaFindMember
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
 
         'selct clicked
-        If sender.CurrentRow Is Nothing Then Exit Sub
-        If (sender.CurrentRow.selected = True) Then
+        ' The row picked by its header is the selected one: Mono's grid selects it but, unlike .NET's,
+        ' leaves the current row where it was.
+        If sender.SelectedRows.Count = 0 Then Exit Sub
+        If (sender.SelectedRows(0).selected = True) Then
             'get selected row
-            Dim currentRow As Integer = sender.CurrentRow.Index
+            Dim currentRow As Integer = sender.SelectedRows(0).Index
             'get Member scheme id from row
             Me.Tag = sender.rows(currentRow).cells("MemberSchemeIDDataGridViewTextBoxColumn").value
         End If

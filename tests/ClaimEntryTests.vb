@@ -120,6 +120,21 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
+    ''' <summary>Issue 14.6: in the member finder, the member picked by its row header is handed back.</summary>
+    <Fact>
+    Public Sub FindMemberHandsBackTheRowPickedByItsHeader()
+        Dim f = OpenWithBatch()
+        Ui.OnDialog("diaFindMember", Sub(d)
+                                         Dim finder = CType(d, galbeRio.diaFindMember)
+                                         Dim r = finder.DataGridView1.GetCellDisplayRectangle(-1, 1, False)
+                                         Ui.Click(finder.DataGridView1, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+                                         Ui.Click(finder.OK_Button, New Drawing.Point(5, 5))
+                                     End Sub)
+        Ui.Click(f.PictureBox1, New Drawing.Point(5, 5))
+        Assert.Equal({"1001", "Mr J Smith"}, {f.TMemberNoTextBox.Text, f.Label1.Text})
+        f.Close()
+    End Sub
+
     ''' <summary>Issue 7 item 3: a first line left without an amount is dropped on Save with the code's
     ''' message, and the line after it is saved as line 1.</summary>
     <Fact>
