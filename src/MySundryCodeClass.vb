@@ -113,9 +113,14 @@ Partial Public Class MySundryCodeClass
     Public Shared Function GridAddNew(ByVal xSource As BindingSource, ByVal xGrid As DataGridView) As Object
         Dim xAllowAdd As Boolean = xGrid.AllowUserToAddRows
         xGrid.AllowUserToAddRows = False
+        ' Mono's grid keeps, through a Clear of its list, a last row it took for its new-row line; a
+        ' reset drops such rows, else the new row is shown past them and binds to nothing.
+        If xGrid.Rows.Count > xSource.Count Then xSource.ResetBindings(False)
         GridAddNew = xSource.AddNew()
         xGrid.AllowUserToAddRows = xAllowAdd
     End Function
+    ''' <summary>Mono's DataGridView's own mark of a line it added and has not yet committed.</summary>
+    Private Shared ReadOnly xNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     ''' <summary>
     ''' Mono's DataGridView raises neither RowValidating nor RowValidated, and on entering its new-row
     ''' line it adds a row through the binding source, which cancels a line still being added. Under
@@ -125,25 +130,61 @@ Partial Public Class MySundryCodeClass
     Public Shared Sub GridRowValidation(ByVal xSource As BindingSource, ByVal xGrid As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         Dim xLeft As Integer = -1
-        AddHandler xGrid.RowLeave, Sub(sender, e) xLeft = e.RowIndex
+        Dim xUnreported As Boolean
+        AddHandler xGrid.RowLeave, Sub(sender, e)
+                                       xLeft = e.RowIndex
+                                       ' Mono's grid adds a row for the list's report of a committed line. A line the
+                                       ' grid itself added has no editing row under it for that row to stand in for, so
+                                       ' a move off it (which may commit it) goes unreported (else a row binds to nothing).
+                                       xUnreported = e.RowIndex = xSource.Position AndAlso xNewRowEditing.GetValue(xGrid)
+                                       xSource.RaiseListChangedEvents = Not xUnreported
+                                   End Sub
+        AddHandler xGrid.CurrentCellChanged, Sub(sender, e) xSource.RaiseListChangedEvents = True
+        ' Such a line dropped from the list (CancelEdit) is no longer being added either.
+        AddHandler xSource.ListChanged, Sub(sender, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted Then xNewRowEditing.SetValue(xGrid, False)
         AddHandler xGrid.RowEnter, Sub(sender, e)
                                        Dim xRow As Integer = xLeft
                                        xLeft = -1
+                                       xSource.RaiseListChangedEvents = True
+                                       ' A line the move itself committed (going back to an earlier line) is no longer new.
+                                       If xUnreported AndAlso xRow <> xSource.Position Then xNewRowEditing.SetValue(xGrid, False)
                                        ' The handlers read the binding source's current row, which is still the row
                                        ' left when the move goes on to the new-row line.
                                        If xRow < 0 OrElse xRow = e.RowIndex OrElse xRow <> xSource.Position Then Exit Sub
-                                       Dim xArgs As New DataGridViewCellCancelEventArgs(e.ColumnIndex, xRow)
-                                       GridRaise(xGrid, "OnRowValidating", xArgs)
-                                       If xArgs.Cancel Then Exit Sub
-                                       xSource.EndEdit()
-                                       ' A line the grid itself added is now committed; Mono's grid would otherwise go
-                                       ' on taking it for its uncommitted new row and cancel it at the next AddNew.
-                                       GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(xGrid, False)
-                                       GridRaise(xGrid, "OnRowValidated", New DataGridViewCellEventArgs(e.ColumnIndex, xRow))
-                                       ' A message box shown by the handlers takes the mouse button's release, which
-                                       ' would leave the grid holding the mouse.
-                                       xGrid.Capture = False
+                                       GridCommitRow(xSource, xGrid, e.ColumnIndex, xRow, xUnreported)
                                    End Sub
+    End Sub
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing. .NET's validates the control holding the focus, and
+    ''' a grid so validated ends its cell edit and validates and commits its current line (a new line left
+    ''' empty is dropped). Under Mono this does so for the binding source's current line.
+    ''' </summary>
+    Public Shared Sub GridValidate(ByVal xSource As BindingSource, ByVal xGrid As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse xSource.Position < 0 Then Exit Sub
+        xGrid.EndEdit()
+        If CType(xSource.Current, DataRowView).IsNew AndAlso Not xGrid.Rows(xSource.Position).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.OwningColumn.Visible AndAlso Not IsDBNull(c.Value) AndAlso c.Value IsNot Nothing) Then
+            xNewRowEditing.SetValue(xGrid, False)
+            xGrid.CurrentCell = Nothing
+            xSource.CancelEdit()
+            If xSource.Position < 0 Then Exit Sub
+        End If
+        If xGrid.CurrentCellAddress.Y <> xSource.Position Then xGrid.CurrentCell = xGrid.Rows(xSource.Position).Cells(xGrid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+        GridCommitRow(xSource, xGrid, xGrid.CurrentCellAddress.X, xSource.Position, False)
+    End Sub
+    Private Shared Sub GridCommitRow(ByVal xSource As BindingSource, ByVal xGrid As DataGridView, ByVal xColumn As Integer, ByVal xRow As Integer, ByVal xUnreported As Boolean)
+        Dim xArgs As New DataGridViewCellCancelEventArgs(xColumn, xRow)
+        GridRaise(xGrid, "OnRowValidating", xArgs)
+        If xArgs.Cancel Then Exit Sub
+        xSource.RaiseListChangedEvents = Not xUnreported
+        xSource.EndEdit()
+        xSource.RaiseListChangedEvents = True
+        ' A line the grid itself added is now committed; Mono's grid would otherwise go
+        ' on taking it for its uncommitted new row and cancel it at the next AddNew.
+        xNewRowEditing.SetValue(xGrid, False)
+        GridRaise(xGrid, "OnRowValidated", New DataGridViewCellEventArgs(xColumn, xRow))
+        ' A message box shown by the handlers takes the mouse button's release, which
+        ' would leave the grid holding the mouse.
+        xGrid.Capture = False
     End Sub
     Private Shared Sub GridRaise(ByVal xGrid As DataGridView, ByVal xMethod As String, ByVal e As EventArgs)
         GetType(DataGridView).GetMethod(xMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xGrid, New Object() {e})

@@ -14,6 +14,7 @@ Partial Public Class frmClaim
 
     Private Sub TblClaimHeaderBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblClaimHeaderBindingNavigatorSaveItem.Click
         Me.Validate()
+        GridValidate(TblClaimDetailBindingSource, TblClaimDetailDataGridView)
         ' Save is allowed out of balance once the user confirms with OK.
         If TInBalanceTextBox.Text <> "Y" Then
             Dim ret As Integer = MsgBox("The claim is not in balance, if you still want to save click OK", MsgBoxStyle.OkCancel)

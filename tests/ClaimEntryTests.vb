@@ -108,6 +108,81 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
+    ''' <summary>Clicks a cell of the lines, as the mouse does.</summary>
+    Private Sub ClickCell(f As galbeRio.frmClaim, row As Integer, col As String)
+        Dim g = f.TblClaimDetailDataGridView
+        Dim r = g.GetCellDisplayRectangle(g.Columns(col).Index, row, False)
+        Ui.Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+    End Sub
+
+    ''' <summary>Types a line from its dependant cell with Tab, as a user does (a blank value only tabs
+    ''' past its cell); the ICD code is left in its cell, still being edited.</summary>
+    Private Sub TabLine(f As galbeRio.frmClaim, dep As String, tariff As String, tooth As String, amount As String, icd As String)
+        Dim g = f.TblClaimDetailDataGridView
+        For Each value In {dep, "", "15/06/2011", tariff, "", tooth, "1", amount, "", "", "", "", "", icd}
+            If value <> "" Then
+                g.BeginEdit(True)
+                g.EditingControl.Text = value
+            End If
+            If value IsNot icd Then Ui.Key(If(g.EditingControl, CType(g, Control)), Keys.Tab)
+        Next
+    End Sub
+
+    ''' <summary>Issue 14.2 and 14.3: Save takes the line still being typed (claim 1) and a line left
+    ''' for the new-row line (claim 2), as .NET's Validate does; the batch posts.</summary>
+    <Fact>
+    Public Sub SaveTakesTheLineBeingTypedOrLeft()
+        Dim f = OpenWithBatch()
+        Header(f, "300")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "1", "8101", "", "300", "K02.1")
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Header(f, "400")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "0", "8201", "11", "400", "K04.7")
+        ClickCell(f, 1, "dgvDepNo")
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Assert.Equal({"Batch Completed", "Clinical and Scheme limitation validation Completed"}, Ui.Messages)
+        Dim lines = Db.Rows("SELECT h.tClaimNo, h.nLineAmtTot, h.tInBalance, d.tTariffCode, d.tICD FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id ORDER BY h.tClaimNo").Rows
+        Assert.Equal(2, lines.Count)
+        Assert.Equal({"1", "300", "Y", "8101", "K02.1"}, {lines(0)(0), CDec(lines(0)(1)).ToString("0"), lines(0)(2), lines(0)(3), lines(0)(4)})
+        Assert.Equal({"2", "400", "Y", "8201", "K04.7"}, {lines(1)(0), CDec(lines(1)(1)).ToString("0"), lines(1)(2), lines(1)(3), lines(1)(4)})
+        f.Close()
+    End Sub
+
+    ''' <summary>Issue 14.4: a third line goes in through the new-row line, clicked as a user does; each
+    ''' line keeps its own row, and the lines balance the claim.</summary>
+    <Fact>
+    Public Sub ThirdLineGoesInThroughTheNewRowLine()
+        Dim f = OpenWithBatch()
+        Header(f, "1100")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "1", "8101", "", "300", "K02.1")
+        ClickCell(f, 1, "dgvDepNo")
+        TabLine(f, "0", "8201", "36", "400", "K04.7")
+        ClickCell(f, 2, "dgvDepNo")
+        TabLine(f, "0", "8201", "19", "400", "K04.7")
+        ClickCell(f, 3, "dgvDepNo")
+        Assert.Empty(Ui.Messages)
+        Assert.Equal({"", "36", "19", ""}, f.TblClaimDetailBindingSource.Cast(Of DataRowView).Select(Function(r) r("tToothNo").ToString))
+        Assert.Equal({"1100", "Y", "5"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text, f.TblClaimDetailDataGridView.Rows.Count.ToString})
+        ' The next claim's lines, after the save, go in the same way.
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Header(f, "700")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "0", "8201", "11", "400", "K04.7")
+        ClickCell(f, 1, "dgvDepNo")
+        TabLine(f, "0", "8101", "", "300", "K02.1")
+        ClickCell(f, 2, "dgvDepNo")
+        Assert.Empty(Ui.Messages)
+        Assert.Equal({"11", "", ""}, f.TblClaimDetailBindingSource.Cast(Of DataRowView).Select(Function(r) r("tToothNo").ToString))
+        Assert.Equal({"700", "Y"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})
+        f.Close()
+    End Sub
+
     ''' <summary>Issue 14.5: the Paid box shows its choice under Mono, and Y is picked with the keys.</summary>
     <Fact>
     Public Sub PaidBoxShowsItsChoiceAndTakesY()
