@@ -158,6 +158,10 @@ SkipUpdate:
         TPayIndListBox.Text = "N"
         xMemberDetailsID = 0
         xMemberSchemeID = 0
+        ' The next claim's member is looked up, as Validate() in PopulateHeader was meant to do (under
+        ' Mono it does nothing, and it ran before the ids were cleared); else only the focus leaving
+        ' Panel1 looks it up, which never comes when a header box held the focus through the save.
+        Panel1_Validating(Panel1, Nothing)
         Invalidate()
         Cursor = Cursors.Default
     End Sub

@@ -128,6 +128,26 @@ Public Class ClaimEntryTests
         Next
     End Sub
 
+    ''' <summary>Issue 14.1: claim 1 saved while the control total has the focus; claim 2's member
+    ''' is looked up, so its dependant is accepted.</summary>
+    <Fact>
+    Public Sub NextClaimsMemberIsLookedUpAfterTheSave()
+        Dim f = OpenWithBatch()
+        Header(f, "300")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "1", "8101", "", "300", "K02.1")
+        ClickCell(f, 1, "dgvDepNo")
+        Ui.Click(f.NTotAmtTextBox, New Drawing.Point(5, 5))
+        f.NTotAmtTextBox.Text = "300"
+        f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
+        Ui.Pump(100)
+        Header(f, "400")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "0", "8201", "11", "400", "K04.7")
+        Assert.Equal({"", "Mary, Jones"}, {f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepNo").ErrorText, f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepName").Value.ToString})
+        f.Close()
+    End Sub
+
     ''' <summary>Issue 14.2 and 14.3: Save takes the line still being typed (claim 1) and a line left
     ''' for the new-row line (claim 2), as .NET's Validate does; the batch posts.</summary>
     <Fact>
