@@ -81,10 +81,7 @@ Public Class ViewerTests
     ''' <summary>A mouse click on a cell, as the grid gets it from the window system (WM_LBUTTONDOWN/UP).</summary>
     Private Shared Sub Click(grid As DataGridView, row As Integer, column As Integer)
         Dim cell = grid.GetCellDisplayRectangle(column, row, False)
-        Dim at = New IntPtr((cell.Top + cell.Height \ 2) << 16 Or (cell.Left + cell.Width \ 2))
-        Dim wndProc = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        wndProc.Invoke(grid, {Message.Create(grid.Handle, &H201, New IntPtr(1), at)})
-        wndProc.Invoke(grid, {Message.Create(grid.Handle, &H202, IntPtr.Zero, at)})
+        Ui.Click(grid, New Drawing.Point(cell.Left + cell.Width \ 2, cell.Top + cell.Height \ 2))
         Ui.Pump(100)
     End Sub
 
@@ -226,9 +223,8 @@ Public Class ViewerTests
             Assert.Same(box, viewer.ActiveControl)
             If typed.ContainsKey(box) Then box.Text = typed(box)
             If box Is viewer.ComboBox1 Then
-                For Each key In {Keys.Up, Keys.Down}
-                    GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
-                Next
+                Ui.Key(box, Keys.Up)
+                Ui.Key(box, Keys.Down)
             End If
             PressTab(box)
         Next
