@@ -1143,6 +1143,14 @@ Public Class frmClaimEdit
         BeginInvoke(New MethodInvoker(Sub() DataGridView1.AllowUserToDeleteRows = True))
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid takes the keyboard on a click only while its form holds it, which no control does
+    ''' once a message box has closed (each delete shows one); the Delete key then reached nothing.
+    ''' </summary>
+    Private Sub DataGridView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDown
+        If Not DataGridView1.ContainsFocus Then DataGridView1.Focus()
+    End Sub
+
     Private Sub ComboBox1_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedValueChanged
         If xNewCombo = False Then
             Tree1.Nodes.Clear()

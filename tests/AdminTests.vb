@@ -39,9 +39,33 @@ Public Class AdminTests
         Ui.Pump(200)
     End Sub
 
-    Private Shared Sub PressKey(g As DataGridView, key As Keys)
-        GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyEventArgs(key)})
+    ''' <summary>A left click at a point of a control, as the mouse messages its window gets.</summary>
+    Private Shared Sub Click(c As Control, p As Drawing.Point)
+        For Each msg In {&H201, &H202}
+            WndProc(c, Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((p.Y << 16) Or p.X)))
+        Next
+        Ui.Pump(100)
+    End Sub
+
+    ''' <summary>A key as the keyboard sends it: to the control holding the focus (none: the key is lost),
+    ''' through its key preprocessing (ProcessCmdKey, ProcessDialogKey), then its window procedure.</summary>
+    Private Shared Sub PressKey(f As Form, key As Keys)
+        For Each msg In {&H100, &H101}
+            Dim c = FocusedIn(f)
+            If c Is Nothing Then Return
+            Dim m = Message.Create(c.Handle, msg, New IntPtr(key), IntPtr.Zero)
+            If c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then WndProc(c, m)
+        Next
         Ui.Pump(200)
+    End Sub
+
+    Private Shared Function FocusedIn(c As Control) As Control
+        If c.Focused Then Return c
+        Return c.Controls.Cast(Of Control).Select(Function(x) FocusedIn(x)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
+
+    Private Shared Sub WndProc(c As Control, m As Message)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
     End Sub
 
     Private Shared Function FindNode(nodes As TreeNodeCollection, text As String) As TreeNode
@@ -129,7 +153,9 @@ Public Class AdminTests
         Dim header = Claim(1, batchNo, "1", 300)
         Dim detail = CLng(Db.Scalar("SELECT id FROM tblClaimDetail WHERE FK_HeaderID = @p0", header))
         Db.Exec("UPDATE tblClaimDetail SET nLineAmt_Benefit = 0, nLineAmt_Member = 300 WHERE id = @p0", detail)
-        Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, '510', 0, 'Invalid tooth number', 'Invalid tooth number', 'CR')", header, detail)
+        For Each e In {"510|Invalid tooth number", "520|Tooth already extracted"}
+            Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, @p2, 0, @p3, @p3, 'CR')", header, detail, e.Split("|"c)(0), e.Split("|"c)(1))
+        Next
         Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
@@ -137,13 +163,15 @@ Public Class AdminTests
         f.Button2.PerformClick()
         Ui.Pump(200)
         Dim g = f.DataGridView1
-        g.Focus()
-        g.CurrentCell = g(6, 0)
-        g.Rows(0).Selected = True
-        PressKey(g, Keys.Delete)
+        ' Each error in turn: its row header clicked, then the Delete key (the second after the first's message).
+        For i = 1 To 2
+            Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+            PressKey(f, Keys.Delete)
+        Next
 
-        ' Tariff 8101 pays 250 of the 300 claimed; the scheme's overprice code 555 goes on the line.
-        Assert.Equal({"Row deleted and accepted tariff amount updated to R250"}, Ui.Messages)
+        ' The line's other error keeps it unpaid; once the last goes, tariff 8101 pays 250 of the 300
+        ' claimed and the scheme's overprice code 555 goes on the line.
+        Assert.Equal({"Row deleted - No update required", "Row deleted and accepted tariff amount updated to R250"}, Ui.Messages)
         Dim line = Db.Rows("SELECT nLineAmt_Benefit, nLineAmt_Member FROM tblClaimDetail WHERE id = @p0", detail).Rows(0)
         Assert.Equal({250D, 50D}, {CDec(line(0)), CDec(line(1))})
         Dim errs = Db.Rows("SELECT tErrCode, tErrType FROM tblClaimErr WHERE FK_CLaimDetailID = @p0", detail)
