@@ -42,8 +42,16 @@ Public Class frmAddModifier
             Dim strEndDate As String = "31/12/" & str1Year
             ' The whole modifier table is loaded; this filter only narrows the view in memory.
             ' Practice type does not narrow it.
+            ' As for the Fill in Load: Mono's grid, refilled from an empty list, took its new-row line
+            ' for the first row and added a list row there, which left the grid empty.
+            DataGridView1.AllowUserToAddRows = False
             TblModifierBindingSource.Filter = "tTariffCode = " & ComboBox1.SelectedValue & _
                    " AND tSchemeCode = " & ComboBox2.SelectedValue
+            DataGridView1.AllowUserToAddRows = True
+            ' Mono's grid adds the list row before RowEnter's defaults reach it; a row without them
+            ' left the filter on its commit, in the middle of the grid's add.
+            DsTariffAdd.tblModifier.Columns("tTariffCode").DefaultValue = ComboBox1.SelectedValue
+            DsTariffAdd.tblModifier.Columns("tSchemeCode").DefaultValue = ComboBox2.SelectedValue
         Catch exc As Exception
             ' Errors in the filter expression surface only in the status label.
             ToolStripStatusLabel1.Text = "Form opened but with errors"
@@ -149,7 +157,9 @@ Public Class frmAddModifier
         OldDgr = DataGridView1.CurrentRow
         Dgr = DataGridView1.Rows(e.RowIndex)
         ' Mono's grid raises RowEnter before it adds the list row behind its new-row line, so there
-        ' the defaults wait until the move is over (sender Nothing); the row already counts as new.
+        ' the defaults wait until the move is over (sender Nothing) and go to the row it ends on
+        ' (on an empty list Mono adds two); the row already counts as new.
+        If sender Is Nothing Then Dgr = DataGridView1.CurrentRow
         If Dgr.IsNewRow AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso sender IsNot Nothing Then
             xIsNewRow = True
             BeginInvoke(New MethodInvoker(Sub() DataGridView1_RowEnter(Nothing, e)))

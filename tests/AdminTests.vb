@@ -49,14 +49,28 @@ Public Class AdminTests
 
     ''' <summary>A key as the keyboard sends it: to the control holding the focus (none: the key is lost),
     ''' through its key preprocessing (ProcessCmdKey, ProcessDialogKey), then its window procedure.</summary>
-    Private Shared Sub PressKey(f As Form, key As Keys)
-        For Each msg In {&H100, &H101}
+    Private Shared Sub PressKey(f As Form, key As Keys, Optional ch As Char = Nothing)
+        For Each msg In If(ch = Nothing, {&H100, &H101}, {&H100, &H102, &H101})
             Dim c = FocusedIn(f)
             If c Is Nothing Then Return
-            Dim m = Message.Create(c.Handle, msg, New IntPtr(key), IntPtr.Zero)
+            Dim m = Message.Create(c.Handle, msg, New IntPtr(If(msg = &H102, AscW(ch), key)), IntPtr.Zero)
             If c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then WndProc(c, m)
         Next
         Ui.Pump(200)
+    End Sub
+
+    ''' <summary>Types digits as the keyboard sends them (key down, character, key up).</summary>
+    Private Shared Sub TypeKeys(f As Form, text As String)
+        For Each ch In text
+            PressKey(f, Keys.D0 + AscW(ch) - AscW("0"c), ch)
+        Next
+    End Sub
+
+    ''' <summary>Picks an item of a drop-down list with the mouse: the arrow clicked, then the item.</summary>
+    Private Shared Sub Pick(c As ComboBox, index As Integer)
+        Click(c, New Drawing.Point(c.Width - 8, c.Height \ 2))
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Control)
+        Click(list, New Drawing.Point(5, index * c.ItemHeight + c.ItemHeight \ 2))
     End Sub
 
     Private Shared Function FocusedIn(c As Control) As Control
@@ -317,20 +331,38 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub ManageModifiers_AddingAModifierSavesOneRowWithItsDefaults()
+    Public Sub ManageModifiers_PickingTariffsBackAndForthListsEachTariffsModifiers()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim listed = Function() String.Join(",", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        ' Tariff 8201 has no modifier on the scheme; 8101 has 8008.
+        For Each t In {1, 0, 1, 0}
+            Pick(f.ComboBox1, t)
+            Assert.Equal(If(t = 0, "8008", ""), listed())
+        Next
+        Assert.NotEqual("Form opened but with errors", f.ToolStripStatusLabel1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults()
+        Db.Exec("DELETE FROM tblModifier")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
-        TypeCell(g, g.NewRowIndex, 1, "8010")
-        MoveTo(g, 5)
+        ' The empty list's new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag.
+        Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+        TypeKeys(f, "8010")
+        For i = 1 To 5
+            PressKey(f, Keys.Tab)
+        Next
+        PressKey(f, Keys.N, "N"c)
+        PressKey(f, Keys.Tab)
         f.btnSave.PerformClick()
         Ui.Pump(200)
 
         Assert.True(f.IsDisposed)
-        ' Mono's grid adds the list row behind its new-row line more than once; only the typed one is saved.
-        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, dActiveDate, tLogActivity FROM tblModifier WHERE tModifierCode IS NULL OR tModifierCode <> '8008'")
+        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier")
         Assert.Equal(1, rows.Rows.Count)
-        Assert.Equal({"8010", "8101", "10", "54", "Add"}, {rows.Rows(0)(0), rows.Rows(0)(1), rows.Rows(0)(2), rows.Rows(0)(3), rows.Rows(0)(5)})
-        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(4)))
+        Assert.Equal({"8010", "8101", "10", "54", "N", "Add"}, rows.Rows(0).ItemArray.Take(6))
+        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(6)))
         Assert.Empty(Ui.Messages)
     End Sub
 End Class
