@@ -190,6 +190,16 @@ Public Class frmAddModifier
         End If
 
     End Sub
+    ''' <summary>
+    ''' Mono's grid writes a cell back when its edit ends, changed or not (.NET's only a changed one),
+    ''' which left an untouched row Modified and stamped "Changed"; an edit that changed nothing is
+    ''' dropped here (and the row's edit begun again, as the binding had it).
+    ''' </summary>
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        Dim xView As DataRowView = TryCast(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If xView IsNot Nothing AndAlso xView.Row.HasVersion(DataRowVersion.Proposed) AndAlso xView.Row.HasVersion(DataRowVersion.Original) AndAlso _
+            xView.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(xView.Row(c, DataRowVersion.Proposed), xView.Row(c, DataRowVersion.Original))) Then xView.CancelEdit() : xView.BeginEdit()
+    End Sub
     Private Sub LineError(ByVal ThisView As DataGridView, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
         xLineErr += 1
         ThisView.Rows(e.RowIndex).ErrorText = "The line has " & xLineErr & " errors."
@@ -227,7 +237,12 @@ Public Class frmAddModifier
             xBusyCopy = True
             GridAddNew(TblModifierBindingSource, DataGridView1)
         End If
-        xRow = DataGridView1.NewRowIndex
+        ' One past the list's last item, the new one (the grid's rows follow the list): Mono's grid
+        ' can leave an empty line with no item behind it just above its new-row line.
+        xRow = TblModifierBindingSource.Count
+        ' .NET's grid follows the list to its new item; Mono's stayed on the copied row, so the
+        ' copy was not kept on Save.
+        DataGridView1.CurrentCell = DataGridView1(1, xRow - 1)
         xCurrentCellLocation = DataGridView1.CurrentCellAddress
         xCol = xCurrentCellLocation.X
         For col = 1 To xCopyArray.Count - 1

@@ -343,6 +343,43 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub ManageModifiers_ACopyMadeAfterAnAddIsSaved()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        Dim cell = Function(row As Integer) g.GetCellDisplayRectangle(1, row, False).Location + New Drawing.Size(5, 5)
+        Click(g, cell(g.NewRowIndex))
+        TypeKeys(f, "8010")
+        PressKey(f, Keys.Tab)
+        ' Then 8008 clicked and Copy Current Row; the copy gets its own code.
+        Click(g, cell(0))
+        Click(f.btnCopy, New Drawing.Point(10, 10))
+        TypeKeys(f, "8011")
+        PressKey(f, Keys.Tab)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Dim rows = Db.Rows("SELECT tModifierCode, nPercentage, tLogActivity FROM tblModifier ORDER BY tModifierCode")
+        Assert.Equal({"8008|50.00|", "8010||Add", "8011|50.00|Add"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Empty(Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_CopyingAnUntouchedRowLeavesItUnchanged()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        ' 8008 clicked twice (the second click edits it, changing nothing), then Copy Current Row.
+        For i = 1 To 2
+            Click(g, g.GetCellDisplayRectangle(1, 0, False).Location + New Drawing.Size(5, 5))
+        Next
+        Click(f.btnCopy, New Drawing.Point(10, 10))
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Dim rows = Db.Rows("SELECT tModifierCode, tLogActivity, dLogDate FROM tblModifier ORDER BY id")
+        Assert.Equal({"8008||", "8008|Add|" & Date.Today.ToString("yyyy-MM-dd")}, rows.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & If(IsDBNull(r(2)), "", CDate(r(2)).ToString("yyyy-MM-dd"))))
+    End Sub
+
+    <Fact>
     Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults()
         Db.Exec("DELETE FROM tblModifier")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
