@@ -305,7 +305,8 @@ Public Class frmAddModifier
         'xIsnewRow variable is set in the datagridview row enter sub.
         ' This prevents changes to the log fields for an entry that has only been added.
         ' Mono's DataView reports each stamp below as a list change again: xStamping stops the loop.
-        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping Then
+        ' Mono's grid has no current row while it removes the one deleted with the Delete key.
+        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping And DataGridView1.CurrentRow IsNot Nothing Then
             xStamping = True
             ' Stamps the grid's current row, whatever row raised the list change.
             Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow

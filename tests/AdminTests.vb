@@ -380,6 +380,19 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub ManageModifiers_TheDeleteKeyOnASelectedRowDeletesTheModifier()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+        PressKey(f, Keys.Delete)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Assert.True(f.IsDisposed)
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
+    End Sub
+
+    <Fact>
     Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults()
         Db.Exec("DELETE FROM tblModifier")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
