@@ -42,8 +42,16 @@ Public Class frmAddModifier
             Dim strEndDate As String = "31/12/" & str1Year
             ' The whole modifier table is loaded; this filter only narrows the view in memory.
             ' Practice type does not narrow it.
+            ' As for the Fill in Load: Mono's grid, refilled from an empty list, took its new-row line
+            ' for the first row and added a list row there, which left the grid empty.
+            DataGridView1.AllowUserToAddRows = False
             TblModifierBindingSource.Filter = "tTariffCode = " & ComboBox1.SelectedValue & _
                    " AND tSchemeCode = " & ComboBox2.SelectedValue
+            DataGridView1.AllowUserToAddRows = True
+            ' Mono's grid adds the list row before RowEnter's defaults reach it; a row without them
+            ' left the filter on its commit, in the middle of the grid's add.
+            DsTariffAdd.tblModifier.Columns("tTariffCode").DefaultValue = ComboBox1.SelectedValue
+            DsTariffAdd.tblModifier.Columns("tSchemeCode").DefaultValue = ComboBox2.SelectedValue
         Catch exc As Exception
             ' Errors in the filter expression surface only in the status label.
             ToolStripStatusLabel1.Text = "Form opened but with errors"
@@ -149,7 +157,9 @@ Public Class frmAddModifier
         OldDgr = DataGridView1.CurrentRow
         Dgr = DataGridView1.Rows(e.RowIndex)
         ' Mono's grid raises RowEnter before it adds the list row behind its new-row line, so there
-        ' the defaults wait until the move is over (sender Nothing); the row already counts as new.
+        ' the defaults wait until the move is over (sender Nothing) and go to the row it ends on
+        ' (on an empty list Mono adds two); the row already counts as new.
+        If sender Is Nothing Then Dgr = DataGridView1.CurrentRow
         If Dgr.IsNewRow AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso sender IsNot Nothing Then
             xIsNewRow = True
             BeginInvoke(New MethodInvoker(Sub() DataGridView1_RowEnter(Nothing, e)))
@@ -179,6 +189,16 @@ Public Class frmAddModifier
             xIsNewRow = True
         End If
 
+    End Sub
+    ''' <summary>
+    ''' Mono's grid writes a cell back when its edit ends, changed or not (.NET's only a changed one),
+    ''' which left an untouched row Modified and stamped "Changed"; an edit that changed nothing is
+    ''' dropped here (and the row's edit begun again, as the binding had it).
+    ''' </summary>
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        Dim xView As DataRowView = TryCast(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If xView IsNot Nothing AndAlso xView.Row.HasVersion(DataRowVersion.Proposed) AndAlso xView.Row.HasVersion(DataRowVersion.Original) AndAlso _
+            xView.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(xView.Row(c, DataRowVersion.Proposed), xView.Row(c, DataRowVersion.Original))) Then xView.CancelEdit() : xView.BeginEdit()
     End Sub
     Private Sub LineError(ByVal ThisView As DataGridView, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
         xLineErr += 1
@@ -217,7 +237,12 @@ Public Class frmAddModifier
             xBusyCopy = True
             GridAddNew(TblModifierBindingSource, DataGridView1)
         End If
-        xRow = DataGridView1.NewRowIndex
+        ' One past the list's last item, the new one (the grid's rows follow the list): Mono's grid
+        ' can leave an empty line with no item behind it just above its new-row line.
+        xRow = TblModifierBindingSource.Count
+        ' .NET's grid follows the list to its new item; Mono's stayed on the copied row, so the
+        ' copy was not kept on Save.
+        DataGridView1.CurrentCell = DataGridView1(1, xRow - 1)
         xCurrentCellLocation = DataGridView1.CurrentCellAddress
         xCol = xCurrentCellLocation.X
         For col = 1 To xCopyArray.Count - 1
@@ -280,7 +305,8 @@ Public Class frmAddModifier
         'xIsnewRow variable is set in the datagridview row enter sub.
         ' This prevents changes to the log fields for an entry that has only been added.
         ' Mono's DataView reports each stamp below as a list change again: xStamping stops the loop.
-        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping Then
+        ' Mono's grid has no current row while it removes the one deleted with the Delete key.
+        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping And DataGridView1.CurrentRow IsNot Nothing Then
             xStamping = True
             ' Stamps the grid's current row, whatever row raised the list change.
             Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow

@@ -39,9 +39,47 @@ Public Class AdminTests
         Ui.Pump(200)
     End Sub
 
-    Private Shared Sub PressKey(g As DataGridView, key As Keys)
-        GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyEventArgs(key)})
+    ''' <summary>A left click at a point of a control, as the mouse messages its window gets.</summary>
+    Private Shared Sub Click(c As Control, p As Drawing.Point)
+        For Each msg In {&H201, &H202}
+            WndProc(c, Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((p.Y << 16) Or p.X)))
+        Next
+        Ui.Pump(100)
+    End Sub
+
+    ''' <summary>A key as the keyboard sends it: to the control holding the focus (none: the key is lost),
+    ''' through its key preprocessing (ProcessCmdKey, ProcessDialogKey), then its window procedure.</summary>
+    Private Shared Sub PressKey(f As Form, key As Keys, Optional ch As Char = Nothing)
+        For Each msg In If(ch = Nothing, {&H100, &H101}, {&H100, &H102, &H101})
+            Dim c = FocusedIn(f)
+            If c Is Nothing Then Return
+            Dim m = Message.Create(c.Handle, msg, New IntPtr(If(msg = &H102, AscW(ch), key)), IntPtr.Zero)
+            If c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then WndProc(c, m)
+        Next
         Ui.Pump(200)
+    End Sub
+
+    ''' <summary>Types digits as the keyboard sends them (key down, character, key up).</summary>
+    Private Shared Sub TypeKeys(f As Form, text As String)
+        For Each ch In text
+            PressKey(f, Keys.D0 + AscW(ch) - AscW("0"c), ch)
+        Next
+    End Sub
+
+    ''' <summary>Picks an item of a drop-down list with the mouse: the arrow clicked, then the item.</summary>
+    Private Shared Sub Pick(c As ComboBox, index As Integer)
+        Click(c, New Drawing.Point(c.Width - 8, c.Height \ 2))
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Control)
+        Click(list, New Drawing.Point(5, index * c.ItemHeight + c.ItemHeight \ 2))
+    End Sub
+
+    Private Shared Function FocusedIn(c As Control) As Control
+        If c.Focused Then Return c
+        Return c.Controls.Cast(Of Control).Select(Function(x) FocusedIn(x)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
+
+    Private Shared Sub WndProc(c As Control, m As Message)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
     End Sub
 
     Private Shared Function FindNode(nodes As TreeNodeCollection, text As String) As TreeNode
@@ -129,7 +167,9 @@ Public Class AdminTests
         Dim header = Claim(1, batchNo, "1", 300)
         Dim detail = CLng(Db.Scalar("SELECT id FROM tblClaimDetail WHERE FK_HeaderID = @p0", header))
         Db.Exec("UPDATE tblClaimDetail SET nLineAmt_Benefit = 0, nLineAmt_Member = 300 WHERE id = @p0", detail)
-        Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, '510', 0, 'Invalid tooth number', 'Invalid tooth number', 'CR')", header, detail)
+        For Each e In {"510|Invalid tooth number", "520|Tooth already extracted"}
+            Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, @p2, 0, @p3, @p3, 'CR')", header, detail, e.Split("|"c)(0), e.Split("|"c)(1))
+        Next
         Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
         f.ComboBox1.SelectedItem = "Open"
         Ui.Pump(200)
@@ -137,13 +177,15 @@ Public Class AdminTests
         f.Button2.PerformClick()
         Ui.Pump(200)
         Dim g = f.DataGridView1
-        g.Focus()
-        g.CurrentCell = g(6, 0)
-        g.Rows(0).Selected = True
-        PressKey(g, Keys.Delete)
+        ' Each error in turn: its row header clicked, then the Delete key (the second after the first's message).
+        For i = 1 To 2
+            Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+            PressKey(f, Keys.Delete)
+        Next
 
-        ' Tariff 8101 pays 250 of the 300 claimed; the scheme's overprice code 555 goes on the line.
-        Assert.Equal({"Row deleted and accepted tariff amount updated to R250"}, Ui.Messages)
+        ' The line's other error keeps it unpaid; once the last goes, tariff 8101 pays 250 of the 300
+        ' claimed and the scheme's overprice code 555 goes on the line.
+        Assert.Equal({"Row deleted - No update required", "Row deleted and accepted tariff amount updated to R250"}, Ui.Messages)
         Dim line = Db.Rows("SELECT nLineAmt_Benefit, nLineAmt_Member FROM tblClaimDetail WHERE id = @p0", detail).Rows(0)
         Assert.Equal({250D, 50D}, {CDec(line(0)), CDec(line(1))})
         Dim errs = Db.Rows("SELECT tErrCode, tErrType FROM tblClaimErr WHERE FK_CLaimDetailID = @p0", detail)
@@ -289,20 +331,88 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub ManageModifiers_AddingAModifierSavesOneRowWithItsDefaults()
+    Public Sub ManageModifiers_PickingTariffsBackAndForthListsEachTariffsModifiers()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim listed = Function() String.Join(",", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        ' Tariff 8201 has no modifier on the scheme; 8101 has 8008.
+        For Each t In {1, 0, 1, 0}
+            Pick(f.ComboBox1, t)
+            Assert.Equal(If(t = 0, "8008", ""), listed())
+        Next
+        Assert.NotEqual("Form opened but with errors", f.ToolStripStatusLabel1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_ACopyMadeAfterAnAddIsSaved()
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
-        TypeCell(g, g.NewRowIndex, 1, "8010")
-        MoveTo(g, 5)
+        Dim cell = Function(row As Integer) g.GetCellDisplayRectangle(1, row, False).Location + New Drawing.Size(5, 5)
+        Click(g, cell(g.NewRowIndex))
+        TypeKeys(f, "8010")
+        PressKey(f, Keys.Tab)
+        ' Then 8008 clicked and Copy Current Row; the copy gets its own code.
+        Click(g, cell(0))
+        Click(f.btnCopy, New Drawing.Point(10, 10))
+        TypeKeys(f, "8011")
+        PressKey(f, Keys.Tab)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Dim rows = Db.Rows("SELECT tModifierCode, nPercentage, tLogActivity FROM tblModifier ORDER BY tModifierCode")
+        Assert.Equal({"8008|50.00|", "8010||Add", "8011|50.00|Add"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Empty(Ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_CopyingAnUntouchedRowLeavesItUnchanged()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        ' 8008 clicked twice (the second click edits it, changing nothing), then Copy Current Row.
+        For i = 1 To 2
+            Click(g, g.GetCellDisplayRectangle(1, 0, False).Location + New Drawing.Size(5, 5))
+        Next
+        Click(f.btnCopy, New Drawing.Point(10, 10))
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Dim rows = Db.Rows("SELECT tModifierCode, tLogActivity, dLogDate FROM tblModifier ORDER BY id")
+        Assert.Equal({"8008||", "8008|Add|" & Date.Today.ToString("yyyy-MM-dd")}, rows.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & If(IsDBNull(r(2)), "", CDate(r(2)).ToString("yyyy-MM-dd"))))
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_TheDeleteKeyOnASelectedRowDeletesTheModifier()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+        PressKey(f, Keys.Delete)
         f.btnSave.PerformClick()
         Ui.Pump(200)
 
         Assert.True(f.IsDisposed)
-        ' Mono's grid adds the list row behind its new-row line more than once; only the typed one is saved.
-        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, dActiveDate, tLogActivity FROM tblModifier WHERE tModifierCode IS NULL OR tModifierCode <> '8008'")
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults()
+        Db.Exec("DELETE FROM tblModifier")
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        ' The empty list's new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag.
+        Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+        TypeKeys(f, "8010")
+        For i = 1 To 5
+            PressKey(f, Keys.Tab)
+        Next
+        PressKey(f, Keys.N, "N"c)
+        PressKey(f, Keys.Tab)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Assert.True(f.IsDisposed)
+        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier")
         Assert.Equal(1, rows.Rows.Count)
-        Assert.Equal({"8010", "8101", "10", "54", "Add"}, {rows.Rows(0)(0), rows.Rows(0)(1), rows.Rows(0)(2), rows.Rows(0)(3), rows.Rows(0)(5)})
-        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(4)))
+        Assert.Equal({"8010", "8101", "10", "54", "N", "Add"}, rows.Rows(0).ItemArray.Take(6))
+        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(6)))
         Assert.Empty(Ui.Messages)
     End Sub
 End Class
