@@ -114,8 +114,9 @@ Partial Public Class MySundryCodeClass
         Dim xAllowAdd As Boolean = xGrid.AllowUserToAddRows
         xGrid.AllowUserToAddRows = False
         ' Mono's grid keeps, through a Clear of its list, a last row it took for its new-row line; a
-        ' reset drops such rows, else the new row is shown past them and binds to nothing.
-        If xGrid.Rows.Count > xSource.Count Then xSource.ResetBindings(False)
+        ' reset of the emptied list drops such rows, else the new row is shown past them and binds to
+        ' nothing (on a list with items a reset loses the row added next: Manage Modifiers' copy).
+        If xSource.Count = 0 AndAlso xGrid.Rows.Count > 0 Then xSource.ResetBindings(False)
         GridAddNew = xSource.AddNew()
         xGrid.AllowUserToAddRows = xAllowAdd
     End Function
