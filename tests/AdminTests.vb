@@ -39,14 +39,6 @@ Public Class AdminTests
         Ui.Pump(200)
     End Sub
 
-    ''' <summary>A left click at a point of a control, as the mouse messages its window gets.</summary>
-    Private Shared Sub Click(c As Control, p As Drawing.Point)
-        For Each msg In {&H201, &H202}
-            WndProc(c, Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((p.Y << 16) Or p.X)))
-        Next
-        Ui.Pump(100)
-    End Sub
-
     ''' <summary>A key as the keyboard sends it: to the control holding the focus (none: the key is lost),
     ''' through its key preprocessing (ProcessCmdKey, ProcessDialogKey), then its window procedure.</summary>
     Private Shared Sub PressKey(f As Form, key As Keys, Optional ch As Char = Nothing)
@@ -64,13 +56,6 @@ Public Class AdminTests
         For Each ch In text
             PressKey(f, Keys.D0 + AscW(ch) - AscW("0"c), ch)
         Next
-    End Sub
-
-    ''' <summary>Picks an item of a drop-down list with the mouse: the arrow clicked, then the item.</summary>
-    Private Shared Sub Pick(c As ComboBox, index As Integer)
-        Click(c, New Drawing.Point(c.Width - 8, c.Height \ 2))
-        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Control)
-        Click(list, New Drawing.Point(5, index * c.ItemHeight + c.ItemHeight \ 2))
     End Sub
 
     Private Shared Function FocusedIn(c As Control) As Control
@@ -179,7 +164,7 @@ Public Class AdminTests
         Dim g = f.DataGridView1
         ' Each error in turn: its row header clicked, then the Delete key (the second after the first's message).
         For i = 1 To 2
-            Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+            Ui.Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
             PressKey(f, Keys.Delete)
         Next
 
@@ -336,7 +321,7 @@ Public Class AdminTests
         Dim listed = Function() String.Join(",", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
         ' Tariff 8201 has no modifier on the scheme; 8101 has 8008.
         For Each t In {1, 0, 1, 0}
-            Pick(f.ComboBox1, t)
+            Ui.Pick(f.ComboBox1, t)
             Assert.Equal(If(t = 0, "8008", ""), listed())
         Next
         Assert.NotEqual("Form opened but with errors", f.ToolStripStatusLabel1.Text)
@@ -347,12 +332,12 @@ Public Class AdminTests
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
         Dim cell = Function(row As Integer) g.GetCellDisplayRectangle(1, row, False).Location + New Drawing.Size(5, 5)
-        Click(g, cell(g.NewRowIndex))
+        Ui.Click(g, cell(g.NewRowIndex))
         TypeKeys(f, "8010")
         PressKey(f, Keys.Tab)
         ' Then 8008 clicked and Copy Current Row; the copy gets its own code.
-        Click(g, cell(0))
-        Click(f.btnCopy, New Drawing.Point(10, 10))
+        Ui.Click(g, cell(0))
+        Ui.Click(f.btnCopy, New Drawing.Point(10, 10))
         TypeKeys(f, "8011")
         PressKey(f, Keys.Tab)
         f.btnSave.PerformClick()
@@ -369,9 +354,9 @@ Public Class AdminTests
         Dim g = f.DataGridView1
         ' 8008 clicked twice (the second click edits it, changing nothing), then Copy Current Row.
         For i = 1 To 2
-            Click(g, g.GetCellDisplayRectangle(1, 0, False).Location + New Drawing.Size(5, 5))
+            Ui.Click(g, g.GetCellDisplayRectangle(1, 0, False).Location + New Drawing.Size(5, 5))
         Next
-        Click(f.btnCopy, New Drawing.Point(10, 10))
+        Ui.Click(f.btnCopy, New Drawing.Point(10, 10))
         f.btnSave.PerformClick()
         Ui.Pump(200)
 
@@ -383,7 +368,7 @@ Public Class AdminTests
     Public Sub ManageModifiers_TheDeleteKeyOnASelectedRowDeletesTheModifier()
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
-        Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
+        Ui.Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(0, False).Top + 5))
         PressKey(f, Keys.Delete)
         f.btnSave.PerformClick()
         Ui.Pump(200)
@@ -398,7 +383,7 @@ Public Class AdminTests
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
         ' The empty list's new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag.
-        Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+        Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
         TypeKeys(f, "8010")
         For i = 1 To 5
             PressKey(f, Keys.Tab)

@@ -156,14 +156,6 @@ Public Class BatchTests
         Return id
     End Function
 
-    ''' <summary>Picks an item from a combo box's drop-down list with the mouse: the click that Mono's list takes.</summary>
-    Private Shared Sub Pick(box As ComboBox, item As String)
-        box.DroppedDown = True
-        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box), Control)
-        Ui.Raise(list, list.GetType(), "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, box.ItemHeight * box.Items.IndexOf(item) + box.ItemHeight \ 2, 0))
-        Ui.Pump(50)
-    End Sub
-
     ''' <summary>Batches added after an earlier one, whose type the form shows first (issue 11): the refill on
     ''' reserving the number blanks the bound Batch Type, while Mono's combo box keeps "Man" selected under it.
     ''' A pre-auth batch takes "Man" picked from the list after its Authority Type; a claim batch keeps the "Man"
@@ -174,8 +166,8 @@ Public Class BatchTests
         Dim preAuth = Ui.Open(Of galbeRio.frmBatchAdd)(menu.AddNewBatchToolStripMenuItem)
         preAuth.RadioButton2.Checked = True
         Ui.Pump(50)
-        Pick(preAuth.ComboBox2, "Pre Auth")
-        Pick(preAuth.ComboBox1, "Man")
+        Ui.Pick(preAuth.ComboBox2, 0)
+        Ui.Pick(preAuth.ComboBox1, 1)
         preAuth.TextBox3.Focus()
         preAuth.TextBox3.Text = "2"
         preAuth.DataGridView1.Focus()

@@ -151,6 +151,13 @@ Public Module Ui
         Pump(20)
     End Sub
 
+    ''' <summary>Picks an item of a drop-down list with the mouse: the arrow clicked, then the item.</summary>
+    Public Sub Pick(c As ComboBox, index As Integer)
+        Click(c, New Drawing.Point(c.Width - 8, c.Height \ 2))
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Control)
+        Click(list, New Drawing.Point(5, index * c.ItemHeight + c.ItemHeight \ 2))
+    End Sub
+
     ''' <summary>A key pressed in a control: its WM_KEYDOWN goes through the key pre-processing of the
     ''' control and its parents (ProcessCmdKey, ProcessDialogKey), as the message loop does.</summary>
     Public Sub Key(c As Control, k As Keys)
