@@ -11,6 +11,7 @@ Partial Public Class frmClaimViewer
     Dim xFTooth As String = "N"
     Dim xFUnits As String = "Y"
     Dim xCharge As String = "T"
+    Dim xLineRow As DataGridViewRow
 
     Public Sub New()
         InitializeComponent()

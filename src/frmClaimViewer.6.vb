@@ -484,8 +484,11 @@ NextDep1:
         End If
     End Sub
 
-    Private Sub DataGridView2_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowLeave
-        ' The next line starts from the defaults, not from this line's error count and tariff flags.
+    Private Sub DataGridView2_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowEnter
+        ' The next line starts from the defaults, not from the last line's error count and tariff flags.
+        ' Mono raises RowEnter (and RowLeave) at every cell move, so only another line resets them.
+        If DataGridView2.Rows(e.RowIndex) Is xLineRow Then Exit Sub
+        xLineRow = DataGridView2.Rows(e.RowIndex)
         xLineErr = 0
         xFUnits = "Y"
         xFTooth = "N"

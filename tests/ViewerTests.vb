@@ -280,6 +280,24 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
+    Public Sub TabThroughALineKeepsItsTariffFlagsAndErrorCount()
+        ' Mono raises RowLeave/RowEnter at every cell move: the line's flags and error count were reset at each cell.
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        Click(grid, 0, grid.Columns("dgv2Tariff").Index)
+        ' 8201 needs no units; the tooth 99 and the ICD code K99 are errors.
+        For Each typed In {"8201", "", "99", "0", "", "", "K99"}
+            If typed <> "" Then grid.EditingControl.Text = typed
+            PressTab(grid)
+        Next
+        Assert.Equal("", grid.Rows(0).Cells("dgv2Units").ErrorText)
+        Assert.Equal("The line has 2 errors.", grid.Rows(0).ErrorText)
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
     Public Sub DependantLookupNamesTheLinesPatient()
         Dim viewer = Open()
         viewer.TabControl1.SelectedTab = viewer.TabPage5
