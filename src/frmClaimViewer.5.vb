@@ -227,6 +227,9 @@ Partial Public Class frmClaimViewer
             tbPracticeNo_Validating(tbPracticeNo, Nothing)
             tbTreatingNo.Text = ClaimEntryVariables.xPracNo
             tbTreatingNo_Validating(tbTreatingNo, Nothing)
+            ' Mono's EndCurrentEdit pulls no binding, and the boxes may never be left: written here.
+            tbPracticeNo.DataBindings("Text").WriteValue()
+            tbTreatingNo.DataBindings("Text").WriteValue()
         End If
     End Sub
 

@@ -211,10 +211,11 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub TheSchemeListShowsTheClaimsSchemeAndKeepsItWhenTabbedThrough()
-        ' Mono's lists matched the scheme id as text or Integer against the ids (Long) by Equals and selected nothing.
-        ' The list is tabbed into, moved up a scheme and back down with the keys, and left.
-        Seed.Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList) VALUES ('05', 'BasicCare', 'STD', '05 - BasicCare')")
+    Public Sub TheSchemeListShowsTheClaimsSchemeAndSavesTheOnePicked()
+        ' Mono's lists matched the scheme id as text or Integer against the ids (Long) by Equals and selected nothing,
+        ' and its EndCurrentEdit pulls no binding, so the scheme set in the disabled Scheme ID box was never saved.
+        ' The list is tabbed into, moved up a scheme with the keys, and left.
+        Dim basic = Seed.Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList) VALUES ('05', 'BasicCare', 'STD', '05 - BasicCare')")
         Dim viewer = Open()
         Assert.Equal("10 - DentalCare", viewer.cb_Scheme.Text)
         viewer.TabControl1.SelectedTab = viewer.TabPage4
@@ -226,18 +227,16 @@ Public Class ViewerTests
             Assert.Same(box, viewer.ActiveControl)
             If typed.ContainsKey(box) Then box.Text = typed(box)
             If box Is viewer.ComboBox1 Then
-                For Each key In {Keys.Up, Keys.Down}
-                    GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
-                Next
+                GetType(ComboBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(Keys.Up), IntPtr.Zero)})
             End If
             PressTab(box)
         Next
-        Assert.Equal("10 - DentalCare", viewer.ComboBox1.Text)
+        Assert.Equal("05 - BasicCare", viewer.ComboBox1.Text)
         Assert.Equal("", viewer.ErrMain.GetError(viewer.ComboBox1))
         Ui.Answer("OK", "No")
         Click(viewer.dgBatchHeader, 1, 2)
         Assert.Equal("Changes has been made - Select Cancel if you do not want to save the changes", Ui.Messages(0))
-        Assert.Equal({"N", Seed.SchemeID.ToString}, Db.Rows("SELECT tPayInd, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0).ItemArray.Select(Function(v) v.ToString))
+        Assert.Equal({"N", basic.ToString}, Db.Rows("SELECT tPayInd, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0).ItemArray.Select(Function(v) v.ToString))
         CloseAll(viewer)
     End Sub
 
@@ -253,13 +252,16 @@ Public Class ViewerTests
                                                                     row.Selected = True
                                                                     finder.OK_Button.PerformClick()
                                   End Sub)
-        Raise(viewer.PictureBox2, "OnClick")
-        Type(viewer.tbTreatingNo, viewer.tbTreatingNo.Text, viewer.TextBox9)
+        ' The Pay To box is clicked, then the finder's icon (mouse messages through its WndProc); neither box found is left.
+        viewer.TextBox9.Select()
+        For Each msg In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(viewer.PictureBox2, {Message.Create(viewer.PictureBox2.Handle, msg, New IntPtr(1), New IntPtr(&H50005))})
+        Next
         Assert.Equal("7000001", viewer.tbPracticeNo.Text)
         Assert.Equal("7000002", viewer.tbTreatingNo.Text)
         Assert.Equal("Dr G Green" & vbCrLf & "54", viewer.Label18.Text)
         Ui.Answer("OK", "No")
-        SelectClaim(viewer, 1)
+        Click(viewer.dgBatchHeader, 1, 2)
         Assert.Equal("7000002", Db.Scalar("SELECT tTreatingPracNo FROM tblClaimHeader WHERE id = @p0", Claim1))
         CloseAll(viewer)
     End Sub
