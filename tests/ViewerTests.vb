@@ -208,10 +208,11 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub TheSchemeListShowsTheClaimsSchemeAndKeepsItWhenTabbedThrough()
-        ' Mono's lists matched the scheme id as text or Integer against the ids (Long) by Equals and selected nothing.
-        ' The list is tabbed into, moved up a scheme and back down with the keys, and left.
-        Seed.Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList) VALUES ('05', 'BasicCare', 'STD', '05 - BasicCare')")
+    Public Sub TheSchemeListShowsTheClaimsSchemeAndSavesTheOnePicked()
+        ' Mono's lists matched the scheme id as text or Integer against the ids (Long) by Equals and selected nothing,
+        ' and its EndCurrentEdit pulls no binding, so the scheme set in the disabled Scheme ID box was never saved.
+        ' The list is tabbed into, moved up a scheme with the keys, and left.
+        Dim basic = Seed.Insert("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tPickList) VALUES ('05', 'BasicCare', 'STD', '05 - BasicCare')")
         Dim viewer = Open()
         Assert.Equal("10 - DentalCare", viewer.cb_Scheme.Text)
         viewer.TabControl1.SelectedTab = viewer.TabPage4
@@ -224,16 +225,15 @@ Public Class ViewerTests
             If typed.ContainsKey(box) Then box.Text = typed(box)
             If box Is viewer.ComboBox1 Then
                 Ui.Key(box, Keys.Up)
-                Ui.Key(box, Keys.Down)
             End If
             PressTab(box)
         Next
-        Assert.Equal("10 - DentalCare", viewer.ComboBox1.Text)
+        Assert.Equal("05 - BasicCare", viewer.ComboBox1.Text)
         Assert.Equal("", viewer.ErrMain.GetError(viewer.ComboBox1))
         Ui.Answer("OK", "No")
         Click(viewer.dgBatchHeader, 1, 2)
         Assert.Equal("Changes has been made - Select Cancel if you do not want to save the changes", Ui.Messages(0))
-        Assert.Equal({"N", Seed.SchemeID.ToString}, Db.Rows("SELECT tPayInd, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0).ItemArray.Select(Function(v) v.ToString))
+        Assert.Equal({"N", basic.ToString}, Db.Rows("SELECT tPayInd, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", Claim1).Rows(0).ItemArray.Select(Function(v) v.ToString))
         CloseAll(viewer)
     End Sub
 
@@ -244,18 +244,21 @@ Public Class ViewerTests
         Ui.Pump(50)
         Ui.OnDialog("diaFindHCP", Sub(f)
                                       Dim finder = CType(f, galbeRio.diaFindHCP)
+                                      ' The practice is picked by its row header (Mono's grid leaves the current row where it was).
                                       Dim row = finder.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("NPracNoDataGridViewTextBoxColumn").Value) = "7000002")
-                                                                    finder.DataGridView1.CurrentCell = row.Cells("NPracNoDataGridViewTextBoxColumn")
-                                                                    row.Selected = True
-                                                                    finder.OK_Button.PerformClick()
+                                      Dim header = finder.DataGridView1.GetCellDisplayRectangle(-1, row.Index, False)
+                                      Ui.Click(finder.DataGridView1, New Drawing.Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+                                      Ui.Click(finder.OK_Button, New Drawing.Point(5, 5))
                                   End Sub)
-        Raise(viewer.PictureBox2, "OnClick")
-        Type(viewer.tbTreatingNo, viewer.tbTreatingNo.Text, viewer.TextBox9)
+        ' The Pay To box is clicked, then the finder's icon; neither box found is left.
+        viewer.TextBox9.Select()
+        Ui.Click(viewer.PictureBox2, New Drawing.Point(5, 5))
+        Ui.Pump(100)
         Assert.Equal("7000001", viewer.tbPracticeNo.Text)
         Assert.Equal("7000002", viewer.tbTreatingNo.Text)
         Assert.Equal("Dr G Green" & vbCrLf & "54", viewer.Label18.Text)
         Ui.Answer("OK", "No")
-        SelectClaim(viewer, 1)
+        Click(viewer.dgBatchHeader, 1, 2)
         Assert.Equal("7000002", Db.Scalar("SELECT tTreatingPracNo FROM tblClaimHeader WHERE id = @p0", Claim1))
         CloseAll(viewer)
     End Sub
@@ -272,6 +275,24 @@ Public Class ViewerTests
         Assert.Equal("The line has 1 errors.", grid.Rows(1).ErrorText)
         EditCell(grid, 1, "TToothNoDataGridViewTextBoxColumn", "12")
         Assert.Equal("", grid.Rows(1).ErrorText)
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
+    Public Sub TabThroughALineKeepsItsTariffFlagsAndErrorCount()
+        ' Mono raises RowLeave/RowEnter at every cell move: the line's flags and error count were reset at each cell.
+        Dim viewer = Open()
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(100)
+        Dim grid = viewer.DataGridView2
+        Click(grid, 0, grid.Columns("dgv2Tariff").Index)
+        ' 8201 needs no units; the tooth 99 and the ICD code K99 are errors.
+        For Each typed In {"8201", "", "99", "0", "", "", "K99"}
+            If typed <> "" Then grid.EditingControl.Text = typed
+            PressTab(grid)
+        Next
+        Assert.Equal("", grid.Rows(0).Cells("dgv2Units").ErrorText)
+        Assert.Equal("The line has 2 errors.", grid.Rows(0).ErrorText)
         CloseAll(viewer)
     End Sub
 
