@@ -53,13 +53,15 @@ Public Class diaFindHCP
 
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
         Dim iRow As Integer
-        If sender.CurrentRow Is Nothing Then
+        ' The row picked by its header is the selected one: Mono's grid selects it but, unlike .NET's,
+        ' leaves the current row where it was (as in diaFindMember).
+        If sender.SelectedRows.Count = 0 Then
             Exit Sub
         End If
         ' Values are copied on every selection change, so they are already set before OK or Cancel
         ' is pressed.
-        If sender.CurrentRow.selected = True Then
-            iRow = sender.CurrentRow.Index
+        If sender.SelectedRows(0).selected = True Then
+            iRow = sender.SelectedRows(0).Index
             ClaimEntryVariables.xGrpPracNo = sender.rows(iRow).cells("NGrpPracNoDataGridViewTextBoxColumn").value
             ClaimEntryVariables.xPracNo = sender.rows(iRow).cells("NPracNoDataGridViewTextBoxColumn").value
         End If
