@@ -157,9 +157,12 @@ Partial Public Class MySundryCodeClass
     ''' <summary>
     ''' Mono's ContainerControl.Validate does nothing. .NET's validates the control holding the focus, and
     ''' a grid so validated ends its cell edit and validates and commits its current line (a new line left
-    ''' empty is dropped). Under Mono this does so for the binding source's current line.
+    ''' empty is dropped). Under Mono this does so for the binding source's current line. Without xCommit (the
+    ''' focus leaving the grid) only a line the grid itself added is committed, unreported as on a move; a new
+    ''' line the code added is validated but left uncommitted, as Mono's grid takes its commit only with a
+    ''' move (the list's report of it stands in for the editing row the move drops).
     ''' </summary>
-    Public Shared Sub GridValidate(ByVal xSource As BindingSource, ByVal xGrid As DataGridView)
+    Public Shared Sub GridValidate(ByVal xSource As BindingSource, ByVal xGrid As DataGridView, Optional ByVal xCommit As Boolean = True)
         If Type.GetType("Mono.Runtime") Is Nothing OrElse xSource.Position < 0 Then Exit Sub
         xGrid.EndEdit()
         If CType(xSource.Current, DataRowView).IsNew AndAlso Not xGrid.Rows(xSource.Position).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.OwningColumn.Visible AndAlso Not IsDBNull(c.Value) AndAlso c.Value IsNot Nothing) Then
@@ -169,18 +172,18 @@ Partial Public Class MySundryCodeClass
             If xSource.Position < 0 Then Exit Sub
         End If
         If xGrid.CurrentCellAddress.Y <> xSource.Position Then xGrid.CurrentCell = xGrid.Rows(xSource.Position).Cells(xGrid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
-        GridCommitRow(xSource, xGrid, xGrid.CurrentCellAddress.X, xSource.Position, False)
+        GridCommitRow(xSource, xGrid, xGrid.CurrentCellAddress.X, xSource.Position, Not xCommit, xCommit OrElse xNewRowEditing.GetValue(xGrid))
     End Sub
-    Private Shared Sub GridCommitRow(ByVal xSource As BindingSource, ByVal xGrid As DataGridView, ByVal xColumn As Integer, ByVal xRow As Integer, ByVal xUnreported As Boolean)
+    Private Shared Sub GridCommitRow(ByVal xSource As BindingSource, ByVal xGrid As DataGridView, ByVal xColumn As Integer, ByVal xRow As Integer, ByVal xUnreported As Boolean, Optional ByVal xCommit As Boolean = True)
         Dim xArgs As New DataGridViewCellCancelEventArgs(xColumn, xRow)
         GridRaise(xGrid, "OnRowValidating", xArgs)
         If xArgs.Cancel Then Exit Sub
         xSource.RaiseListChangedEvents = Not xUnreported
-        xSource.EndEdit()
+        If xCommit Then xSource.EndEdit()
         xSource.RaiseListChangedEvents = True
         ' A line the grid itself added is now committed; Mono's grid would otherwise go
         ' on taking it for its uncommitted new row and cancel it at the next AddNew.
-        xNewRowEditing.SetValue(xGrid, False)
+        If xCommit Then xNewRowEditing.SetValue(xGrid, False)
         GridRaise(xGrid, "OnRowValidated", New DataGridViewCellEventArgs(xColumn, xRow))
         ' A message box shown by the handlers takes the mouse button's release, which
         ' would leave the grid holding the mouse.

@@ -221,10 +221,15 @@ Partial Public Class frmPreAuth
                 ' OK returns 1. The save runs once the grid has finished moving off the line: Mono's
                 ' grid goes on into the row it was moving to and fails when the lines are cleared.
                 If xY = 1 Then
+                    Dim xPos As Integer = TblPADetailBindingSource.Position
                     BeginInvoke(New MethodInvoker(Sub()
-                                                      ' The line Mono's grid began on the new-row line is not part of the pre-auth.
-                                                      TblPADetailBindingSource.CancelEdit()
+                                                      ' The line Mono's grid began on the new-row line is not part of the pre-auth; the
+                                                      ' line validated as the focus left the lines is, and is committed for the save.
+                                                      If TblPADetailBindingSource.Position <> xPos Then TblPADetailBindingSource.CancelEdit() Else TblPADetailBindingSource.EndEdit()
+                                                      ' The save's own move of the focus leaves its blank line for the next pre-auth as it is.
+                                                      xSaving = True
                                                       SavePreAuth()
+                                                      xSaving = False
                                                   End Sub))
                     ' The save clears the lines and starts the next pre-auth, so the checks below,
                     ' made for the line just saved, would read the new empty header.

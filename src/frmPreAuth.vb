@@ -49,6 +49,7 @@ Partial Public Class frmPreAuth
     Private xClaimID As Integer
     Private xID As Integer
     Private xSkipCellValidation As Boolean = False
+    Private xSaving As Boolean
     Private xMemberSchemeID As Integer
     Private XMemberDetailsID As Integer
     Private xMemberChanged As Boolean = False
@@ -60,5 +61,12 @@ Partial Public Class frmPreAuth
     Public Sub New()
         InitializeComponent()
         GridRowValidation(TblPADetailBindingSource, TblClaimDetailDataGridView)
+        ' Mono's grid validates no line when the focus leaves it; .NET's does, and RowValidated offers the save.
+        ' A message box shown then takes the release of the click that moved the focus, and Mono's clicked
+        ' control takes the mouse only after the move, so it lets go once the click is done.
+        AddHandler TblClaimDetailDataGridView.Validating, Sub()
+                                                             If Not xSaving Then GridValidate(TblPADetailBindingSource, TblClaimDetailDataGridView, False)
+                                                             BeginInvoke(New MethodInvoker(Sub() If MouseButtons = MouseButtons.None AndAlso ActiveControl IsNot Nothing Then ActiveControl.Capture = False))
+                                                         End Sub
     End Sub
 End Class

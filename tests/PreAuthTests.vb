@@ -177,6 +177,51 @@ Public Class PreAuthTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Clicks a cell of the lines, as the mouse does.</summary>
+    Private Sub ClickCell(f As galbeRio.frmPreAuth, row As Integer, col As String)
+        Dim g = f.TblClaimDetailDataGridView
+        Dim r = g.GetCellDisplayRectangle(g.Columns(col).Index, row, False)
+        Ui.Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+    End Sub
+
+    ''' <summary>Types a line from its dependant cell with Tab, as a user does (a blank value only tabs past
+    ''' its cell); the amount is left in its cell, still being edited.</summary>
+    Private Sub TabLine(f As galbeRio.frmPreAuth, dep As String, tariff As String, tooth As String, amount As String)
+        Dim g = f.TblClaimDetailDataGridView
+        For Each value In {dep, "", "2011-06-01", tariff, "", tooth, "1", amount}
+            If value <> "" Then
+                g.BeginEdit(True)
+                g.EditingControl.Text = value
+            End If
+            If value IsNot amount Then Ui.Key(If(g.EditingControl, CType(g, Control)), Keys.Tab)
+        Next
+    End Sub
+
+    ''' <summary>Issue 14 in Enter Pre-Auths: the focus leaving the lines with the last line still typed
+    ''' validates it, as .NET's grid does, so the balance offers the save. Cancelled, the line keeps its one row
+    ''' and the box clicked does not hold the mouse (the message box took the button's release); on to the
+    ''' new-row line, the save is offered again and takes the one line.</summary>
+    <Fact>
+    Public Sub LeavingTheLinesOffersTheSaveOfTheLineTyped()
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "0", "8201", "11", "400")
+        Ui.Answer("Cancel", "OK")
+        Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5), release:=False)
+        Ui.Pump(50)
+        Assert.Equal({"The pre-Auth is in balance  Do you want to save it"}, Ui.Messages)
+        Assert.Equal(2, f.TblClaimDetailDataGridView.Rows.Count)
+        Assert.False(f.TRefNoTextBox.Capture)
+        ClickCell(f, 1, "dgvDepNo")
+        Ui.Pump(100)
+        Assert.Equal(2, Ui.Messages.Count)
+        Dim lines = Db.Rows("SELECT d.nLineNo, d.tToothNo FROM tblPAHeader h INNER JOIN tblPADetail d ON d.PA_Number = h.PA_Number WHERE h.tClaimNo = '1'").Rows
+        Assert.Equal(1, lines.Count)
+        Assert.Equal({"1", "11"}, {lines(0)(0).ToString, lines(0)(1)})
+        f.Dispose()
+    End Sub
+
     ''' <summary>A line of 250 with Add Lines 1, left: the copy is the second line.</summary>
     Private Function LineWithCopy() As galbeRio.frmPreAuth
         Dim f = OpenWithBatch()
