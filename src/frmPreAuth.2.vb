@@ -233,6 +233,7 @@ Partial Public Class frmPreAuth
                                                   End Sub))
                     ' The save clears the lines and starts the next pre-auth, so the checks below,
                     ' made for the line just saved, would read the new empty header.
+                    NLineAmtTotTextBox.Enabled = False
                     Exit Sub
                 Else
 

@@ -222,6 +222,39 @@ Public Class PreAuthTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Pre-auth 1 saved as the focus leaves its second line; pre-auth 2 gets its line and new-row line,
+    ''' and Tab from its control total and a click into its lines reach the lines (the save leaves the lines
+    ''' total box closed again; Mono's binding held the focus in it, empty); its one line, left, is saved too.</summary>
+    <Fact>
+    Public Sub NextPreAuthsLinesTakeTheClickAfterTheTotal()
+        Dim f = OpenWithBatch()
+        Header(f, "650")
+        ClickCell(f, 0, "dgvDepNo")
+        TabLine(f, "0", "8201", "11", "400")
+        ClickCell(f, 1, "dgvDepNo")
+        TabLine(f, "0", "8101", "", "250")
+        Ui.Answer("OK")
+        Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5))
+        Ui.Pump(100)
+        Assert.Equal(2, CInt(Db.Scalar("SELECT COUNT(*) FROM tblPADetail")))
+        Assert.Equal(2, f.TblClaimDetailDataGridView.Rows.Count)
+        Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5))
+        f.TRefNoTextBox.Text = "ACC2"
+        Ui.Click(f.NTotAmtTextBox, New Drawing.Point(5, 5))
+        f.NTotAmtTextBox.Text = "400"
+        Ui.Key(f.NTotAmtTextBox, Keys.Tab)
+        ClickCell(f, 0, "dgvDepNo")
+        Assert.Equal("2", f.ClaimNoTextBox.Text)
+        Assert.True(f.TblClaimDetailDataGridView.ContainsFocus)
+        TabLine(f, "0", "8201", "11", "400")
+        Ui.Answer("OK")
+        Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5))
+        Ui.Pump(100)
+        Assert.Equal(3, CInt(Db.Scalar("SELECT COUNT(*) FROM tblPADetail")))
+        Assert.Contains("Batch Completed", Ui.Messages)
+        f.Dispose()
+    End Sub
+
     ''' <summary>A line of 250 with Add Lines 1, left: the copy is the second line.</summary>
     Private Function LineWithCopy() As galbeRio.frmPreAuth
         Dim f = OpenWithBatch()
