@@ -108,24 +108,10 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Clicks a cell of the lines, as the mouse does.</summary>
-    Private Sub ClickCell(f As galbeRio.frmClaim, row As Integer, col As String)
-        Dim g = f.TblClaimDetailDataGridView
-        Dim r = g.GetCellDisplayRectangle(g.Columns(col).Index, row, False)
-        Ui.Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
-    End Sub
-
     ''' <summary>Types a line from its dependant cell with Tab, as a user does (a blank value only tabs
     ''' past its cell); the ICD code is left in its cell, still being edited.</summary>
     Private Sub TabLine(f As galbeRio.frmClaim, dep As String, tariff As String, tooth As String, amount As String, icd As String)
-        Dim g = f.TblClaimDetailDataGridView
-        For Each value In {dep, "", "15/06/2011", tariff, "", tooth, "1", amount, "", "", "", "", "", icd}
-            If value <> "" Then
-                g.BeginEdit(True)
-                g.EditingControl.Text = value
-            End If
-            If value IsNot icd Then Ui.Key(If(g.EditingControl, CType(g, Control)), Keys.Tab)
-        Next
+        Ui.TabThrough(f.TblClaimDetailDataGridView, dep, "", "15/06/2011", tariff, "", tooth, "1", amount, "", "", "", "", "", icd)
     End Sub
 
     ''' <summary>Issue 14.1: claim 1 saved while the control total has the focus; claim 2's member
@@ -134,15 +120,15 @@ Public Class ClaimEntryTests
     Public Sub NextClaimsMemberIsLookedUpAfterTheSave()
         Dim f = OpenWithBatch()
         Header(f, "300")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "1", "8101", "", "300", "K02.1")
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         Ui.Click(f.NTotAmtTextBox, New Drawing.Point(5, 5))
         f.NTotAmtTextBox.Text = "300"
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
         Header(f, "400")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "0", "8201", "11", "400", "K04.7")
         Assert.Equal({"", "Mary, Jones"}, {f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepNo").ErrorText, f.TblClaimDetailDataGridView.Rows(0).Cells("dgvDepName").Value.ToString})
         f.Close()
@@ -154,14 +140,14 @@ Public Class ClaimEntryTests
     Public Sub SaveTakesTheLineBeingTypedOrLeft()
         Dim f = OpenWithBatch()
         Header(f, "300")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "1", "8101", "", "300", "K02.1")
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
         Header(f, "400")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "0", "8201", "11", "400", "K04.7")
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
         Assert.Equal({"Batch Completed", "Clinical and Scheme limitation validation Completed"}, Ui.Messages)
@@ -178,13 +164,13 @@ Public Class ClaimEntryTests
     Public Sub ThirdLineGoesInThroughTheNewRowLine()
         Dim f = OpenWithBatch()
         Header(f, "1100")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "1", "8101", "", "300", "K02.1")
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         TabLine(f, "0", "8201", "36", "400", "K04.7")
-        ClickCell(f, 2, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 2, "dgvDepNo")
         TabLine(f, "0", "8201", "19", "400", "K04.7")
-        ClickCell(f, 3, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 3, "dgvDepNo")
         Assert.Empty(Ui.Messages)
         Assert.Equal({"", "36", "19", ""}, f.TblClaimDetailBindingSource.Cast(Of DataRowView).Select(Function(r) r("tToothNo").ToString))
         Assert.Equal({"1100", "Y", "5"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text, f.TblClaimDetailDataGridView.Rows.Count.ToString})
@@ -192,11 +178,11 @@ Public Class ClaimEntryTests
         f.TblClaimHeaderBindingNavigatorSaveItem.PerformClick()
         Ui.Pump(100)
         Header(f, "700")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "0", "8201", "11", "400", "K04.7")
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         TabLine(f, "0", "8101", "", "300", "K02.1")
-        ClickCell(f, 2, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 2, "dgvDepNo")
         Assert.Empty(Ui.Messages)
         Assert.Equal({"11", "", ""}, f.TblClaimDetailBindingSource.Cast(Of DataRowView).Select(Function(r) r("tToothNo").ToString))
         Assert.Equal({"700", "Y"}, {CDec(f.NLineAmtTotTextBox.Text).ToString("0"), f.TInBalanceTextBox.Text})

@@ -177,24 +177,10 @@ Public Class PreAuthTests
         f.Dispose()
     End Sub
 
-    ''' <summary>Clicks a cell of the lines, as the mouse does.</summary>
-    Private Sub ClickCell(f As galbeRio.frmPreAuth, row As Integer, col As String)
-        Dim g = f.TblClaimDetailDataGridView
-        Dim r = g.GetCellDisplayRectangle(g.Columns(col).Index, row, False)
-        Ui.Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
-    End Sub
-
     ''' <summary>Types a line from its dependant cell with Tab, as a user does (a blank value only tabs past
     ''' its cell); the amount is left in its cell, still being edited.</summary>
     Private Sub TabLine(f As galbeRio.frmPreAuth, dep As String, tariff As String, tooth As String, amount As String)
-        Dim g = f.TblClaimDetailDataGridView
-        For Each value In {dep, "", "2011-06-01", tariff, "", tooth, "1", amount}
-            If value <> "" Then
-                g.BeginEdit(True)
-                g.EditingControl.Text = value
-            End If
-            If value IsNot amount Then Ui.Key(If(g.EditingControl, CType(g, Control)), Keys.Tab)
-        Next
+        Ui.TabThrough(f.TblClaimDetailDataGridView, dep, "", "2011-06-01", tariff, "", tooth, "1", amount)
     End Sub
 
     ''' <summary>Issue 14 in Enter Pre-Auths: the focus leaving the lines with the last line still typed
@@ -205,7 +191,7 @@ Public Class PreAuthTests
     Public Sub LeavingTheLinesOffersTheSaveOfTheLineTyped()
         Dim f = OpenWithBatch()
         Header(f, "400")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "0", "8201", "11", "400")
         Ui.Answer("Cancel", "OK")
         Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5), release:=False)
@@ -213,7 +199,7 @@ Public Class PreAuthTests
         Assert.Equal({"The pre-Auth is in balance  Do you want to save it"}, Ui.Messages)
         Assert.Equal(2, f.TblClaimDetailDataGridView.Rows.Count)
         Assert.False(f.TRefNoTextBox.Capture)
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         Ui.Pump(100)
         Assert.Equal(2, Ui.Messages.Count)
         Dim lines = Db.Rows("SELECT d.nLineNo, d.tToothNo FROM tblPAHeader h INNER JOIN tblPADetail d ON d.PA_Number = h.PA_Number WHERE h.tClaimNo = '1'").Rows
@@ -229,9 +215,9 @@ Public Class PreAuthTests
     Public Sub NextPreAuthsLinesTakeTheClickAfterTheTotal()
         Dim f = OpenWithBatch()
         Header(f, "650")
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         TabLine(f, "0", "8201", "11", "400")
-        ClickCell(f, 1, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 1, "dgvDepNo")
         TabLine(f, "0", "8101", "", "250")
         Ui.Answer("OK")
         Ui.Click(f.TRefNoTextBox, New Drawing.Point(5, 5))
@@ -243,7 +229,7 @@ Public Class PreAuthTests
         Ui.Click(f.NTotAmtTextBox, New Drawing.Point(5, 5))
         f.NTotAmtTextBox.Text = "400"
         Ui.Key(f.NTotAmtTextBox, Keys.Tab)
-        ClickCell(f, 0, "dgvDepNo")
+        Ui.ClickCell(f.TblClaimDetailDataGridView, 0, "dgvDepNo")
         Assert.Equal("2", f.ClaimNoTextBox.Text)
         Assert.True(f.TblClaimDetailDataGridView.ContainsFocus)
         TabLine(f, "0", "8201", "11", "400")

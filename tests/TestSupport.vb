@@ -152,6 +152,24 @@ Public Module Ui
         Pump(20)
     End Sub
 
+    ''' <summary>Clicks the middle of a grid's cell, as the mouse does.</summary>
+    Public Sub ClickCell(g As DataGridView, row As Integer, col As String)
+        Dim r = g.GetCellDisplayRectangle(g.Columns(col).Index, row, False)
+        Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+    End Sub
+
+    ''' <summary>Types values into a line from its current cell, with Tab after each, as a user does (a blank
+    ''' value only tabs past its cell); the last value is left in its cell, still being edited.</summary>
+    Public Sub TabThrough(g As DataGridView, ParamArray values() As String)
+        For i = 0 To values.Length - 1
+            If values(i) <> "" Then
+                g.BeginEdit(True)
+                g.EditingControl.Text = values(i)
+            End If
+            If i < values.Length - 1 Then Key(If(g.EditingControl, CType(g, Control)), Keys.Tab)
+        Next
+    End Sub
+
     ''' <summary>Picks an item of a drop-down list with the mouse: the arrow clicked, then the item.</summary>
     Public Sub Pick(c As ComboBox, index As Integer)
         Click(c, New Drawing.Point(c.Width - 8, c.Height \ 2))
