@@ -140,6 +140,8 @@ Public Class frmBatchAdd
 		'Save Batch Summary Data
 		'Validate the child databinding
 		Me.Validate()
+		' Mono's Validate does nothing: the row being typed is validated here as .NET's would be.
+		MySundryCodeClass.GridValidate(TblBatchDetailsBindingSource, DataGridView1)
 		'  Save the current Batch Summary Data 
 
 		xStatus = CheckAllCellInput()

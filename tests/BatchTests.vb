@@ -63,8 +63,10 @@ Public Class BatchTests
         Assert.Equal({"1", "2"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("tClaimNo").Value)))
 
         FillRow(f.DataGridView1, 0, "1001", "1", "7000001")
-        FillRow(f.DataGridView1, 1, "1002", "0", "7000001")
-        f.ts_Save.PerformClick()
+        ' The last row typed with Tab, and Save Batch Data clicked at once, its practice still being edited.
+        Ui.ClickCell(f.DataGridView1, 1, "dg_MemberNo")
+        Ui.TabThrough(f.DataGridView1, "1002", "0", "7000001")
+        Ui.Click(f.BindingNavigator1, f.ts_Save.Bounds.Location + New Drawing.Size(5, 5))
         Ui.Pump(100)
 
         Assert.Equal({"Batch Summary Records Saved"}, Ui.Messages)

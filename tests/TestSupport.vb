@@ -142,10 +142,10 @@ Public Module Ui
     End Sub
 
     ''' <summary>A left click at a point of a control, through its window procedure as the mouse's
-    ''' messages arrive (WM_LBUTTONDOWN, WM_LBUTTONUP; without release, the press alone, as when a message
-    ''' box shown meanwhile takes the release).</summary>
+    ''' messages arrive (WM_MOUSEMOVE, WM_LBUTTONDOWN, WM_LBUTTONUP; without release, the move and the press
+    ''' alone, as when a message box shown meanwhile takes the release).</summary>
     Public Sub Click(c As Control, p As Drawing.Point, Optional release As Boolean = True)
-        For Each msg In If(release, {&H201, &H202}, {&H201})
+        For Each msg In If(release, {&H200, &H201, &H202}, {&H200, &H201})
             Dim m = Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((p.Y << 16) Or p.X))
             GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
         Next
