@@ -187,6 +187,9 @@ Public Class frmAddModifier
             Dgr.Cells("NSADAMinDataGridViewTextBoxColumn").Value = 0
             ' Stops ListChanged from overwriting this row's log fields with "Changed".
             xIsNewRow = True
+            ' Mono's grid, entered from a row above its new-row line, takes the list row added for it
+            ' for that line, and cancels it at the next cell: committed here, the row stays.
+            If sender Is Nothing AndAlso Dgr.IsNewRow Then TblModifierBindingSource.EndEdit()
         End If
 
     End Sub

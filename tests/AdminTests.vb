@@ -377,9 +377,12 @@ Public Class AdminTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
     End Sub
 
-    <Fact>
-    Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults()
-        Db.Exec("DELETE FROM tblModifier")
+    <Theory>
+    <InlineData(0)>
+    <InlineData(2)>
+    Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults(listed As Integer)
+        ' An empty list, or two modifiers listed (the grid's current row then lies above the line before it).
+        If listed = 0 Then Db.Exec("DELETE FROM tblModifier") Else Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, tSchemeCode, tPracType) VALUES ('8009', '8101', '2000-01-01', '2099-12-31', '10', '54')")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
         ' The empty list's new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag.
@@ -394,8 +397,8 @@ Public Class AdminTests
         Ui.Pump(200)
 
         Assert.True(f.IsDisposed)
-        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier")
-        Assert.Equal(1, rows.Rows.Count)
+        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier WHERE tModifierCode = '8010'")
+        Assert.Equal(listed + 1L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
         Assert.Equal({"8010", "8101", "10", "54", "N", "Add"}, rows.Rows(0).ItemArray.Take(6))
         Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(6)))
         Assert.Empty(Ui.Messages)
