@@ -121,7 +121,7 @@ Partial Public Class MySundryCodeClass
         xGrid.AllowUserToAddRows = xAllowAdd
     End Function
     ''' <summary>Mono's DataGridView's own mark of a line it added and has not yet committed.</summary>
-    Private Shared ReadOnly xNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Friend Shared ReadOnly xNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     ''' <summary>
     ''' Mono's DataGridView raises neither RowValidating nor RowValidated, and on entering its new-row
     ''' line it adds a row through the binding source, which cancels a line still being added. Under

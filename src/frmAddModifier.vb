@@ -162,6 +162,9 @@ Public Class frmAddModifier
         If sender Is Nothing Then Dgr = DataGridView1.CurrentRow
         If Dgr.IsNewRow AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso sender IsNot Nothing Then
             xIsNewRow = True
+            ' A last line that binds to nothing (left by an earlier add) is no new line to a grid still
+            ' marked as adding one: unmarked, the grid adds the list row for it.
+            If Dgr.Index >= TblModifierBindingSource.Count Then MySundryCodeClass.xNewRowEditing.SetValue(DataGridView1, False)
             BeginInvoke(New MethodInvoker(Sub() DataGridView1_RowEnter(Nothing, e)))
             Exit Sub
         End If

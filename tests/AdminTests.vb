@@ -380,27 +380,33 @@ Public Class AdminTests
     <Theory>
     <InlineData(0)>
     <InlineData(2)>
-    Public Sub ManageModifiers_AModifierTypedOnTheNewRowLineRightAfterOpeningIsSavedWithItsDefaults(listed As Integer)
+    Public Sub ManageModifiers_ModifiersTypedOnTheNewRowLineRightAfterOpeningAreSavedWithTheirDefaults(listed As Integer)
         ' An empty list, or two modifiers listed (the grid's current row then lies above the line before it).
         If listed = 0 Then Db.Exec("DELETE FROM tblModifier") Else Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, tSchemeCode, tPracType) VALUES ('8009', '8101', '2000-01-01', '2099-12-31', '10', '54')")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
-        ' The empty list's new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag.
-        Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
-        TypeKeys(f, "8010")
-        For i = 1 To 5
+        ' The new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag; then a second
+        ' modifier on the new-row line after it.
+        For Each code In {"8010", "8011"}
+            Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+            TypeKeys(f, code)
+            For i = 1 To 5
+                PressKey(f, Keys.Tab)
+            Next
+            PressKey(f, Keys.N, "N"c)
             PressKey(f, Keys.Tab)
         Next
-        PressKey(f, Keys.N, "N"c)
-        PressKey(f, Keys.Tab)
         f.btnSave.PerformClick()
         Ui.Pump(200)
 
         Assert.True(f.IsDisposed)
-        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier WHERE tModifierCode = '8010'")
-        Assert.Equal(listed + 1L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
-        Assert.Equal({"8010", "8101", "10", "54", "N", "Add"}, rows.Rows(0).ItemArray.Take(6))
-        Assert.Equal(New Date(Now.Year, 1, 1), CDate(rows.Rows(0)(6)))
+        Dim rows = Db.Rows("SELECT tModifierCode, tTariffCode, tSchemeCode, tPracType, fPercentageInd, tLogActivity, dActiveDate FROM tblModifier WHERE tModifierCode IN ('8010', '8011') ORDER BY tModifierCode")
+        Assert.Equal(listed + 2L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
+        For Each r As DataRow In rows.Rows
+            Assert.Equal({"8101", "10", "54", "N", "Add"}, r.ItemArray.Skip(1).Take(5))
+            Assert.Equal(New Date(Now.Year, 1, 1), CDate(r(6)))
+        Next
+        Assert.Equal({"8010", "8011"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Assert.Empty(Ui.Messages)
     End Sub
 End Class
