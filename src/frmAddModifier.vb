@@ -44,6 +44,9 @@ Public Class frmAddModifier
             ' Practice type does not narrow it.
             ' As for the Fill in Load: Mono's grid, refilled from an empty list, took its new-row line
             ' for the first row and added a list row there, which left the grid empty.
+            ' Refiltered while it counts a line as being added, it keeps no new-row line and takes its
+            ' last row for one: the line is committed and the count cleared first.
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso MySundryCodeClass.xNewRowEditing.GetValue(DataGridView1) Then TblModifierBindingSource.EndEdit() : MySundryCodeClass.xNewRowEditing.SetValue(DataGridView1, False)
             DataGridView1.AllowUserToAddRows = False
             TblModifierBindingSource.Filter = "tTariffCode = " & ComboBox1.SelectedValue & _
                    " AND tSchemeCode = " & ComboBox2.SelectedValue

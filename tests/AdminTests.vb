@@ -316,15 +316,22 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub ManageModifiers_PickingTariffsBackAndForthListsEachTariffsModifiers()
+    Public Sub ManageModifiers_PickingTariffsBackAndForthListsEachTariffsModifiersAndKeepsOneAdded()
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
-        Dim listed = Function() String.Join(",", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
-        ' Tariff 8201 has no modifier on the scheme; 8101 has 8008.
+        Dim g = f.DataGridView1
+        Dim listed = Function() String.Join(",", g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso Convert.ToString(r.Cells(1).Value) <> "").Select(Function(r) CStr(r.Cells(1).Value)))
+        ' 8010 typed on the new-row line first, not yet saved. Tariff 8201 has no modifier on the scheme.
+        Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+        TypeKeys(f, "8010")
+        PressKey(f, Keys.Tab)
         For Each t In {1, 0, 1, 0}
             Ui.Pick(f.ComboBox1, t)
-            Assert.Equal(If(t = 0, "8008", ""), listed())
+            Assert.Equal(If(t = 0, "8008,8010", ""), listed())
         Next
         Assert.NotEqual("Form opened but with errors", f.ToolStripStatusLabel1.Text)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+        Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier WHERE tModifierCode = '8010' AND tTariffCode = '8101'")))
     End Sub
 
     <Fact>
