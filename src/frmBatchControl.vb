@@ -287,9 +287,10 @@ Public Class frmBatchControl
 
     ''' <summary>
     ''' Mono's DataGridView raises no RowValidating; it raises RowLeave while the row left is still
-    ''' current, so the row checks run from here.
+    ''' current, so the row checks run from here. It raises RowLeave too when the hidden grid's list
+    ''' is refilled (Save, Cancel, Edit), where .NET validates nothing.
     ''' </summary>
     Private Sub DataGridView2_RowLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowLeave
-        DataGridView2_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
+        If DataGridView2.Visible Then DataGridView2_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
     End Sub
 End Class

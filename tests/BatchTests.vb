@@ -214,6 +214,10 @@ Public Class BatchTests
         Ui.Pump(100)
         Assert.Empty(Ui.Messages)
         Assert.Equal({"1 1001 1", "2 1001 0"}, Db.Rows("SELECT tClaimNo, tMemberNo, nDepID FROM tblBatchDetails WHERE FK_tblBatchSummary = @p0 ORDER BY tClaimNo", id).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        ' Edit again: the rows show as saved, with no error message.
+        Ui.Click(f.ToolStrip1, f.ts_Edit.Bounds.Location + New Drawing.Size(5, 5))
+        Assert.Empty(Ui.Messages)
+        Assert.True(f.DataGridView2.Visible)
 
         f.Close()
     End Sub
