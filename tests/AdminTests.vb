@@ -58,6 +58,14 @@ Public Class AdminTests
         Next
     End Sub
 
+    ''' <summary>Manage Modifiers' new-row line: its Modifier Code cell clicked, a code typed, Tab.</summary>
+    Private Shared Sub TypeOnNewRowLine(f As galbeRio.frmAddModifier, code As String)
+        Dim g = f.DataGridView1
+        Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
+        TypeKeys(f, code)
+        PressKey(f, Keys.Tab)
+    End Sub
+
     Private Shared Function FocusedIn(c As Control) As Control
         If c.Focused Then Return c
         Return c.Controls.Cast(Of Control).Select(Function(x) FocusedIn(x)).FirstOrDefault(Function(x) x IsNot Nothing)
@@ -321,9 +329,7 @@ Public Class AdminTests
         Dim g = f.DataGridView1
         Dim listed = Function() String.Join(",", g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso Convert.ToString(r.Cells(1).Value) <> "").Select(Function(r) CStr(r.Cells(1).Value)))
         ' 8010 typed on the new-row line first, not yet saved. Tariff 8201 has no modifier on the scheme.
-        Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
-        TypeKeys(f, "8010")
-        PressKey(f, Keys.Tab)
+        TypeOnNewRowLine(f, "8010")
         For Each t In {1, 0, 1, 0}
             Ui.Pick(f.ComboBox1, t)
             Assert.Equal(If(t = 0, "8008,8010", ""), listed())
@@ -338,12 +344,9 @@ Public Class AdminTests
     Public Sub ManageModifiers_ACopyMadeAfterAnAddIsSaved()
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
         Dim g = f.DataGridView1
-        Dim cell = Function(row As Integer) g.GetCellDisplayRectangle(1, row, False).Location + New Drawing.Size(5, 5)
-        Ui.Click(g, cell(g.NewRowIndex))
-        TypeKeys(f, "8010")
-        PressKey(f, Keys.Tab)
+        TypeOnNewRowLine(f, "8010")
         ' Then 8008 clicked and Copy Current Row; the copy gets its own code.
-        Ui.Click(g, cell(0))
+        Ui.Click(g, g.GetCellDisplayRectangle(1, 0, False).Location + New Drawing.Size(5, 5))
         Ui.Click(f.btnCopy, New Drawing.Point(10, 10))
         TypeKeys(f, "8011")
         PressKey(f, Keys.Tab)
@@ -391,13 +394,11 @@ Public Class AdminTests
         ' An empty list, or two modifiers listed (the grid's current row then lies above the line before it).
         If listed = 0 Then Db.Exec("DELETE FROM tblModifier") Else Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, tSchemeCode, tPracType) VALUES ('8009', '8101', '2000-01-01', '2099-12-31', '10', '54')")
         Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
-        Dim g = f.DataGridView1
-        ' The new-row line: its Modifier Code cell clicked, a code typed, Tab to the flag; then a second
-        ' modifier on the new-row line after it.
+        ' A code typed on the new-row line, Tab on to the flag; then a second modifier on the new-row
+        ' line after it.
         For Each code In {"8010", "8011"}
-            Ui.Click(g, g.GetCellDisplayRectangle(1, g.NewRowIndex, False).Location + New Drawing.Size(5, 5))
-            TypeKeys(f, code)
-            For i = 1 To 5
+            TypeOnNewRowLine(f, code)
+            For i = 1 To 4
                 PressKey(f, Keys.Tab)
             Next
             PressKey(f, Keys.N, "N"c)
