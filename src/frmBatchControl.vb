@@ -112,6 +112,7 @@ Public Class frmBatchControl
         ' Thirdly Proceed to upadte the details
 
         Dim xErr As String = String.Empty
+        MySundryCodeClass.GridValidate(TblBatchDetailsBindingSource, DataGridView2)
 
         For Each dr As DataGridViewRow In Me.DataGridView2.Rows
             ' ErrorText: Mono's DataGridViewRow.GetErrorText always gives an empty string.
@@ -143,6 +144,7 @@ Public Class frmBatchControl
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles ts_Cancel.Click
+        DataGridView2.CancelEdit()
         Me.GroupBox_AddNew.Visible = False
         GroupBox_View.Location = New Point(12, 28)
         DataGridView1.Visible = True

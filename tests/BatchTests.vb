@@ -221,6 +221,38 @@ Public Class BatchTests
 
         f.Close()
     End Sub
+    ''' <summary>Save record or Cancel clicked while a detail cell is still being typed (issue 22): the value
+    ''' typed is saved, or refused with the row checks' message, or dropped; the next Edit shows the rows.</summary>
+    <Fact>
+    Public Sub ViewOpenBatches_SaveOrCancelClickedWhileACellIsTyped_SavesChecksOrDropsIt()
+        Dim id = Batch(5, "Man", "Open")
+        Dim f = Ui.Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
+        Dim Edit = Sub()
+                       Ui.Click(f.ToolStrip1, f.ts_Edit.Bounds.Location + New Drawing.Size(5, 5))
+                       Assert.Equal({"1001", "1002"}, f.DataGridView2.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Displayed).Select(Function(r) CStr(r.Cells("dg_MemberNo").Value)))
+                       Assert.Null(f.DataGridView2.EditingControl)
+                   End Sub
+        Dim TypeAndClick = Sub(dep As String, button As ToolStripItem)
+                               Ui.ClickCell(f.DataGridView2, 0, "dg_DepNo")
+                               Ui.TabThrough(f.DataGridView2, dep)
+                               Ui.Click(f.ToolStrip1, button.Bounds.Location + New Drawing.Size(5, 5))
+                           End Sub
+        Dim Saved = Function() CInt(Db.Scalar("SELECT nDepID FROM tblBatchDetails WHERE FK_tblBatchSummary = @p0 AND tClaimNo = '1'", id))
+        Edit()
+        TypeAndClick("1", f.ts_Save)
+        Assert.Empty(Ui.Messages)
+        Assert.Equal(1, Saved())
+        Edit()
+        TypeAndClick("7", f.ts_Save)
+        Assert.Equal({"At least one row of the datagrid has errors"}, Ui.Messages)
+        Assert.Equal(1, Saved())
+        Ui.Click(f.ToolStrip1, f.ts_Cancel.Bounds.Location + New Drawing.Size(5, 5))
+        Edit()
+        TypeAndClick("0", f.ts_Cancel)
+        Edit()
+        Assert.Equal(1, CInt(f.DataGridView2.Rows(0).Cells("dg_DepNo").Value))
+        f.Close()
+    End Sub
     ''' <summary>The same row checks when editing an open batch: an empty practice and an unknown member
     ''' show their row errors, and Save refuses while a row has one.</summary>
     <Fact>
