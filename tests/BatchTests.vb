@@ -66,7 +66,7 @@ Public Class BatchTests
         ' The last row typed with Tab, and Save Batch Data clicked at once, its practice still being edited.
         Ui.ClickCell(f.DataGridView1, 1, "dg_MemberNo")
         Ui.TabThrough(f.DataGridView1, "1002", "0", "7000001")
-        Ui.Click(f.BindingNavigator1, f.ts_Save.Bounds.Location + New Drawing.Size(5, 5))
+        Ui.ClickItem(f.ts_Save)
         Ui.Pump(100)
 
         Assert.Equal({"Batch Summary Records Saved"}, Ui.Messages)
@@ -215,7 +215,7 @@ Public Class BatchTests
         Assert.Empty(Ui.Messages)
         Assert.Equal({"1 1001 1", "2 1001 0"}, Db.Rows("SELECT tClaimNo, tMemberNo, nDepID FROM tblBatchDetails WHERE FK_tblBatchSummary = @p0 ORDER BY tClaimNo", id).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
         ' Edit again: the rows show as saved, with no error message.
-        Ui.Click(f.ToolStrip1, f.ts_Edit.Bounds.Location + New Drawing.Size(5, 5))
+        Ui.ClickItem(f.ts_Edit)
         Assert.Empty(Ui.Messages)
         Assert.True(f.DataGridView2.Visible)
 
@@ -228,14 +228,14 @@ Public Class BatchTests
         Dim id = Batch(5, "Man", "Open")
         Dim f = Ui.Open(Of galbeRio.frmBatchControl)(menu.ViewOpenBatchesToolStripMenuItem)
         Dim Edit = Sub()
-                       Ui.Click(f.ToolStrip1, f.ts_Edit.Bounds.Location + New Drawing.Size(5, 5))
+                       Ui.ClickItem(f.ts_Edit)
                        Assert.Equal({"1001", "1002"}, f.DataGridView2.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Displayed).Select(Function(r) CStr(r.Cells("dg_MemberNo").Value)))
                        Assert.Null(f.DataGridView2.EditingControl)
                    End Sub
         Dim TypeAndClick = Sub(dep As String, button As ToolStripItem)
                                Ui.ClickCell(f.DataGridView2, 0, "dg_DepNo")
                                Ui.TabThrough(f.DataGridView2, dep)
-                               Ui.Click(f.ToolStrip1, button.Bounds.Location + New Drawing.Size(5, 5))
+                               Ui.ClickItem(button)
                            End Sub
         Dim Saved = Function() CInt(Db.Scalar("SELECT nDepID FROM tblBatchDetails WHERE FK_tblBatchSummary = @p0 AND tClaimNo = '1'", id))
         Edit()
@@ -246,7 +246,7 @@ Public Class BatchTests
         TypeAndClick("7", f.ts_Save)
         Assert.Equal({"At least one row of the datagrid has errors"}, Ui.Messages)
         Assert.Equal(1, Saved())
-        Ui.Click(f.ToolStrip1, f.ts_Cancel.Bounds.Location + New Drawing.Size(5, 5))
+        Ui.ClickItem(f.ts_Cancel)
         Edit()
         TypeAndClick("0", f.ts_Cancel)
         Edit()

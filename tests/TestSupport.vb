@@ -158,6 +158,11 @@ Public Module Ui
         Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
     End Sub
 
+    ''' <summary>Clicks a tool strip's button, as the mouse does.</summary>
+    Public Sub ClickItem(item As ToolStripItem)
+        Click(item.Owner, item.Bounds.Location + New Drawing.Size(5, 5))
+    End Sub
+
     ''' <summary>Types values into a line from its current cell, with Tab after each, as a user does (a blank
     ''' value only tabs past its cell); the last value is left in its cell, still being edited.</summary>
     Public Sub TabThrough(g As DataGridView, ParamArray values() As String)
