@@ -479,6 +479,8 @@ Partial Public Class MySundryCodeClass
             End If
         Catch ex As Exception
             Return -99
+        Finally
+            XConx.Close()
         End Try
     End Function
 
@@ -503,6 +505,8 @@ Partial Public Class MySundryCodeClass
             End If
         Catch ex As Exception
             Return 0
+        Finally
+            XconX.Close()
         End Try
 
     End Function
@@ -530,6 +534,8 @@ Partial Public Class MySundryCodeClass
             End If
         Catch ex As Exception
             Return 0
+        Finally
+            XconX.Close()
         End Try
     End Function
 
@@ -578,11 +584,13 @@ Partial Public Class MySundryCodeClass
             Dim xProviderAttr As New ArrayList
             ' DBNull address fields are skipped, so list positions move up when a line is empty.
             ' If tPosAd3 is null, tPosCode becomes item 5 instead of item 6.
-            For nProvCount As Integer = 0 To xDtSHead.Tables("ProvInfo").Columns.Count - 1
-                If Not IsDBNull(xDtSHead.Tables("ProvInfo").Rows(0).Item(nProvCount)) Then
-                    xProviderAttr.Add(xDtSHead.Tables("ProvInfo").Rows(0).Item(nProvCount))
-                End If
-            Next
+            If xDtSHead.Tables("ProvInfo").Rows.Count > 0 Then
+                For nProvCount As Integer = 0 To xDtSHead.Tables("ProvInfo").Columns.Count - 1
+                    If Not IsDBNull(xDtSHead.Tables("ProvInfo").Rows(0).Item(nProvCount)) Then
+                        xProviderAttr.Add(xDtSHead.Tables("ProvInfo").Rows(0).Item(nProvCount))
+                    End If
+                Next
+            End If
             '6- Put the main claim attributes in the arraylist
             Dim xClaimAttr As New ArrayList
             Dim xStrtDt As String = GetBatchDateReceive(xDtSHead.Tables("ClaimInfo").Rows(0).Item("tBatchNo"))
@@ -618,7 +626,7 @@ Partial Public Class MySundryCodeClass
                 ' An empty xField1 counts as absent, so this is pattern 2 and returns
                 ' "code|description". An unknown code returns an empty string and adds no message.
                 Dim xErrMsg As String = bdQuickFind(My.Settings.conEMED, "tErrCode", Trim(ErrCode), "tblErrCodeAdditional", "", "", "tErrDesc", Nothing)
-                If xErrMsg.Length > 0 Then
+                If Len(xErrMsg) > 0 Then
                     xErrCodeMsg.Add(xErrMsg)
                 End If
                 xRowNo += 1
@@ -689,6 +697,8 @@ Partial Public Class MySundryCodeClass
             End If
         Catch ex As Exception
             Return String.Empty
+        Finally
+            XconX.Close()
         End Try
     End Function
     ''' <summary>
@@ -711,6 +721,8 @@ Partial Public Class MySundryCodeClass
             End If
         Catch ex As Exception
             Return String.Empty
+        Finally
+            XconX.Close()
         End Try
     End Function
 
