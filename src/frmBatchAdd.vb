@@ -30,7 +30,7 @@ Public Class frmBatchAdd
     End Sub
 
     ''' <summary>
-    ''' Runs on both check and uncheck, so a new batch number is reserved either way.
+    ''' Runs on both check and uncheck; a new batch number is reserved only on check.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Dim sFilter As String
@@ -43,6 +43,7 @@ Public Class frmBatchAdd
         Else
             Me.Label5.Visible = True
             Me.ComboBox2.Visible = True
+            Exit Sub
         End If
 
         ' Next number is the current maximum plus one, e.g. max 41 gives 42 and TextBox1 shows
@@ -108,14 +109,7 @@ Public Class frmBatchAdd
 
     Private Sub frmBatchAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        If xSaveOK = False Then
-            ' Nothing is deleted if the reserved row was not loaded into the local table.
-            Dim iRow As DataRow = Me.dsbatch1.tblBatchSummary.FindByid(xPublicID)
-            If Not iRow Is Nothing Then
-                iRow.Delete()
-                Me.TblBatchSummaryTableAdapter2.Update(Me.dsbatch1.tblBatchSummary)
-            End If
-        End If
+        ReleaseReservedBatch()
     End Sub
 
 	Private Sub frmBatchAdd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -147,6 +141,10 @@ Public Class frmBatchAdd
 		xStatus = CheckAllCellInput()
 		' True means the grid is empty or has missing or invalid cells, so nothing is saved.
 		If xStatus = True Then Exit Sub
+		If xPublicID = 0 Then
+			MsgBox("Can not save the batch as its batch number was not reserved")
+			Exit Sub
+		End If
 		If DataGridView1.CurrentRow.ErrorText <> "" Then
 			MsgBox("Can not save the batch as the datagrid have incompleted fields")
 			Me.DataGridView1.CurrentCell = DataGridView1(4, 0)
@@ -191,6 +189,7 @@ Public Class frmBatchAdd
 		Catch ex As Exception
 			MsgBox("Saving not successful")
 			xSaveOK = False
+			Exit Sub
 		End Try
 
 		' here to cascade the batch summary record number into the batch details
@@ -397,8 +396,8 @@ Public Class frmBatchAdd
 			If CDbl(Me.TextBox3.Text) < 1 Or CDbl(Me.TextBox3.Text) > 50 Then
 				Me.Err_frmBatchAdd.SetError(TextBox3, "Value must be between 1 and 50")
 			Else
-				' Clear removes the error from every control, including one set by TextBox2.
-				Me.Err_frmBatchAdd.Clear()
+				' Only the error on TextBox3 is removed; one set by TextBox2 stays.
+				Me.Err_frmBatchAdd.SetError(TextBox3, "")
 			End If
 		Else
 			Me.Err_frmBatchAdd.SetError(TextBox3, "Value must be between 1 and 50")
@@ -415,7 +414,7 @@ Public Class frmBatchAdd
 			If CDbl(Me.TextBox2.Text) < 1 Or CDbl(Me.TextBox2.Text) > 50 Then
 				Me.Err_frmBatchAdd.SetError(TextBox2, "Value must be between 1 and 50")
 			Else
-				Me.Err_frmBatchAdd.Clear()
+				Me.Err_frmBatchAdd.SetError(TextBox2, "")
 			End If
 		Else
 			Me.Err_frmBatchAdd.SetError(TextBox2, "Value must be between 1 and 50")
@@ -484,17 +483,18 @@ Public Class frmBatchAdd
             sqlQuery = "Select @@Identity"
         End If
         Try
-            Dim sqlConn As New SqlConnection(My.Settings.conEMED)
-            Dim sqlcmd As New SqlCommand(sqlCommandText, sqlConn)
-            sqlcmd.Parameters.AddWithValue("@UserName", iUserName)
-            sqlcmd.Parameters.AddWithValue("@Today", Date.Today)
-            sqlConn.Open()
-            sqlcmd.ExecuteScalar()
-            ' @@Identity is read on the same open connection right after the insert, so it returns
-            ' that insert's id.
-            sqlcmd.CommandText = sqlQuery
-            xPublicID = sqlcmd.ExecuteScalar()
-            sqlConn.Close()
+            Using sqlConn As New SqlConnection(My.Settings.conEMED)
+                Dim sqlcmd As New SqlCommand(sqlCommandText, sqlConn)
+                sqlcmd.Parameters.AddWithValue("@UserName", iUserName)
+                sqlcmd.Parameters.AddWithValue("@Today", Date.Today)
+                sqlConn.Open()
+                sqlcmd.ExecuteScalar()
+                ' @@Identity is read on the same open connection right after the insert, so it returns
+                ' that insert's id.
+                sqlcmd.CommandText = sqlQuery
+                xPublicID = sqlcmd.ExecuteScalar()
+                sqlConn.Close()
+            End Using
             ' A new reservation is unsaved, so closing now would remove it.
             xSaveOK = False
 
@@ -507,7 +507,8 @@ Public Class frmBatchAdd
             Me.ComboBox1.SelectedIndex = -1
             Me.ComboBox1.SelectedItem = "Man"
         Catch ex As Exception
-            ' On failure xPublicID keeps its previous value.
+            ' On failure xPublicID is reset, so saving is blocked until a number is reserved.
+            xPublicID = 0
             MsgBox("Could not save the batch - Might cause duplications")
         End Try
     End Sub
@@ -528,13 +529,26 @@ Public Class frmBatchAdd
         End If
     End Sub
 
+    Private Sub ReleaseReservedBatch()
+        If xSaveOK = False Then
+            ' Nothing is deleted if the reserved row was not loaded into the local table.
+            Dim iRow As DataRow = Me.dsbatch1.tblBatchSummary.FindByid(xPublicID)
+            If Not iRow Is Nothing Then
+                iRow.Delete()
+                Me.TblBatchSummaryTableAdapter2.Update(Me.dsbatch1.tblBatchSummary)
+            End If
+        End If
+    End Sub
+
     ''' <summary>
-    ''' Every text change reserves a further number from the per-type maximum and replaces
-    ''' xPublicID; only the row with the latest id is removed on close.
+    ''' Every text change removes the unsaved reservation, then reserves a further number from
+    ''' the per-type maximum and replaces xPublicID.
     ''' </summary>
     Private Sub ComboBox2_TextChanged(sender As Object, e As EventArgs) Handles ComboBox2.TextChanged
         Dim xNewBatch As Integer
         Dim sFilter As String
+
+        ReleaseReservedBatch()
 
         If sender.Text = "Ortho" Then
             xNewBatch = CInt(TblBatchSummaryTableAdapter2.GetMaxBatchNo_Auth("O"))

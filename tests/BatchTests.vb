@@ -101,6 +101,10 @@ Public Class BatchTests
         Dim y = Date.Now.Year
         Assert.Equal({y & "/42-C", y & "/4-O", y & "/8-A"}, {claim.TextBox1.Text, ortho.TextBox1.Text, preAuth.TextBox1.Text})
         Assert.Equal({"A 8", "C 42", "O 4"}, Db.Rows("SELECT tBatchUse, nBatchNo FROM tblBatchSummary WHERE tStatus = 'Reserved' ORDER BY tBatchUse").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+        ' Another Authority Type picked: the number reserved for the first one is given back.
+        preAuth.ComboBox2.SelectedItem = "Ortho"
+        Ui.Pump(50)
+        Assert.Equal({"C 42", "O 4", "O 5"}, Db.Rows("SELECT tBatchUse, nBatchNo FROM tblBatchSummary WHERE tStatus = 'Reserved' ORDER BY tBatchUse, nBatchNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
 
         claim.Close()
         ortho.Close()
@@ -120,6 +124,17 @@ Public Class BatchTests
         Assert.Equal("Value must be between 1 and 50", f.Err_frmBatchAdd.GetError(f.TextBox3))
         Assert.Equal({"The form contains input errors.  The record can not be saved"}, Ui.Messages)
         Assert.Equal(0, f.DataGridView1.RowCount)
+        ' A Start Claim No out of range keeps its error when a valid End Claim No follows.
+        f.TextBox2.Focus()
+        f.TextBox2.Text = "60"
+        f.TextBox3.Focus()
+        f.TextBox3.Text = "2"
+        f.DataGridView1.Focus()
+        Ui.Pump(100)
+        Assert.Equal("Value must be between 1 and 50", f.Err_frmBatchAdd.GetError(f.TextBox2))
+        Assert.Equal(0, f.DataGridView1.RowCount)
+        f.TextBox2.Focus()
+        f.TextBox2.Text = "1"
 
         f.TextBox3.Focus()
         f.TextBox3.Text = "2"
