@@ -97,9 +97,13 @@ Partial Public Class frmClaim
                 For j = 0 To xRecCnt - 1
                     ' Units come from the xUnits field and the date from
                     ' ClaimEntryVariables.xServiceDT, not from the parameters. A line matching
-                    ' dependant, tariff and units is reported as 7 whether or not the date
-                    ' matches.
-                    If (Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") = xDep) And (Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") = xTariff) And
+                    ' dependant, tariff and units, but not all five fields, is reported as 7 whether
+                    ' or not the date matches.
+                    If (Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") = xDep) And (Ds_Rec_T1.Tables(1).Rows(j)("dServIn") = ClaimEntryVariables.xServiceDT) And
+                     (Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") = xTariff) And (Ds_Rec_T1.Tables(1).Rows(j)("nUnits") = xUnits) And (Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt") = xAmt) Then
+                        dummyText = "9|" & dummyText & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt")
+                        Return dummyText
+                    ElseIf (Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") = xDep) And (Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") = xTariff) And
                     (Ds_Rec_T1.Tables(1).Rows(j)("nUnits") = xUnits) Then
                         dummyText = "7|" & dummyText & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt")
                         Return dummyText
@@ -164,13 +168,18 @@ Partial Public Class frmClaim
             Da_Rec_T2 = New SqlDataAdapter(xDummyText, conn)
             cb_rec_t2 = New SqlCommandBuilder(Da_Rec_T2)
             Da_Rec_T2.Fill(Ds_Rec_T1, "tblClaimDetail")
-            If (Ds_Rec_T1.Tables(1).Rows(i)("tDepNo") = xDep) And (Ds_Rec_T1.Tables(1).Rows(i)("dServIn") = ClaimEntryVariables.xServiceDT) And
-               (Ds_Rec_T1.Tables(1).Rows(i)("tTariffCode") = xTariff) And (Ds_Rec_T1.Tables(1).Rows(i)("nUnits") = xUnits) And (Ds_Rec_T1.Tables(1).Rows(i)("tLineAmt") = xAmt) Then
-                dummyText = "6|" & dummyText & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tLineAmt")
-            Else
-                dummyText = "0|" & dummyText & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(i)("tLineAmt")
-                Continue For
-            End If
+            xRecCnt = Ds_Rec_T1.Tables("tblClaimDetail").Rows.Count
+            For j = 0 To xRecCnt - 1
+                If (Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") = xDep) And (Ds_Rec_T1.Tables(1).Rows(j)("dServIn") = ClaimEntryVariables.xServiceDT) And
+                   (Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") = xTariff) And (Ds_Rec_T1.Tables(1).Rows(j)("nUnits") = xUnits) And (Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt") = xAmt) Then
+                    dummyText = "6|" & xBatchNo1 & "|" & xClaimNo1 & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt")
+                    Return dummyText
+                Else
+                    dummyText = "0|" & xBatchNo1 & "|" & xClaimNo1 & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tDepNo") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("dServIn") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tTariffCode") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("nUnits") & "|" & Ds_Rec_T1.Tables(1).Rows(j)("tLineAmt")
+                    Continue For
+                End If
+            Next
+            Ds_Rec_T1.Tables("tblClaimDetail").Clear()
         Next
         Return dummyText
     End Function
@@ -237,7 +246,7 @@ Partial Public Class frmClaim
             ErrMain.SetError(sender, "A Scheme must be selected")
             cb_Scheme.Focus()
         Else
-            Dim xSchemeCode1, xSchemeCode2 As Integer
+            Dim xSchemeCode1, xSchemeCode2 As String
             Dim xSchemeCode3 As String
             Dim xSchemeID As Integer = cb_Scheme.SelectedValue
             Dim xNewSchemeID As Integer
@@ -253,7 +262,7 @@ Partial Public Class frmClaim
             Catch ex As Exception
 
             End Try
-            ' The codes are Integers, so if any lookup throws, both can stay 0 and compare as
+            ' If any lookup throws, both codes can stay Nothing and compare as
             ' equal.
             If xSchemeCode1 = xSchemeCode2 Then
                 ErrMain.SetError(sender, "")
