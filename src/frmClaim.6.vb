@@ -172,10 +172,12 @@ Partial Public Class frmClaim
     End Sub
 
     ''' <summary>
-    ''' Shared by both practitioner boxes. The treating practitioner is valid only within the group
-    ''' practice in TPracticeNoTextBox, so an empty group number fails before any lookup.
+    ''' Shared by both practitioner boxes, but only the treating practitioner is checked. It is
+    ''' valid only within the group practice in TPracticeNoTextBox, so an empty group number fails
+    ''' before any lookup.
     ''' </summary>
     Private Sub tTreatPracNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TRefPracNoTextBox.Validating, tTreatPracNo.Validating
+        If sender Is TRefPracNoTextBox Then Exit Sub
         Dim xSender As String = sender.controls.Owner.Name
         ' Cleared first so every exit leaves xPracType as the found discipline or empty.
         xPracType = String.Empty
@@ -247,7 +249,7 @@ Partial Public Class frmClaim
             TRefNoTextBox_Validating(TRefNoTextBox, Nothing)
             NTotAmtTextBox.Focus()
         End If
-
+        dia.Dispose()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
@@ -262,6 +264,7 @@ Partial Public Class frmClaim
             TMemberNoTextBox_Validating(TMemberNoTextBox, Nothing)
 
         End If
+        dia.Dispose()
     End Sub
     Private Sub FillPractice(ByVal xBatchPrac As String)
         TPracticeNoTextBox.Text = xBatchPrac
