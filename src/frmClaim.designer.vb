@@ -558,7 +558,7 @@ Partial Class frmClaim
         'TPayIndListBox
         '
         Me.TPayIndListBox.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.TPayIndListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblClaimHeaderBindingSource, "tPayInd", True))
+        Me.TPayIndListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.TblClaimHeaderBindingSource, "tPayInd", True))
         Me.TPayIndListBox.Items.AddRange(New Object() {"N", "Y"})
         Me.TPayIndListBox.Location = New System.Drawing.Point(142, 72)
         Me.TPayIndListBox.Margin = New System.Windows.Forms.Padding(2)

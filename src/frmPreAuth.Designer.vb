@@ -445,7 +445,7 @@ Partial Class frmPreAuth
         'TPayIndListBox
         '
         Me.TPayIndListBox.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.TPayIndListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblPAHeaderBindingSource, "tPayInd", True))
+        Me.TPayIndListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.TblPAHeaderBindingSource, "tPayInd", True))
         Me.TPayIndListBox.Items.AddRange(New Object() {"N", "Y"})
         Me.TPayIndListBox.Location = New System.Drawing.Point(142, 72)
         Me.TPayIndListBox.Margin = New System.Windows.Forms.Padding(2)
