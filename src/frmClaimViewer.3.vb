@@ -123,15 +123,17 @@ Partial Public Class frmClaimViewer
     Private Sub TRefPracNoTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         TblMHCPTableAdapter1.FillByPracticeNo(DsClaims.tblMHCP, TRefPracNoTextBox.Text)
 
-        If DsClaims.lstViewHCP.Count > 0 Then
-            Me.Label3.Text = DsClaims.lstViewHCP(0).tTitle + " " + DsClaims.lstViewHCP(0).tInitials + " " + DsClaims.lstViewHCP(0).tSurname
+        If DsClaims.tblMHCP.Count > 0 Then
+            Me.Label3.Text = DsClaims.tblMHCP(0).tTitle + " " + DsClaims.tblMHCP(0).tInitials + " " + DsClaims.tblMHCP(0).tSurname
             Me.Label20.Text = MySundryCodeClass.GetNetworkLabel(TPracticeNoTextBox.Text, TRefPracNoTextBox.Text)
 
         Else
             Me.Label3.Text = "Unknown Practicioner"
         End If
-        If IsDBNull(TRefPracNoTextBox.Text) = True Then
+        If TRefPracNoTextBox.Text = "" Then
             Me.Label3.Visible = False
+        Else
+            Me.Label3.Visible = True
         End If
 
     End Sub
@@ -151,8 +153,8 @@ Partial Public Class frmClaimViewer
         Try
             Dim zHdr As Integer
             ' Under Option Strict Off, the text is converted to Integer implicitly. Empty or
-            ' non-numeric text throws, the Catch below swallows it, and lstErrors keeps whatever
-            ' rows it already held.
+            ' non-numeric text throws, and the Catch below empties lstErrors so no rows of
+            ' another claim remain.
             zHdr = Me.IDTextBox.Text
             ' Constraints are turned off so that error rows whose related rows are not loaded can
             ' still be filled.
@@ -160,7 +162,7 @@ Partial Public Class frmClaimViewer
             Me.LstErrorsTableAdapter1.FillByHeaderID(Me.DsClaims.lstErrors, zHdr)
 
         Catch ex As Exception
-
+            Me.DsClaims.lstErrors.Clear()
         End Try
 
     End Sub
@@ -168,10 +170,12 @@ Partial Public Class frmClaimViewer
         ' Code to display titles for User Info
         DsClaims.EnforceConstraints = False
 
-        ' With no member number the table is not refilled, so the label below reads whatever rows
-        ' tblMemScheme already contains.
+        ' With no member number the table is emptied instead of refilled, so the label below
+        ' shows an unknown member.
         If Me.TMemberNoTextBox.Text <> "" Then
             Me.TblMemSchemeTableAdapter1.FillByMemberandScheme(Me.DsClaims.tblMemScheme, Me.TMemberNoTextBox.Text, Me.tb_SchemeID.Text)
+        Else
+            Me.DsClaims.tblMemScheme.Clear()
         End If
         If Me.DsClaims.tblMemScheme.Count > 0 Then
             Me.Label1.Text = Me.DsClaims.tblMemScheme(0).tMM_Title + " " +
