@@ -179,6 +179,15 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
+    Public Sub UnknownMemberNumberIsShownAsUnknown()
+        Dim viewer = Open()
+        Type(viewer.TMemberNoTextBox, "9999", viewer.TPracticeNoTextBox)
+        Assert.Equal("Unknown Member", viewer.Label1.Text)
+        Ui.Answer("Cancel")
+        CloseAll(viewer)
+    End Sub
+
+    <Fact>
     Public Sub PayIndicatorMustBeYOrN()
         Dim viewer = Open()
         viewer.TabControl1.SelectedTab = viewer.TabPage4
