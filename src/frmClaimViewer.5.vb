@@ -12,6 +12,7 @@ Partial Public Class frmClaimViewer
     Private Sub SaveData(Optional ByVal xID As Integer = 0)
         Dim ErrStr As String = String.Empty
         Dim tmp As Boolean = False
+        Me.Validate()
         'test if all fieds are alright
         For Each ctl As TabPage In TabControl1.TabPages
             ' Only direct children of each tab page are scanned, and only the first error text
@@ -70,8 +71,9 @@ Partial Public Class frmClaimViewer
             If DsClaims.HasChanges() Then
                 If MessageBox.Show("Changes has been made - Select Cancel if you do not want to save the changes", "ITooth Messages", MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.Cancel Then
                     With DsClaims
-                        ' Cancel rolls back header edits only; detail edits stay pending.
+                        ' Cancel rolls back both header and detail edits.
                         .tblClaimHeader.RejectChanges()
+                        .tblClaimDetail.RejectChanges()
                     End With
                     Exit Sub
                 Else
@@ -231,6 +233,7 @@ Partial Public Class frmClaimViewer
             tbPracticeNo.DataBindings("Text").WriteValue()
             tbTreatingNo.DataBindings("Text").WriteValue()
         End If
+        dia.Dispose()
     End Sub
 
     Private Sub TextBox8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox8.Validating

@@ -159,9 +159,16 @@ Public Class ViewerTests
         viewer.Button2.PerformClick()
         Assert.False(viewer.Button2.Visible)
         Assert.False(grid.Columns("blnReverseRequestCol").Visible)
+
+        ' Cancel at the save prompt: the tick put on line 2 is neither saved nor offered again on closing.
+        viewer.Button1.PerformClick()
+        grid.Rows(1).Cells("blnReverseRequestCol").Value = True
+        Ui.Answer("Cancel")
+        viewer.Button1.PerformClick()
         CloseAll(viewer)
-        Assert.Equal(2, Ui.Messages.Count)
+        Assert.Equal(3, Ui.Messages.Count)
         Assert.True(CBool(Db.Scalar("SELECT blnReverseRequest FROM tblClaimDetail WHERE id = @p0", Line1)))
+        Assert.True(IsDBNull(Db.Scalar("SELECT blnReverseRequest FROM tblClaimDetail WHERE id = @p0", Line2)))
     End Sub
 
     <Fact>
