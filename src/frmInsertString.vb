@@ -25,6 +25,7 @@ Public Class frmInsertString
         If Me.Text = "Enter ICD Codes" Then
             If ValidICDCode = True Then
                 OK_Button.Enabled = True
+                Label2.Visible = False
             Else
                 Label2.Visible = True
                 Label2.Text = "Invalid ICD code entered"
