@@ -103,15 +103,16 @@ Partial Public Class frmPreAuth
             Try
                 For iDetRowCount = 0 To iDteRowCounted - 1
                     ' Branches are tried in order and the first hit returns. A line matching
-                    ' dependant, tariff and units reports 7 even when the service date also
-                    ' matches. Units are compared with the xUnits field.
+                    ' dependant, service date, tariff and units reports 7 only when the amount
+                    ' differs. Units are compared with the xUnits field.
                     If pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tDepNo") = xDep And pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tTariffCode") = paTariff And _
-                            pdspreauthHeader.Tables(1).Rows(iDetRowCount)("nUnits") = xUnits Then
-                        ' Exact duplicate - Count 7
+                            pdspreauthHeader.Tables(1).Rows(iDetRowCount)("dServIn") = PAEntryVariables.paServiceDT And _
+                            pdspreauthHeader.Tables(1).Rows(iDetRowCount)("nUnits") = xUnits And pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tLineAmt") <> xAmt Then
+                        ' Amount differs - Count 7
                         xResult = "7" & "|" & xResult & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tLineAmt")
                         Return xResult
                     ElseIf pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tDepNo") = xDep And pdspreauthHeader.Tables(1).Rows(iDetRowCount)("dServIn") = PAEntryVariables.paServiceDT And _
-                            pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tTariffCode") = paTariff Then
+                            pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tTariffCode") = paTariff And pdspreauthHeader.Tables(1).Rows(iDetRowCount)("nUnits") <> xUnits Then
                         'Quantity Differs - Count 8
                         xResult = "8" & "|" & xResult & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRowCount)("tLineAmt")
                         Return xResult
@@ -177,24 +178,29 @@ Partial Public Class frmPreAuth
             xHdrID = pdspreauthHeader.Tables(0).Rows(iRowCount).Item("id")
             xBatchNo = pdspreauthHeader.Tables(0).Rows(iRowCount).Item("tBatchNo")
             xClaimNo = pdspreauthHeader.Tables(0).Rows(iRowCount).Item("tClaimNo")
-            ' This is overwritten on each pass, so only the last header's comparison is returned.
-            xResult = xBatchNo & "|" & xClaimNo
+            ' This is overwritten on each pass, so unless an exact duplicate returns early, only the
+            ' last header's comparison is returned.
+            xResult = "0" & "|" & xBatchNo & "|" & xClaimNo
 
             Dim pSelDets As String = "Select tDepNo,dServIn,tTariffCode, nUnits,tToothNo,tLineAmt from tblClaimDetail where FK_HeaderID = " & xHdrID
             Dim pda As New SqlDataAdapter(pSelDets, pConn)
             Dim pcb As New SqlCommandBuilder(pda)
 
-            ' Detail rows are not cleared here, so Tables(1) keeps the lines of every header read
-            ' so far. Only row number iRowCount is compared, one line per header.
+            ' Details go into the same DataSet, so "tblPADetail" is Tables(1). It is cleared after
+            ' each header, and every line of the header is compared.
             pda.Fill(pdspreauthHeader, "tblPADetail")
 
-            If pdspreauthHeader.Tables(1).Rows(iRowCount)("tDepNo") = xDep And pdspreauthHeader.Tables(1).Rows(iRowCount)("dServIn") = PAEntryVariables.paServiceDT And _
-                pdspreauthHeader.Tables(1).Rows(iRowCount)("tTariffCode") = paTariff And pdspreauthHeader.Tables(1).Rows(iRowCount)("nUnits") = xUnits And _
-                pdspreauthHeader.Tables(1).Rows(iRowCount)("tLineAmt") = xAmt Then ' Exact duplicate
-                xResult = "6" & "|" & xResult & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tLineAmt")
-            Else
-                xResult = "0" & "|" & xResult & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iRowCount)("tLineAmt")
-            End If
+            For iDetRow As Integer = 0 To pdspreauthHeader.Tables(1).Rows.Count - 1
+                If pdspreauthHeader.Tables(1).Rows(iDetRow)("tDepNo") = xDep And pdspreauthHeader.Tables(1).Rows(iDetRow)("dServIn") = PAEntryVariables.paServiceDT And _
+                    pdspreauthHeader.Tables(1).Rows(iDetRow)("tTariffCode") = paTariff And pdspreauthHeader.Tables(1).Rows(iDetRow)("nUnits") = xUnits And _
+                    pdspreauthHeader.Tables(1).Rows(iDetRow)("tLineAmt") = xAmt Then ' Exact duplicate
+                    xResult = "6" & "|" & xBatchNo & "|" & xClaimNo & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tLineAmt")
+                    Return xResult
+                Else
+                    xResult = "0" & "|" & xBatchNo & "|" & xClaimNo & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tDepNo") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("dServIn") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tTariffCode") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("nUnits") & "|" & pdspreauthHeader.Tables(1).Rows(iDetRow)("tLineAmt")
+                End If
+            Next iDetRow
+            pdspreauthHeader.Tables("tblPADetail").Clear()
         Next iRowCount
         Return xResult
     End Function
