@@ -244,6 +244,7 @@ Partial Public Class frmPreAuth
 
     Private Sub tTreatPracNo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TRefPracNoTextBox.Validating, tTreatPracNo.Validating
 
+        If sender Is TRefPracNoTextBox Then Exit Sub
         Dim xvalidForm As String = sender.controls.owner.name
         'Test for the Treating Practicioner
         'This Field is Mandatory
@@ -315,6 +316,7 @@ Partial Public Class frmPreAuth
             TRefNoTextBox_Validating(TRefNoTextBox, Nothing)
             NTotAmtTextBox.Focus()
         End If
+        xForm.Dispose()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
@@ -329,6 +331,7 @@ Partial Public Class frmPreAuth
             xMemberChanged = True
             TMemberNoTextBox_Validating(TMemberNoTextBox, Nothing)
         End If
+        xForm.Dispose()
     End Sub
 
     Private Sub frmPreAuth_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
