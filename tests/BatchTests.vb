@@ -173,7 +173,7 @@ Public Class BatchTests
         Return id
     End Function
 
-    ''' <summary>Batches added after an earlier one, whose type the form shows first (issue 11): the refill on
+    ''' <summary>Batches added after an earlier one, whose type the form shows first: the refill on
     ''' reserving the number blanks the bound Batch Type, while Mono's combo box keeps "Man" selected under it.
     ''' A pre-auth batch takes "Man" picked from the list after its Authority Type; a claim batch keeps the "Man"
     ''' the code sets; View Open Batches lists both.</summary>
@@ -236,7 +236,7 @@ Public Class BatchTests
 
         f.Close()
     End Sub
-    ''' <summary>Save record or Cancel clicked while a detail cell is still being typed (issue 22): the value
+    ''' <summary>Save record or Cancel clicked while a detail cell is still being typed: the value
     ''' typed is saved, or refused with the row checks' message, or dropped; the next Edit shows the rows.</summary>
     <Fact>
     Public Sub ViewOpenBatches_SaveOrCancelClickedWhileACellIsTyped_SavesChecksOrDropsIt()

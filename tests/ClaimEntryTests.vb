@@ -1,5 +1,4 @@
-''' <summary>Job 4, Enter Claims (frmClaim opened from Form1 with Tag "2"), the checks it rests on and the
-''' issue-7 mends in frmClaim.</summary>
+''' <summary>Job 4, Enter Claims (frmClaim opened from Form1 with Tag "2"), and the checks it rests on.</summary>
 <Collection("db")>
 Public Class ClaimEntryTests
     Public Const BatchNo As String = "2011/223-C"
@@ -102,7 +101,7 @@ Public Class ClaimEntryTests
         Assert.Equal("Posted", Db.Scalar("SELECT tStatus FROM tblBatchSummary WHERE id = @p0", BatchID))
         Dim report = IO.File.ReadAllText(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Reports", "2011_223-C.txt"))
         Assert.Contains("Member 1002", report)
-        ' Issue 14.7: each claim's total is its own, and the batch total their sum.
+        ' Each claim's total is its own, and the batch total their sum.
         Assert.Equal({"700.00", "400.00"}, report.Split({vbCrLf, vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("Claim total")).Select(Function(l) l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)(2)))
         Assert.Contains("Batch total: 2 claims   Claimed 1100.00", report)
         f.Close()
@@ -114,7 +113,7 @@ Public Class ClaimEntryTests
         Ui.TabThrough(f.TblClaimDetailDataGridView, dep, "", "15/06/2011", tariff, "", tooth, "1", amount, "", "", "", "", "", icd)
     End Sub
 
-    ''' <summary>Issue 14.1: claim 1 saved while the control total has the focus; claim 2's member
+    ''' <summary>Claim 1 saved while the control total has the focus; claim 2's member
     ''' is looked up, so its dependant is accepted.</summary>
     <Fact>
     Public Sub NextClaimsMemberIsLookedUpAfterTheSave()
@@ -134,7 +133,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 14.2 and 14.3: Save takes the line still being typed (claim 1) and a line left
+    ''' <summary>Save takes the line still being typed (claim 1) and a line left
     ''' for the new-row line (claim 2), as .NET's Validate does; the batch posts.</summary>
     <Fact>
     Public Sub SaveTakesTheLineBeingTypedOrLeft()
@@ -158,7 +157,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 14.4: a third line goes in through the new-row line, clicked as a user does; each
+    ''' <summary>A third line goes in through the new-row line, clicked as a user does; each
     ''' line keeps its own row, and the lines balance the claim.</summary>
     <Fact>
     Public Sub ThirdLineGoesInThroughTheNewRowLine()
@@ -189,7 +188,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 14.5: the Paid box shows its choice under Mono, and Y is picked with the keys.</summary>
+    ''' <summary>The Paid box shows its choice under Mono, and Y is picked with the keys.</summary>
     <Fact>
     Public Sub PaidBoxShowsItsChoiceAndTakesY()
         Dim f = OpenWithBatch()
@@ -201,7 +200,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 14.6: in the member finder, the member picked by its row header is handed back.</summary>
+    ''' <summary>In the member finder, the member picked by its row header is handed back.</summary>
     <Fact>
     Public Sub FindMemberHandsBackTheRowPickedByItsHeader()
         Dim f = OpenWithBatch()
@@ -216,7 +215,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 7 item 3: a first line left without an amount is dropped on Save with the code's
+    ''' <summary>A first line left without an amount is dropped on Save with the code's
     ''' message, and the line after it is saved as line 1.</summary>
     <Fact>
     Public Sub SaveDropsAFirstLineWithoutAmount()
@@ -266,7 +265,7 @@ Public Class ClaimEntryTests
         Return CType(p.GetValue(f), ErrorProvider).GetError(c)
     End Function
 
-    ''' <summary>Issue 7.2: a dependant that does not exist, then its service date: the message and the
+    ''' <summary>A dependant that does not exist, then its service date: the message and the
     ''' cancel, no IndexOutOfRangeException from the empty member/dependant table.</summary>
     <Fact>
     Public Sub UnknownDependantShowsItsMessageOnTheServiceDate()
@@ -281,7 +280,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 7.7: the duplicate check gets the line's tooth number, so the same line already
+    ''' <summary>The duplicate check gets the line's tooth number, so the same line already
     ''' claimed for that tooth is found (severity 9) and marked.</summary>
     <Fact>
     Public Sub SameLineForTheSameToothIsMarkedAsDuplicate()
@@ -301,7 +300,7 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
-    ''' <summary>Issue 7.8: an invalid ICD code puts its message on the ICD cell (not on Add Lines)
+    ''' <summary>An invalid ICD code puts its message on the ICD cell (not on Add Lines)
     ''' and keeps the user there.</summary>
     <Fact>
     Public Sub InvalidIcdIsMarkedOnTheIcdCell()

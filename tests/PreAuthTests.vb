@@ -1,5 +1,4 @@
-''' <summary>Job 5, Enter Pre-Auths (frmPreAuth opened from Form1 with Tag "2"), its rules and the mends of
-''' issues 6 and 7 in frmPreAuth.</summary>
+''' <summary>Job 5, Enter Pre-Auths (frmPreAuth opened from Form1 with Tag "2") and its rules.</summary>
 <Collection("db")>
 Public Class PreAuthTests
     Public Const BatchNo As String = "2026/1-A"
@@ -183,7 +182,7 @@ Public Class PreAuthTests
         Ui.TabThrough(f.TblClaimDetailDataGridView, dep, "", "2011-06-01", tariff, "", tooth, "1", amount)
     End Sub
 
-    ''' <summary>Issue 14 in Enter Pre-Auths: the focus leaving the lines with the last line still typed
+    ''' <summary>In Enter Pre-Auths, the focus leaving the lines with the last line still typed
     ''' validates it, as .NET's grid does, so the balance offers the save. Cancelled, the line keeps its one row
     ''' and the box clicked does not hold the mouse (the message box took the button's release); on to the
     ''' new-row line, the save is offered again and takes the one line.</summary>

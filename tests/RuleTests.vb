@@ -2,8 +2,8 @@ Imports galbeRio.MySundryCodeClass
 Imports iToothSharedCode
 
 ''' <summary>The rules the claim jobs rest on, through the program's own code against the stand-in:
-''' ICD codes and quick lookups (issue 3), tariff amounts, modifiers, the clinical run and the batch
-''' report (issue 5).</summary>
+''' ICD codes and quick lookups, tariff amounts, modifiers, the clinical run and the batch
+''' report.</summary>
 <Collection("db")>
 Public Class RuleTests
     Public Sub New()
