@@ -454,7 +454,6 @@ Partial Public Class MySundryCodeClass
         Dim xConsider As String
         Try
             XConx.Open()
-            XCommx = New SqlCommand
             XCommx = New SqlCommand("Select nTariffNHRPLAmt, fCharge from tblTariff where tTariffCode = @xTar AND tSchemeCode = @xScheme And (dActiveDate <= convert(datetime,@xDate,103)) AND (dInActiveDate >= Convert(DateTime,@xDate,103)) And fk_id_dicipline = @xType", XConx)
             XCommx.Parameters.AddWithValue("@xTar", If(xTar, String.Empty))
             XCommx.Parameters.AddWithValue("@xScheme", If(xScheme, String.Empty))
@@ -494,8 +493,7 @@ Partial Public Class MySundryCodeClass
             Dim xXResDataSet As New DataSet
             Dim xadapterx As SqlDataAdapter
             XconX.Open()
-            Dim xcommX As New SqlCommand
-            xcommX = New SqlCommand("Select Max(tClaimNo) as MaxNo from tblClaimHeader where tBatchNo like '%A'", XconX)
+            Dim xcommX As New SqlCommand("Select Max(tClaimNo) as MaxNo from tblClaimHeader where tBatchNo like '%A'", XconX)
             xadapterx = New SqlDataAdapter(xcommX)
             xadapterx.Fill(xXResDataSet, "AuthNo")
             If xXResDataSet.Tables("AuthNo").Rows.Count > 0 Then
@@ -522,8 +520,7 @@ Partial Public Class MySundryCodeClass
             Dim xXResDataSet As New DataSet
             Dim xadapterx As SqlDataAdapter
             XconX.Open()
-            Dim xcommX As New SqlCommand
-            xcommX = New SqlCommand("Select dBatchReceive from tblBatchSummary where tBatchNo like @xBatchNo", XconX)
+            Dim xcommX As New SqlCommand("Select dBatchReceive from tblBatchSummary where tBatchNo like @xBatchNo", XconX)
             xcommX.Parameters.AddWithValue("@xBatchNo", If(xBatchNo, String.Empty))
             xadapterx = New SqlDataAdapter(xcommX)
             xadapterx.Fill(xXResDataSet, "Batches")
@@ -686,8 +683,7 @@ Partial Public Class MySundryCodeClass
             Dim xXResDataSet As New DataSet
             Dim xadapterx As SqlDataAdapter
             XconX.Open()
-            Dim xcommX As New SqlCommand
-            xcommX = New SqlCommand("Select tSchemeName from tblSchemeTable where id = " + xSchemeID.ToString, XconX)
+            Dim xcommX As New SqlCommand("Select tSchemeName from tblSchemeTable where id = " + xSchemeID.ToString, XconX)
             xadapterx = New SqlDataAdapter(xcommX)
             xadapterx.Fill(xXResDataSet, "Scheme")
             If xXResDataSet.Tables("Scheme").Rows.Count > 0 Then
@@ -710,8 +706,7 @@ Partial Public Class MySundryCodeClass
             Dim xXResDataSet As New DataSet
             Dim xadapterx As SqlDataAdapter
             XconX.Open()
-            Dim xcommX As New SqlCommand
-            xcommX = New SqlCommand("Select tSchemeCode from tblSchemeTable where id = " + xSchemeID.ToString, XconX)
+            Dim xcommX As New SqlCommand("Select tSchemeCode from tblSchemeTable where id = " + xSchemeID.ToString, XconX)
             xadapterx = New SqlDataAdapter(xcommX)
             xadapterx.Fill(xXResDataSet, "Scheme")
             If xXResDataSet.Tables("Scheme").Rows.Count > 0 Then

@@ -429,7 +429,6 @@ Public Class frmBatchAdd
 		HasErrors = False
 		' A copy of the list: Mono's ErrorProvider adds its icon to the parent when asked.
 		For Each xControl As Control In Me.GroupBox_AddNew.Controls.Cast(Of Control).ToList()
-			Dim xx As String = xControl.Name.ToString
 			If Me.Err_frmBatchAdd.GetError(xControl).Length > 0 Then
 				HasErrors = True
 				Exit For
