@@ -256,9 +256,9 @@ Partial Public Class frmClaim
                 ' 12. With no "|", the whole string is used.
                 xNewSchemeID = CInt(xSchemeCode3.Substring(xSchemeCode3.IndexOf("|") + 1, Len(xSchemeCode3) - (xSchemeCode3.IndexOf("|")) - 1))
                 xSchemeCode3 = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", CStr(xNewSchemeID), "tblSchemeTable", "", "", "tSchemeCode", Nothing)
-                xSchemeCode2 = CStr(xSchemeCode3.Substring(xSchemeCode3.IndexOf("|") + 1, Len(xSchemeCode3) - (xSchemeCode3.IndexOf("|")) - 1))
+                xSchemeCode2 = xSchemeCode3.Substring(xSchemeCode3.IndexOf("|") + 1, Len(xSchemeCode3) - (xSchemeCode3.IndexOf("|")) - 1)
                 xSchemeCode3 = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "id", CStr(xSchemeID), "tblSchemeTable", "", "", "tSchemeCode", Nothing)
-                xSchemeCode1 = CStr(xSchemeCode3.Substring(xSchemeCode3.IndexOf("|") + 1, Len(xSchemeCode3) - (xSchemeCode3.IndexOf("|")) - 1))
+                xSchemeCode1 = xSchemeCode3.Substring(xSchemeCode3.IndexOf("|") + 1, Len(xSchemeCode3) - (xSchemeCode3.IndexOf("|")) - 1)
             Catch ex As Exception
 
             End Try
