@@ -492,7 +492,6 @@ Public Class frmBatchAdd
                 ' that insert's id.
                 sqlcmd.CommandText = sqlQuery
                 xPublicID = sqlcmd.ExecuteScalar()
-                sqlConn.Close()
             End Using
             ' A new reservation is unsaved, so closing now would remove it.
             xSaveOK = False
