@@ -135,9 +135,6 @@ Public Class BatchTests
         Assert.Equal(0, f.DataGridView1.RowCount)
         f.TextBox2.Focus()
         f.TextBox2.Text = "1"
-
-        f.TextBox3.Focus()
-        f.TextBox3.Text = "2"
         f.DataGridView1.Focus()
         Ui.Pump(100)
         Dim grid = f.DataGridView1
