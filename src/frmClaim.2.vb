@@ -109,12 +109,14 @@ Partial Public Class frmClaim
             End If
         Next
 SkipUpdate:
-        ' A detail save error is shown but does not stop the batch check below.
+        ' A detail save error is shown and ends the save: the lines stay on the form and the batch
+        ' is not checked.
         Try
             TblClaimDetailBindingSource.EndEdit()
             TblClaimDetailTableAdapter.Update(DsClaims.tblClaimDetail)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Save Claim Details Error")
+            Exit Sub
         End Try
         ' A zero from GetClaimNo is taken as the batch being complete, so it is posted, rules are
         ' run and the report is exported. Any other value opens a fresh header and line for the
@@ -354,7 +356,7 @@ SkipUpdate:
                     If j > TblClaimDetailDataGridView.ColumnCount - 1 Then
                         Exit For
                     End If
-                    MyCell = TblClaimDetailDataGridView((j), (curRowIdx) + i)
+                    MyCell = TblClaimDetailDataGridView((j), (curRowIdx))
                     item = TblClaimDetailDataGridView.Columns(j).Visible
                     If item Then
                         MyCell.Value = sLine(indx).TrimStart()

@@ -255,9 +255,10 @@ Partial Public Class frmClaim
             If IsDate(txtval) = True Then
                 'calculates the age of the dependant
                 Dim tmpDOB As Date = CDate(DsClaims.lstMemberDependant.Rows(0).Item("dDOB"))
-                ' DateDiff by year counts calendar year boundaries, not birthdays. Someone born on
-                ' 31 December and treated the next day on 1 January gets age 1.
+                ' DateDiff by year counts calendar year boundaries, so a year is taken off when the
+                ' birthday falls after the service date in its year.
                 Dim tmpDiff As Integer = DateDiff(DateInterval.Year, tmpDOB, xServiceDT)
+                If tmpDOB.AddYears(tmpDiff) > xServiceDT Then tmpDiff -= 1
 
                 'sets the Dependant's datetime in the grid
                 TblClaimDetailDataGridView.CurrentRow.Cells("dgvDepBirthDate").Value = tmpDOB
@@ -467,7 +468,7 @@ Partial Public Class frmClaim
             Dim tmptooth As String
             tmptooth = cell.EditedFormattedValue
 
-            If IsDBNull(tmptooth) Then
+            If String.IsNullOrEmpty(tmptooth) Then
                 LineError(senderGrid, e)
                 senderGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "This tariff code demands tooth numbers to be entered"
             Else
@@ -484,7 +485,7 @@ Partial Public Class frmClaim
             'Unit code validation
             Dim tmpUnitField As String
             tmpUnitField = cell.EditedFormattedValue
-            If tmpUnitField = "" OrElse CDec(tmpUnitField) = 0 Then
+            If Not IsNumeric(tmpUnitField) OrElse CDec(tmpUnitField) = 0 Then
                 LineError(senderGrid, e)
                 senderGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "This tariff code demands units to be entered"
             Else
@@ -502,7 +503,7 @@ Partial Public Class frmClaim
             Dim tmpUnitField As String
             tmpUnitField = cell.EditedFormattedValue
             'ISSUE: UnitField must be greater than 0 but not more than 1
-            If tmpUnitField = "" OrElse CDec(tmpUnitField) > 1 OrElse CDec(tmpUnitField) = 0 Then
+            If Not IsNumeric(tmpUnitField) OrElse CDec(tmpUnitField) > 1 OrElse CDec(tmpUnitField) = 0 Then
                 LineError(senderGrid, e)
                 senderGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "The units can not be nothing or more than 1"
             Else
@@ -514,8 +515,8 @@ Partial Public Class frmClaim
 
         If cell.ColumnIndex = 9 Then
             ' xUnits is stored even when the checks above fail. It feeds the amount split and the
-            ' duplicate check in column 10. A blank cell stores 0.
-            xUnits = If(cell.EditedFormattedValue = "", 0, cell.EditedFormattedValue)
+            ' duplicate check in column 10. A blank or non-numeric cell stores 0.
+            xUnits = If(IsNumeric(cell.EditedFormattedValue), cell.EditedFormattedValue, 0)
         End If
 
         If cell.ColumnIndex = 10 Then
@@ -527,7 +528,9 @@ Partial Public Class frmClaim
             Dim dupTariffAmt As Decimal
 
             ' dupTariffAmt keeps the amount as typed, so the duplicate check sees the charged
-            ' value, not an adjusted one.
+            ' value, not an adjusted one. A blank or non-numeric amount skips the amount split and
+            ' the duplicate check.
+            If Not IsNumeric(cell.EditedFormattedValue) Then Exit Sub
             tmptariffAmt = cell.EditedFormattedValue
             tmpMember = row.Cells("dgvDepNo").Value
 

@@ -280,6 +280,22 @@ Public Class ClaimEntryTests
         f.Close()
     End Sub
 
+    ''' <summary>A tooth tariff with its tooth left empty is marked, and the age counts birthdays.</summary>
+    <Fact>
+    Public Sub EmptyToothIsMarkedAndTheAgeCountsBirthdays()
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Type(f, 0, "dgvDepNo", "1")
+        Type(f, 0, "dgvServiceDate", "15/02/2011")
+        Type(f, 0, "dgvTariffCode", "8201")
+        Type(f, 0, "DataGridViewTextBoxColumn17", "")
+        Type(f, 0, "dgvUnits", "1")
+        Dim row = f.TblClaimDetailDataGridView.Rows(0)
+        Assert.Equal("This tariff code demands tooth numbers to be entered", row.Cells("DataGridViewTextBoxColumn17").ErrorText)
+        Assert.Equal(5, CInt(row.Cells("dgvDepAge").Value))
+        f.Close()
+    End Sub
+
     ''' <summary>The duplicate check gets the line's tooth number, so the same line already
     ''' claimed for that tooth is found (severity 9) and marked.</summary>
     <Fact>
@@ -328,17 +344,8 @@ Public Class ClaimEntryTests
         Type(f, 0, "dgvDepNo", "0")
         Type(f, 0, "dgvServiceDate", "15/06/2011")
         Type(f, 0, "dgvTariffCode", "8101")
-        Ui.OnDialog("frmModifier", Sub(d)
-                                       Dim m = CType(d, galbeRio.frmModifier)
-                                       m.DataGridView1.CurrentCell = m.DataGridView1.Rows(0).Cells("colModifierCode")
-                                       m.TextBox1.Text = "400"
-                                       m.OK_Button.PerformClick()
-                                   End Sub)
         Dim g = f.TblClaimDetailDataGridView
-        g.CurrentCell = g.Rows(0).Cells("dgvMod")
-        g.BeginEdit(False)
-        CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-        g.NotifyCurrentCellDirty(True)
+        Ui.TickModifier(g)
         Type(f, 0, "dgvUnits", "1")
         Dim row = g.Rows(0)
         Assert.Empty(Ui.Messages)

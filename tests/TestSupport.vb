@@ -163,6 +163,21 @@ Public Module Ui
         Click(item.Owner, item.Bounds.Location + New Drawing.Size(5, 5))
     End Sub
 
+    ''' <summary>The modifier box (dgvMod) of a grid's first line ticked; frmModifier, when it opens, gets its
+    ''' first modifier picked for a claim of 400 and OK.</summary>
+    Public Sub TickModifier(g As DataGridView)
+        OnDialog("frmModifier", Sub(d)
+                                    Dim m = CType(d, galbeRio.frmModifier)
+                                    m.DataGridView1.CurrentCell = m.DataGridView1.Rows(0).Cells("colModifierCode")
+                                    m.TextBox1.Text = "400"
+                                    m.OK_Button.PerformClick()
+                                End Sub)
+        g.CurrentCell = g.Rows(0).Cells("dgvMod")
+        g.BeginEdit(False)
+        CType(g.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+        g.NotifyCurrentCellDirty(True)
+    End Sub
+
     ''' <summary>Types values into a line from its current cell, with Tab after each, as a user does (a blank
     ''' value only tabs past its cell); the last value is left in its cell, still being edited.</summary>
     Public Sub TabThrough(g As DataGridView, ParamArray values() As String)
