@@ -65,13 +65,14 @@ Partial Public Class frmPreAuth
             TblPAHeaderBindingSource.EndEdit()
             Try
                 ' The header is written first so that PA_Number can be read back from the current
-                ' row and stamped on every detail line. If the update throws, xClaimNo keeps its
-                ' default of 0.
+                ' row and stamped on every detail line. If the update throws, the error is shown
+                ' and the save ends, so no line is saved without its number.
                 TblPAHeaderTableAdapter1.Update(DsPreAuth.tblPAHeader)
                 row = TblPAHeaderBindingSource.Current.row
                 xClaimNo = row("PA_Number") 'Let us hope that this brings back the claim number custom generated using the SP
             Catch ex As Exception
-
+                MsgBox(ex.Message, , "Save Claim Header Error")
+                Exit Sub
             End Try
 
 
@@ -110,6 +111,7 @@ Partial Public Class frmPreAuth
                 TblPADetailTableAdapter1.Update(DsPreAuth.tblPADetail)
             Catch ex As Exception
                 MsgBox(ex.Message, , "Save Claim Details Error")
+                Exit Sub
             End Try
 
             ' A result of 0 means the batch has no claims left. The batch is then marked Posted,
@@ -140,8 +142,8 @@ Partial Public Class frmPreAuth
 
         End If
 
-        ' These resets run on every path past the Cancel check, including a finished batch, so the
-        ' next claim starts out of balance with no member selected.
+        ' These resets run on every path past the Cancel check that saved, including a finished
+        ' batch, so the next claim starts out of balance with no member selected.
         TInBalanceTextBox.BackColor = Color.White
         TInBalanceTextBox.Text = "N"
         TPayIndListBox.Text = "N"
@@ -323,7 +325,7 @@ Partial Public Class frmPreAuth
                     If xColNo > (TblClaimDetailDataGridView.ColumnCount - 1) Then 'Make sure not to exceed the visible columns in the grid
                         Exit For
                     End If
-                    xWho = TblClaimDetailDataGridView(xColNo, startRowIndex + xCnt)
+                    xWho = TblClaimDetailDataGridView(xColNo, startRowIndex)
                     xAAA = TblClaimDetailDataGridView.Columns(xColNo).Visible
 
                     ' Hidden columns are skipped without using up a pasted value. Example: with

@@ -76,9 +76,9 @@ Partial Public Class frmPreAuth
                 Dim ServiceDate As String = cell.EditedFormattedValue
                 Dim MemberNO As String = dgv.Rows(e.RowIndex).Cells(3).Value
                 ' A member number of 99 or a date of 99999 bypasses the membership and date
-                ' checks.
+                ' checks. Only a real date is kept as the service date.
                 If MemberNO = "99" Or ServiceDate = "99999" Then
-                    PAEntryVariables.paServiceDT = CDate(ServiceDate)
+                    If IsDate(ServiceDate) Then PAEntryVariables.paServiceDT = CDate(ServiceDate)
                     Exit Sub
                 End If
 
@@ -108,8 +108,9 @@ Partial Public Class frmPreAuth
 
                     ' Both comparisons are strict, so a service date equal to the benefit start or
                     ' the exit date falls outside the period. The outcome is only a message box;
-                    ' the edit is not cancelled.
-                    If (CDate(ServiceDate) > CDate(DsClaims.lstMemberDependant.Rows(0)("dSchemeBen"))) And (CDate(ServiceDate) < lastDate) Then
+                    ' the edit is not cancelled. Text that is not a date skips this check and is marked
+                    ' below.
+                    If Not IsDate(ServiceDate) OrElse ((CDate(ServiceDate) > CDate(DsClaims.lstMemberDependant.Rows(0)("dSchemeBen"))) And (CDate(ServiceDate) < lastDate)) Then
                         ' GOOD
                     Else
                         'Date entered not within contribution period
@@ -121,10 +122,10 @@ Partial Public Class frmPreAuth
                     PAEntryVariables.paServiceDT = CDate(ServiceDate) 'checked this 09-June-2009
                     'paDateOFBirth
                     Dim paDOB As Date = DsClaims.lstMemberDependant.Rows(0)("dDOB")
-                    ' DateDiff by year counts calendar year boundaries, not birthdays. A birth on
-                    ' the last day of one year and a service on the first day of the next give an
-                    ' age of 1.
+                    ' DateDiff by year counts calendar year boundaries, so a year is taken off when
+                    ' the birthday falls after the service date in its year.
                     Dim paAge As Integer = DateDiff(DateInterval.Year, paDOB, PAEntryVariables.paServiceDT)
+                    If paDOB.AddYears(paAge) > PAEntryVariables.paServiceDT Then paAge -= 1
 
                     TblClaimDetailDataGridView.CurrentRow.Cells("dgvDepBirthDate").Value = paDOB
                     TblClaimDetailDataGridView.CurrentRow.Cells("dgvDepAge").Value = paAge
@@ -279,7 +280,7 @@ Partial Public Class frmPreAuth
             ' Units are required only when the tariff's units flag is Y.
             If cell.ColumnIndex = 9 And xFUnits = "Y" Then
                 Dim units As String = cell.EditedFormattedValue
-                If units = "" OrElse CDec(units) = 0 Then
+                If Not IsNumeric(units) OrElse CDec(units) = 0 Then
                     LineError(dgv, e)
                     dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "This tariff code demands units to be entered"
                 Else
@@ -293,7 +294,7 @@ Partial Public Class frmPreAuth
             ' cell error text set by the check above.
             If cell.ColumnIndex = 9 Then
                 Dim units As String = cell.EditedFormattedValue
-                If units = "" OrElse CDec(units) > 1 Then
+                If Not IsNumeric(units) OrElse CDec(units) > 1 Then
                     LineError(dgv, e)
                     dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "The units can not be nothing or more than 1"
                 Else
@@ -305,14 +306,14 @@ Partial Public Class frmPreAuth
 
 
             If cell.ColumnIndex = 9 Then
-                ' Stored for the amount split in column 10. A blank cell stores 0.
-                xUnits = If(cell.EditedFormattedValue = "", 0, cell.EditedFormattedValue)
+                ' Stored for the amount split in column 10. A blank or non-numeric cell stores 0.
+                xUnits = If(IsNumeric(cell.EditedFormattedValue), cell.EditedFormattedValue, 0)
             End If
 
             'Get amount charged
             If cell.ColumnIndex = 10 Then
-                ' An empty amount skips the amount split and the duplicate check.
-                If cell.EditedFormattedValue = "" Then Exit Sub
+                ' An empty or non-numeric amount skips the amount split and the duplicate check.
+                If Not IsNumeric(cell.EditedFormattedValue) Then Exit Sub
                 Dim lineAmt As Decimal = CDec(cell.EditedFormattedValue) 'paLineAmt, paTariffAmt
                 'if ortho tariff codes - skip
                 If Not String.IsNullOrEmpty(dgvrow.Cells("tModifier").EditedFormattedValue) Then
@@ -325,7 +326,7 @@ Partial Public Class frmPreAuth
                     Catch ex As Exception
                     End Try
 
-                    If chk_Ort.Length > 1 And chk_Ort(2) = "Ortho" Then
+                    If chk_Ort IsNot Nothing AndAlso chk_Ort.Length > 2 AndAlso chk_Ort(2) = "Ortho" Then
                         Exit Sub
                     End If
 

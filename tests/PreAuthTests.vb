@@ -163,6 +163,28 @@ Public Class PreAuthTests
         f.Dispose()
     End Sub
 
+    ''' <summary>The age counts birthdays, and the amount of a line whose tariff was changed after its
+    ''' modifier was picked is taken.</summary>
+    <Fact>
+    Public Sub AgeCountsBirthdaysAndAModifierLinesChangedTariffTakesItsAmount()
+        Dim f = OpenWithBatch()
+        Header(f, "400")
+        Dim g = f.TblClaimDetailDataGridView
+        Type(f, 0, "dgvDepNo", "1")
+        Type(f, 0, "dgvServiceDate", "2011-02-15")
+        Type(f, 0, "dgvTariffCode", "8101")
+        Assert.Equal(5, CInt(g.Rows(0).Cells("dgvDepAge").Value))
+        Ui.TickModifier(g)
+        Type(f, 0, "dgvTariffCode", "8201")
+        Type(f, 0, "dgvToothNo", "11")
+        Type(f, 0, "dgvUnits", "1")
+        Type(f, 0, "dgvLineAmt", "400")
+        Type(f, 0, "dgvAddLines", "")
+        Assert.Equal({"8008", "400"}, {CStr(g.Rows(0).Cells("tModifier").Value), CDec(g.Rows(0).Cells("TariffAmount").Value).ToString("0")})
+        Assert.Empty(Ui.Messages)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub DuplicateCheckComparesTheToothNumber()
         Dim claimHeader = Seed.Insert("INSERT INTO tblClaimHeader (tBatchNo, tClaimNo, tMemberNo, tPracticeNo) VALUES ('2011/223-C', '1', '1001', '7000001')")
