@@ -38,7 +38,8 @@ Partial Public Class frmClaimViewer
         Else
             zTariff = MyCurrentRow.Cells("dgv2Tariff").Value.ToString
         End If
-        xUnits = MyCurrentRow.Cells("dgv2Units").Value
+        ' A line saved without units counts 0 units.
+        xUnits = MND(MyCurrentRow.Cells("dgv2Units").Value)
         Dim SchemeID As Integer
         If String.IsNullOrEmpty(TextBox5.Text) Then
             SchemeID = DsClaims.tblMemScheme.Rows(0).Item("FK_SchemeID")
@@ -113,9 +114,9 @@ Partial Public Class frmClaimViewer
             Dim zmsg As String = myCurrentCell.EditedFormattedValue
             If IsDate(zmsg) Then
                 ClaimViewerVariables.zServiceDT = zmsg
-                ' Reuses the dependant already loaded, for example by the column 4 lookup, and
-                ' queries only when the table is empty. Row 0 supplies the birth date.
-                If DsClaims.lstMemberDependant.Rows.Count = 0 Then
+                ' Reuses the dependant already loaded, for example by the column 4 lookup, when it
+                ' is this line's, and queries otherwise. Row 0 supplies the birth date.
+                If DsClaims.lstMemberDependant.Rows.Count = 0 OrElse DsClaims.lstMemberDependant.Rows(0)("nDepId").ToString <> DataGridView2.CurrentRow.Cells("dgv2Dep").Value.ToString Then
                     Dim DepNo As Int32
                     Try
                         DepNo = DataGridView2.CurrentRow.Cells("dgv2Dep").Value
@@ -128,10 +129,17 @@ Partial Public Class frmClaimViewer
                         GoTo NextDep1
                     End Try
                 End If
+                ' A dependant that the lookup does not find gets the same age error.
+                If DsClaims.lstMemberDependant.Rows.Count = 0 Then
+                    Call LineError(dgv, e)
+                    dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = "The patient's age could not be calculated"
+                    GoTo NextDep1
+                End If
                 zDOB = DsClaims.lstMemberDependant.Rows(0)("dDOB")
-                ' DateDiff with DateInterval.Year counts year boundaries crossed, not birthdays. A
-                ' birth on the last day of a year and a service on the next day gives an age of 1.
+                ' DateDiff with DateInterval.Year counts year boundaries crossed, so a year is taken
+                ' off when the birthday falls after the service date in its year.
                 zAge = DateAndTime.DateDiff(DateInterval.Year, zDOB, ClaimViewerVariables.zServiceDT, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+                If zDOB.AddYears(zAge) > ClaimViewerVariables.zServiceDT Then zAge -= 1
                 DataGridView2.CurrentRow.Cells("DDepBirthdateDataGridViewTextBoxColumn").Value = zDOB
                 DataGridView2.CurrentRow.Cells("NDepAgeDataGridViewTextBoxColumn").Value = zAge
                 dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
@@ -273,11 +281,11 @@ NextDep1:
             End If
         End If
 
-        ' Units are demanded only when the last tariff lookup set xFUnits to "Y". A blank entry
-        ' counts as 0 and is rejected.
+        ' Units are demanded only when the last tariff lookup set xFUnits to "Y". A blank or
+        ' non-numeric entry counts as 0 and is rejected.
         If myCurrentCell.ColumnIndex = 10 And xFUnits = "Y" Then
             Dim zUnits1 As String = myCurrentCell.EditedFormattedValue
-            If String.IsNullOrEmpty(zUnits1) Then
+            If Not IsNumeric(zUnits1) Then
                 zUnits1 = "0"
             End If
             ' Replaces the units read from the committed cell, so the amount calculations use the
@@ -298,7 +306,9 @@ NextDep1:
         End If
 
         ' Column 11 is the claimed amount. When blnFlagMed is ticked, no amounts are recalculated.
+        ' A blank or non-numeric amount recalculates nothing either.
         If myCurrentCell.ColumnIndex = 11 Then
+            If Not IsNumeric(myCurrentCell.EditedFormattedValue) Then Exit Sub
             Dim zAmt As Decimal = myCurrentCell.EditedFormattedValue
             If myCurrentRow.Cells("blnFlagMed").EditedFormattedValue = True Then
 

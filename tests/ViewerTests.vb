@@ -194,6 +194,26 @@ Public Class ViewerTests
         CloseAll(viewer)
     End Sub
 
+    ''' <summary>Edit Claim Details: a service date edited takes the birth date and age (in birthdays) of
+    ''' the line's own dependant, and one of a dependant without a record is marked.</summary>
+    <Fact>
+    Public Sub EditedServiceDateTakesTheLinesOwnDependantsAge()
+        Line(Claim1, 3, 7, "Nobody", "8101", "", 100, 100, 0)
+        Db.Exec("UPDATE tblClaimDetail SET nUnits = NULL WHERE id = @p0", Line2)
+        Dim viewer = Open()
+        Dim g = viewer.DataGridView2
+        viewer.TabControl1.SelectedTab = viewer.TabPage5
+        Ui.Pump(50)
+        For Each r In {1, 0, 2}
+            EditCell(g, r, "DServInDataGridViewTextBoxColumn1", "2011-02-15")
+        Next
+        Dim ages = g.Rows.Cast(Of DataGridViewRow).Take(2).Select(Function(x) CDate(x.Cells("DDepBirthdateDataGridViewTextBoxColumn").Value).ToString("yyyy-MM-dd") & " " & x.Cells("NDepAgeDataGridViewTextBoxColumn").Value.ToString)
+        Assert.Equal({"1970-05-01 40", "2005-03-01 5"}, ages)
+        Assert.Equal("The patient's age could not be calculated", g.Rows(2).Cells("DServInDataGridViewTextBoxColumn1").ErrorText)
+        Assert.Empty(Ui.Messages)
+        CloseAll(viewer)
+    End Sub
+
     <Fact>
     Public Sub PayIndicatorMustBeYOrN()
         Dim viewer = Open()
