@@ -48,8 +48,8 @@ Public Class frmAddModifier
             ' last row for one: the line is committed and the count cleared first.
             If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso MySundryCodeClass.xNewRowEditing.GetValue(DataGridView1) Then TblModifierBindingSource.EndEdit() : MySundryCodeClass.xNewRowEditing.SetValue(DataGridView1, False)
             DataGridView1.AllowUserToAddRows = False
-            TblModifierBindingSource.Filter = "tTariffCode = " & ComboBox1.SelectedValue & _
-                   " AND tSchemeCode = " & ComboBox2.SelectedValue
+            TblModifierBindingSource.Filter = "tTariffCode = '" & ComboBox1.SelectedValue & _
+                   "' AND tSchemeCode = '" & ComboBox2.SelectedValue & "'"
             DataGridView1.AllowUserToAddRows = True
             ' Mono's grid adds the list row before RowEnter's defaults reach it; a row without them
             ' left the filter on its commit, in the middle of the grid's add.
@@ -88,11 +88,12 @@ Public Class frmAddModifier
             Else
                 Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
                 ' xLineErr is one counter for the whole form, not per row. Any passing check
-                ' lowers it, and the row error clears only once it reaches zero.
+                ' lowers it, and the row error clears only once it reaches zero and no cell of the
+                ' row still shows an error.
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 Then
+                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             End If
@@ -107,7 +108,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 Then
+                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             Else
@@ -125,7 +126,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 Then
+                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             Else
@@ -140,7 +141,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 Then
+                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             End If
@@ -172,10 +173,10 @@ Public Class frmAddModifier
             Exit Sub
         End If
         If Dgr.IsNewRow Or sender Is Nothing Then
-            ' CDate uses the current culture, so "31/12/yyyy" parses only under a day-first date
-            ' format.
+            ' CDate uses the current culture, which reads "01/01/yyyy" the same either way; the
+            ' year's last day is built from its parts.
             Dgr.Cells("DActiveDateDataGridViewTextBoxColumn").Value = CDate("01/01/" & DateTime.Now.Year)
-            Dgr.Cells("DInactiveDateDataGridViewTextBoxColumn").Value = CDate("31/12/" & DateTime.Now.Year)
+            Dgr.Cells("DInactiveDateDataGridViewTextBoxColumn").Value = New Date(DateTime.Now.Year, 12, 31)
             Dgr.Cells("TTariffCodeDataGridViewTextBoxColumn").Value = ComboBox1.SelectedValue
             Dgr.Cells("TSchemeCodeDataGridViewTextBoxColumn").Value = ComboBox2.SelectedValue
             Dgr.Cells("tPracType").Value = ComboBox3.SelectedValue
@@ -196,6 +197,9 @@ Public Class frmAddModifier
             ' Mono's grid, entered from a row above its new-row line, takes the list row added for it
             ' for that line, and cancels it at the next cell: committed here, the row stays.
             If sender Is Nothing AndAlso Dgr.IsNewRow Then TblModifierBindingSource.EndEdit()
+        ElseIf TypeOf Dgr.DataBoundItem Is DataRowView AndAlso (CType(Dgr.DataBoundItem, DataRowView).Row.RowState And (DataRowState.Unchanged Or DataRowState.Modified)) <> 0 Then
+            ' A row already in the database is entered: its changes are stamped again.
+            xIsNewRow = False
         End If
 
     End Sub
@@ -315,7 +319,8 @@ Public Class frmAddModifier
         ' This prevents changes to the log fields for an entry that has only been added.
         ' Mono's DataView reports each stamp below as a list change again: xStamping stops the loop.
         ' Mono's grid has no current row while it removes the one deleted with the Delete key.
-        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping And DataGridView1.CurrentRow IsNot Nothing Then
+        ' Another row's add, committed or copied, leaves an unchanged current row unstamped.
+        If DsTariffAdd.HasChanges And Not (xIsNewRow) And Not xStamping And DataGridView1.CurrentRow IsNot Nothing AndAlso TypeOf DataGridView1.CurrentRow.DataBoundItem Is DataRowView AndAlso CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row.RowState = DataRowState.Modified Then
             xStamping = True
             ' Stamps the grid's current row, whatever row raised the list change.
             Dim x3Row As DataGridViewRow = DataGridView1.CurrentRow

@@ -699,9 +699,9 @@ Public Class frmClaimEdit
                                     Dim StrSqlInsert As String = Nothing
                                     Dim tDescriptor As String = "SL - Claim overcharged - Agreed rates allowed"
 
-                                    ' A scheme without an overprice code returns here. The amounts
-                                    ' are already updated, and DeletebiID below does not run.
-                                    If Not String.IsNullOrEmpty(strArraySchemeDetails(2).ToString) Then AddErr = strArraySchemeDetails(2) Else Exit Sub
+                                    ' A scheme without an overprice code logs no error: the
+                                    ' connection is closed and the error row is still deleted.
+                                    If Not String.IsNullOrEmpty(strArraySchemeDetails(2).ToString) Then AddErr = strArraySchemeDetails(2) Else conErr.Close() : GoTo DeleteErrorRow
                                     Dim DateOfProcessing As String = String.Empty
                                     Dim strErr As String = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "tDes1", AddErr, "tblValueList", String.Empty, String.Empty, "id", "tValue")
                                     Dim strArr() As String = strErr.Split("|")
@@ -772,6 +772,7 @@ Public Class frmClaimEdit
                     Else
                         MsgBox("Row deleted - No update required")
                     End If
+DeleteErrorRow:
                     Try
                         TblClaimErrTableAdapter.DeletebiID(DelID)
                     Catch ex As Exception
@@ -804,9 +805,10 @@ Public Class frmClaimEdit
                     iToothSharedCode.TariffCalcs.doModifiercalc(My.Settings.conEMED, StrModifierPercentFirst, TariffCode, strTreatingPracNetwork, ClaimEntryVariables.xDicipline, decClaimAmount, decClaimLineAmount, datClaimDetailDateofService.ToString("yyyy-MM-dd"), Integer.Parse(StrModifierPercentSecond))
                 End If
                 ' The branches below read decClaimAmount after the modifier calculation. A value
-                ' of 0 ends here before any update, and DeletebiID is not run.
+                ' of 0 ends here before any update, DeletebiID is not run and the row stays in the grid.
                 If decClaimAmount = 0 Then
                     MsgBox("A value for the modifier could not be determined.  The requested delete action has been aborted")
+                    e.Cancel = True
                     Exit Sub
                 ElseIf decClaimAmount < decClaimLineAmount Then
                     ' Below the line amount: the benefit takes the calculated value and the member
@@ -823,7 +825,8 @@ Public Class frmClaimEdit
 
                     'Lets insert an SL error 555 or scheme OP error
                     Dim tDescriptor As String = "SL - Claim overcharged - Agreed rates allowed"
-                    If Not String.IsNullOrEmpty(strArraySchemeDetails(2).ToString) Then AddErr = strArraySchemeDetails(2) Else Exit Sub
+                    ' A scheme without an overprice code logs no error; the error row is still deleted.
+                    If Not String.IsNullOrEmpty(strArraySchemeDetails(2).ToString) Then AddErr = strArraySchemeDetails(2) Else conDelUpdate.Close() : GoTo DeleteModifierErrorRow
 
                     Dim DateOfProcessing As String = String.Empty
                     Dim strErr As String = MySundryCodeClass.bdQuickFind(My.Settings.conEMED, "tDes1", AddErr, "tblValueList", String.Empty, String.Empty, "id", "tValue")
@@ -881,6 +884,7 @@ Public Class frmClaimEdit
                     conDelUpdate.Open()
                     SQLCmdDelUpdate.ExecuteNonQuery()
                 End If
+DeleteModifierErrorRow:
                 Try
                     TblClaimErrTableAdapter.DeletebiID(DelID)
                 Catch ex As Exception

@@ -90,6 +90,17 @@ Public Class AdminTests
         Ui.Pump(100)
     End Sub
 
+    ''' <summary>Edit Claims: the claim's node picked under Open, then Edit Errors: its errors in the grid.</summary>
+    Private Function OpenErrors(header As Long) As galbeRio.frmClaimEdit
+        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
+        f.ComboBox1.SelectedItem = "Open"
+        Ui.Pump(200)
+        SelectNode(f, "1 - (" & header & ")")
+        f.Button2.PerformClick()
+        Ui.Pump(200)
+        Return f
+    End Function
+
     ''' <summary>A batch with its claims: one line per amount (tariff 8101, member 1001 dependant 0).</summary>
     Private Function Claim(batchID As Long, batchNo As String, claimNo As String, ParamArray amounts() As Decimal) As Long
         Dim header = Seed.Insert("INSERT INTO tblClaimHeader (tBatchNo, tClaimNo, tMemberNo, tPracticeNo, tTreatingPracNo, FK_SchemeID, FK_MemberID, nTotAmt) VALUES (@p0, @p1, '1001', '7000001', '7000001', @p2, @p3, @p4)",
@@ -139,12 +150,7 @@ Public Class AdminTests
         Dim batchNo = thisYear & "/1-C"
         Batch(batchNo, "Open")
         Dim header = Claim(1, batchNo, "1", 300)
-        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
-        f.ComboBox1.SelectedItem = "Open"
-        Ui.Pump(200)
-        SelectNode(f, "1 - (" & header & ")")
-        f.Button2.PerformClick()
-        Ui.Pump(200)
+        Dim f = OpenErrors(header)
         TypeCell(f.DataGridView1, 0, 0, "9")
         MoveTo(f.DataGridView1, 6)
         Assert.Equal({"The line number entered is not valid for this claim"}, Ui.Messages)
@@ -163,12 +169,7 @@ Public Class AdminTests
         For Each e In {"510|Invalid tooth number", "520|Tooth already extracted"}
             Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, @p2, 0, @p3, @p3, 'CR')", header, detail, e.Split("|"c)(0), e.Split("|"c)(1))
         Next
-        Dim f = Ui.Open(Of galbeRio.frmClaimEdit)(menu.EditClaimsToolStripMenuItem)
-        f.ComboBox1.SelectedItem = "Open"
-        Ui.Pump(200)
-        SelectNode(f, "1 - (" & header & ")")
-        f.Button2.PerformClick()
-        Ui.Pump(200)
+        Dim f = OpenErrors(header)
         Dim g = f.DataGridView1
         ' Each error in turn: its row header clicked, then the Delete key (the second after the first's message).
         For i = 1 To 2
@@ -183,6 +184,31 @@ Public Class AdminTests
         Assert.Equal({250D, 50D}, {CDec(line(0)), CDec(line(1))})
         Dim errs = Db.Rows("SELECT tErrCode, tErrType FROM tblClaimErr WHERE FK_CLaimDetailID = @p0", detail)
         Assert.Equal({"555|SL"}, errs.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1)))
+        Assert.Equal(1, g.Rows.Count)
+    End Sub
+
+    ''' <summary>A scheme without an overprice code: the last error of an overcharged line deleted is
+    ''' deleted in the database too. A modifier line whose modifier gives no value keeps its error.</summary>
+    <Fact>
+    Public Sub EditClaims_DeletingAnErrorWithoutOverpriceCodeOrModifierValue()
+        Dim batchNo = thisYear & "/1-C"
+        Batch(batchNo, "Open")
+        Db.Exec("UPDATE tblSchemeTable SET tOverPriceCode = NULL")
+        Dim header = Claim(1, batchNo, "1", 300, 300)
+        Dim details = Db.Rows("SELECT id FROM tblClaimDetail ORDER BY nLineNo").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray()
+        Db.Exec("UPDATE tblClaimDetail SET tFlagModifier = 'Y', tModifier = '9999' WHERE id = @p0", details(0))
+        For Each d In details
+            Seed.Insert("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_CLaimDetailID, FK_ErrorID, tErrCode, nCount, tErrReason, tErrMsg, tErrType) VALUES (@p0, @p1, 0, '510', 0, 'Invalid tooth number', 'Invalid tooth number', 'CR')", header, d)
+        Next
+        Dim f = OpenErrors(header)
+        Dim g = f.DataGridView1
+        For Each row In {0, 1}
+            Ui.Click(g, New Drawing.Point(10, g.GetRowDisplayRectangle(row, False).Top + 5))
+            PressKey(f, Keys.Delete)
+        Next
+
+        Assert.Equal({"A value for the modifier could not be determined.  The requested delete action has been aborted", "Row deleted and accepted tariff amount updated to R250"}, Ui.Messages)
+        Assert.Equal({details(0)}, Db.Rows("SELECT FK_CLaimDetailID FROM tblClaimErr").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
         Assert.Equal(1, g.Rows.Count)
     End Sub
 
@@ -321,6 +347,52 @@ Public Class AdminTests
         Assert.Equal({60D, CObj("Changed")}, {CDec(m(0)), m(1)})
         Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM tblModifier")))
         Assert.Empty(Ui.Messages)
+    End Sub
+
+    ''' <summary>An invalid flag keeps its row error when another cell of the row passes, so the save is refused;
+    ''' an edit made after a modifier was added on the new-row line is stamped Changed.</summary>
+    <Fact>
+    Public Sub ManageModifiers_AnInvalidCellBlocksTheSaveAndAnEditAfterAnAddIsStamped()
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Dim g = f.DataGridView1
+        TypeOnNewRowLine(f, "8010")
+        TypeCell(g, 0, 6, "X")
+        MoveTo(g, 2)
+        TypeCell(g, 0, 2, "8101")
+        MoveTo(g, 3)
+        f.btnSave.PerformClick()
+        Assert.Equal({"Errors exist in the datagrid.  Correct these and try to save again"}, Ui.Messages)
+        TypeCell(g, 0, 6, "Y")
+        MoveTo(g, 7)
+        TypeCell(g, 0, 7, "60")
+        MoveTo(g, 8)
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+
+        Assert.True(f.IsDisposed)
+        Dim rows = Db.Rows("SELECT tModifierCode, fPercentageInd, nPercentage, tLogActivity FROM tblModifier ORDER BY tModifierCode")
+        Assert.Equal({"8008|Y|60.00|Changed", "8010|||Add"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+    End Sub
+
+    <Fact>
+    Public Sub ManageModifiers_ATariffCodeWithLettersListsItsModifiers()
+        Seed.Insert("INSERT INTO tblTariff (tTariffCode, tSchemeCode, FK_ID_Dicipline, dActiveDate, dInActiveDate, nTariffNHRPLAmt, fCharge, fUnits, fTooth, fMOD) VALUES ('A810', '10', '54', '2000-01-01', '2099-12-31', 100, 'T', 'N', 'N', 'Y')")
+        Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, tSchemeCode, tPracType) VALUES ('8020', 'A810', '2000-01-01', '2099-12-31', '10', '54')")
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        Ui.Pick(f.ComboBox1, f.ComboBox1.Items.Cast(Of DataRowView).ToList().FindIndex(Function(r) CStr(r("tTariffCode")) = "A810"))
+        Assert.Equal({"8020"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+    End Sub
+
+    ''' <summary>Under a month-first culture the new-row line still gets the year's first and last days.</summary>
+    <Fact>
+    Public Sub ManageModifiers_TheNewRowLineTakesTheYearsLastDayUnderAMonthFirstCulture()
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Dim f = Ui.Open(Of galbeRio.frmAddModifier)(menu.ManageModifiersToolStripMenuItem)
+        TypeOnNewRowLine(f, "8010")
+        f.btnSave.PerformClick()
+        Ui.Pump(200)
+        Dim r = Db.Rows("SELECT dActiveDate, dInactiveDate FROM tblModifier WHERE tModifierCode = '8010'").Rows(0)
+        Assert.Equal({New Date(Now.Year, 1, 1), New Date(Now.Year, 12, 31)}, {CDate(r(0)), CDate(r(1))})
     End Sub
 
     <Fact>
