@@ -93,7 +93,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
+                If xLineErr = 0 And Not HasCellErrors(Dgv.Rows(e.RowIndex)) Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             End If
@@ -108,7 +108,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
+                If xLineErr = 0 And Not HasCellErrors(Dgv.Rows(e.RowIndex)) Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             Else
@@ -126,7 +126,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
+                If xLineErr = 0 And Not HasCellErrors(Dgv.Rows(e.RowIndex)) Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             Else
@@ -141,7 +141,7 @@ Public Class frmAddModifier
                 If xLineErr <> 0 Then
                     xLineErr = xLineErr - 1
                 End If
-                If xLineErr = 0 And Not Dgv.Rows(e.RowIndex).Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "") Then
+                If xLineErr = 0 And Not HasCellErrors(Dgv.Rows(e.RowIndex)) Then
                     Dgv.Rows(e.RowIndex).ErrorText = ""
                 End If
             End If
@@ -217,6 +217,10 @@ Public Class frmAddModifier
         xLineErr += 1
         ThisView.Rows(e.RowIndex).ErrorText = "The line has " & xLineErr & " errors."
     End Sub
+    ''' <summary>True while a cell of the row still shows an error; its row error then stays.</summary>
+    Private Function HasCellErrors(ByVal Row As DataGridViewRow) As Boolean
+        Return Row.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.ErrorText <> "")
+    End Function
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         TblModifierBindingSource.CancelEdit()
         ToolStripStatusLabel1.Text = "All edits cancelled"
