@@ -119,8 +119,8 @@ Public Class frmAddModifier
         If sHeader = "Percentage" Then
             strPercent = CType(CurrentDgvCell.EditedFormattedValue, String)
             ' The flag is read from the cell's committed Value, not its edited text, and compared
-            ' case-sensitively.
-            strPrcTp = MNS(CurrentDgvRow.Cells("FPercentageIndDataGridViewTextBoxColumn").Value)
+            ' in either case, as the flag check accepts it.
+            strPrcTp = MNS(CurrentDgvRow.Cells("FPercentageIndDataGridViewTextBoxColumn").Value).ToUpper
             If strPrcTp = "Y" And MND(strPercent) > 0 Then
                 Dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = ""
                 If xLineErr <> 0 Then

@@ -416,9 +416,9 @@ Partial Public Class frmPreAuth
 
             'ICD set??
             If cell.ColumnIndex = 17 Then
-                If xICDset = True Then
+                If xICDset = True AndAlso dgvrow.Index > 0 Then
                     ' When ICD codes were already entered on an earlier line, they are copied from
-                    ' the row directly above. This needs a row above the current one.
+                    ' the row directly above, when there is one.
                     dgvrow.Cells("dgvICD").Value = TblClaimDetailDataGridView.Rows(dgvrow.Index - 1).Cells("dgvICD").Value
                     TblClaimDetailDataGridView.CurrentRow.Cells("dgvICDCode").Value = "Y"
                 End If

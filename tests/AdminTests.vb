@@ -330,6 +330,7 @@ Public Class AdminTests
         Assert.Equal({anna, Seed.MemberDetailID, anna, mary}, lines)
     End Sub
 
+    ''' <summary>The flag, typed in lower case, lets its percentage pass and the edit is saved.</summary>
     <Fact>
     Public Sub ManageModifiers_ListsTheTariffsModifiersAndSavesAnEdit()
         Seed.Insert("INSERT INTO tblModifier (tModifierCode, tTariffCode, dActiveDate, dInactiveDate, fValueInd, fPercentageInd, nPercentage, tSchemeCode, tPracType) VALUES ('8009', '8201', '2000-01-01', '2099-12-31', 'Add', 'Y', 20, '10', '54')")
@@ -337,6 +338,8 @@ Public Class AdminTests
         Assert.Equal({"8101", "10", "54"}, {CStr(f.ComboBox1.SelectedValue), CStr(f.ComboBox2.SelectedValue), CStr(f.ComboBox3.SelectedValue)})
         Dim g = f.DataGridView1
         Assert.Equal({"8008"}, g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        TypeCell(g, 0, 6, "y")
+        MoveTo(g, 7)
         TypeCell(g, 0, 7, "60")
         MoveTo(g, 8)
         f.btnSave.PerformClick()

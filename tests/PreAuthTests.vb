@@ -262,6 +262,36 @@ Public Class PreAuthTests
         f.Dispose()
     End Sub
 
+    ''' <summary>ICD codes entered on the second line; the ICD box of the first line, ticked after, asks for its own.</summary>
+    <Fact>
+    Public Sub TheFirstLinesICDBoxTickedAfterTheSecondsAsksForItsCodes()
+        Dim f = OpenWithBatch()
+        Header(f, "900")
+        Dim g = f.TblClaimDetailDataGridView
+        Ui.ClickCell(g, 0, "dgvDepNo")
+        TabLine(f, "0", "8101", "", "400")
+        Ui.ClickCell(g, 1, "dgvDepNo")
+        TabLine(f, "0", "8101", "", "400")
+        Ui.ClickCell(g, 1, "checkICD")
+        For Each code In {"K02.1", "K04.7"}
+            Dim icd = code
+            Ui.OnDialog("frmInsertString", Sub(d)
+                                                Dim s = CType(d, galbeRio.frmInsertString)
+                                                s.TextBox1.Text = icd
+                                                s.ValidateChildren() ' as the focus leaving the box does
+                                                s.OK_Button.PerformClick()
+                                                s.Close()
+                                            End Sub)
+            Ui.ClickCell(g, 0, "checkICD")
+            Ui.Pump(100)
+        Next
+        Ui.ClickCell(g, 0, "check_CPT")
+        Ui.Pump(100)
+        Assert.Equal({"K04.7", "K02.1"}, {CStr(g.Rows(0).Cells("dgvICD").Value), CStr(g.Rows(1).Cells("dgvICD").Value)})
+        Assert.Empty(Ui.Messages)
+        f.Dispose()
+    End Sub
+
     ''' <summary>A line of 250 with Add Lines 1, left: the copy is the second line.</summary>
     Private Function LineWithCopy() As galbeRio.frmPreAuth
         Dim f = OpenWithBatch()
