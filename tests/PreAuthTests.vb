@@ -274,10 +274,9 @@ Public Class PreAuthTests
         TabLine(f, "0", "8101", "", "400")
         Ui.ClickCell(g, 1, "checkICD")
         For Each code In {"K02.1", "K04.7"}
-            Dim icd = code
             Ui.OnDialog("frmInsertString", Sub(d)
                                                 Dim s = CType(d, galbeRio.frmInsertString)
-                                                s.TextBox1.Text = icd
+                                                s.TextBox1.Text = code
                                                 s.ValidateChildren() ' as the focus leaving the box does
                                                 s.OK_Button.PerformClick()
                                                 s.Close()
